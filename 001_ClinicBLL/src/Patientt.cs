@@ -1,0 +1,132 @@
+using System;
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
+
+
+namespace Clinic.BLL
+{
+    /// <summary>
+    /// Patient row. InsertDate is never read from the row and stays DateTime.MinValue unless set.
+    /// </summary>
+    public class Patientt
+    {
+        private int m_nPatientId;
+        private string m_sIdCard;
+        /// <summary>
+        /// PrefixId is kept as a string and parsed back on every get; a value set through the
+        /// property always parses, but the getter throws on anything non-numeric.
+        /// </summary>
+        private string m_nPrefixId;
+        private string m_sFirstName;
+        private string m_sLastName;
+        private bool m_bSex;
+        private DateTime m_tBirthday;
+        private string m_sDisease;
+        private string m_sAddress;
+        private string m_sPhone;
+        private string m_sBlood;
+        private DateTime m_tInsertDate;
+            
+        public int PatientId
+        {
+            get { return m_nPatientId; }
+            set { m_nPatientId = value; }
+        }
+
+        public string IdCard
+        {
+            get { return m_sIdCard; }
+            set { m_sIdCard = value; }
+        }
+
+        public int PrefixId
+        {
+            get { return Conversions.ToInteger(m_nPrefixId); }
+            set { m_nPrefixId = Convert.ToString(value); }
+        }
+
+        public string FirstName
+        {
+            get { return m_sFirstName; }
+            set { m_sFirstName = value; }
+        }
+
+        public string LastName
+        {
+            get { return m_sLastName; }
+            set { m_sLastName = value; }
+        }
+
+        public bool Sex
+        {
+            get { return m_bSex; }
+            set { m_bSex = value; }
+        }
+
+        public DateTime BirthDay
+        {
+            get { return m_tBirthday; }
+            set { m_tBirthday = value; }
+        }
+
+        public string Disease
+        {
+            get { return m_sDisease; }
+            set { m_sDisease = value; }
+        }
+
+        public string Address
+        {
+            get { return m_sAddress; }
+            set { m_sAddress = value; }
+        }
+
+        public string Phone
+        {
+            get { return m_sPhone; }
+            set { m_sPhone = value; }
+        }
+
+        public string Blood
+        {
+            get { return m_sBlood; }
+            set { m_sBlood = value; }
+        }
+
+        public DateTime InsertDate
+        {
+            get { return m_tInsertDate; }
+            set { m_tInsertDate = value; }
+        }
+        public Patientt()
+        {
+
+        }
+
+        public Patientt(DataRow dr)
+        {
+            // The int is turned into text and parsed again, so the value is unchanged; DBNull
+            // still throws at the first conversion.
+            m_nPatientId = Conversions.ToInteger(Convert.ToInt32(dr["PatientId"]).ToString());
+            // Convert.ToString returns an empty string for DBNull, so text columns never come back
+            // null from a row.
+            m_sIdCard = Convert.ToString(dr["IdCard"]).ToString();
+            m_nPrefixId = Convert.ToInt32(dr["PrefixId"]).ToString();
+            m_sFirstName = Convert.ToString(dr["FirstName"]).ToString();
+            m_sLastName = Convert.ToString(dr["LastName"]).ToString();
+            // Sex is a bool; a DBNull column throws here.
+            m_bSex = Conversions.ToBoolean(Convert.ToBoolean(dr["Sex"]).ToString());
+            m_sAddress = Convert.ToString(dr["Address"]).ToString();
+            m_sPhone = Convert.ToString(dr["Phone"]).ToString();
+            m_sDisease = Convert.ToString(dr["Disease"]).ToString();
+            m_sBlood = Convert.ToString(dr["Blood"]).ToString();
+            // The date goes through a string and back, so parsing follows the current culture and
+            // sub-second precision is lost.
+            m_tBirthday =  Conversions.ToDate(Convert.ToDateTime(dr["Birthday"]).ToString());
+         
+
+        }
+
+
+    }
+}

@@ -1,0 +1,110 @@
+using System;
+using System.Data;
+using Microsoft.VisualBasic.CompilerServices;
+
+
+namespace Clinic.BLL
+{
+    /// <summary>
+    /// Same fields as TreatmentList plus the name of its type, for rows from a join.
+    /// </summary>
+    public class TreatmentListWithType
+    {
+        private int m_nTreatmentListId;
+        private string m_sTreatmentListName;
+        private string m_sTreatmentListSlug;
+        private decimal m_nTreatmentListPrice;
+        private string m_sTreatmentListRemark;
+        private double m_dMinValue_M;
+        private double m_dMaxValue_M;
+        /// <summary>
+        /// Not filled from the row, so the F range is 0 after loading.
+        /// </summary>
+        private double m_dMinValue_F;
+        private double m_dMaxValue_F;
+        private string m_sTreatmentTypeName;
+
+        public int TreatmentListId
+        {
+            get { return m_nTreatmentListId; }
+            set { m_nTreatmentListId = value; }
+        }
+
+        public string TreatmentListName
+        {
+            get { return m_sTreatmentListName; }
+            set { m_sTreatmentListName = value; }
+        }
+
+        public string TreatmentListSlug
+        {
+            get { return m_sTreatmentListSlug; }
+            set { m_sTreatmentListSlug = value; }
+        }
+
+        public decimal TreatmentListPrice
+        {
+            get { return m_nTreatmentListPrice; }
+            set { m_nTreatmentListPrice = value; }
+        }
+
+        public string TreatmentListRemark
+        {
+            get { return m_sTreatmentListRemark; }
+            set { m_sTreatmentListRemark = value; }
+        }
+
+        public double MinValueM
+        {
+            get { return m_dMinValue_M; }
+            set { m_dMinValue_M = value; }
+        }
+
+        public double MaxValueM
+        {
+            get { return m_dMaxValue_M; }
+            set { m_dMaxValue_M = value; }
+        }
+
+        public double MinValueF
+        {
+            get { return m_dMinValue_F; }
+            set { m_dMinValue_F = value; }
+        }
+
+        public double MaxValueF
+        {
+            get { return m_dMaxValue_F; }
+            set { m_dMaxValue_F = value; }
+        }
+
+        public string TreatmentTypeName
+        {
+            get { return m_sTreatmentTypeName; }
+            set { m_sTreatmentTypeName = value; }
+        }
+
+
+        public TreatmentListWithType()
+        {
+        }
+
+
+        /// <summary>
+        /// Unlike TreatmentList, Remark is not read here, so the row needs no Remark column and the
+        /// property stays null.
+        /// </summary>
+        public TreatmentListWithType(DataRow dr)
+        {
+            m_nTreatmentListId = Convert.ToInt32(dr["TreatmentListId"]);
+            m_sTreatmentListName = Convert.ToString(dr["TreatmentListName"]);
+            m_sTreatmentListSlug = Convert.ToString(dr["Slug_name"]);
+            m_nTreatmentListPrice = Convert.ToDecimal(dr["Price"]);
+            m_dMinValue_M = Conversions.ToDouble(Convert.ToString(dr["MinValue"]));
+            m_dMaxValue_M = Conversions.ToDouble(Convert.ToString(dr["MaxValue"]));
+            m_sTreatmentTypeName = Convert.ToString(dr["TreatmentTypeName"]);
+
+        }
+
+    }
+}

@@ -1,0 +1,54 @@
+Partial Class DlgShowDiseaseBlue
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_p_cpk As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_tco2 As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_potassium As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_chloride As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_sodium As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_p_alkaline_phos As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_sgot As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_sgpt As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_direct_billinubin As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_total_billrubin As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_albumin As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_globlin As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_total_protein As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_p_creatimine As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_bun As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_p_ldl As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_triglyceride As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_hdl As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_cholesterol As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_p_uric_acid As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_glucose_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_p_hba1c As System.Windows.Forms.CheckBox
+    Friend WithEvents txt_p_glucose As System.Windows.Forms.CheckBox
+    Friend WithEvents btnSubmit As Telerik.WinControls.UI.RadButton
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txt_creatimine_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_bun_result As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_hba1c_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_ldl_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_hdl_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_triglyceride_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_cholesterol_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_uric_acid_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_cpk_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_tco2_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_chloride_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_sodium_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_potassium_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_alkaline_phos_result As System.Windows.Forms.TextBox
+    Friend WithEvents txt_direct_billirubin_result As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class PinkPane
+    Inherits System.Windows.Forms.UserControl
+
+End Class
