@@ -4,17 +4,6 @@ Imports Clinic.Data
 Partial Public Class BluePane
     Inherits System.Windows.Forms.UserControl
 
-    ' <summary>
-    ' ข้อมูลเลือด <--> Access DB
-    ' </summary>
-    Private ReadOnly Property DataAccess() As SqlDataAccess
-        Get
-            ' Every call goes back to SQLConnect.DataAccess, so LoadData and UpdateData use
-            ' whatever object it holds at that moment.
-            Return SQLConnect.DataAccess
-        End Get
-    End Property
-
     ''' <summary>
     ''' LoadData
     ''' </summary>
