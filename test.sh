@@ -11,9 +11,9 @@ dotnet build Clinic.sln -nologo -v q
 RUNNER="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e
 if [ -n "$DISPLAY" ]; then
-    MONO_IOMAP=all mono "$RUNNER" tests/bin/Debug/net48/ClinicTests.dll -noshadow "$@" | tee test-results.txt
+    MONO_IOMAP=all mono "$RUNNER" tests/bin/Debug/net48/ClinicTests.dll -noshadow -noappdomain "$@" | tee test-results.txt
 else
-    MONO_IOMAP=all xvfb-run -a mono "$RUNNER" tests/bin/Debug/net48/ClinicTests.dll -noshadow "$@" | tee test-results.txt
+    MONO_IOMAP=all xvfb-run -a mono "$RUNNER" tests/bin/Debug/net48/ClinicTests.dll -noshadow -noappdomain "$@" | tee test-results.txt
 fi
 set -e
 SUMMARY=$(grep -E "Total: [0-9]+" test-results.txt | tail -1)

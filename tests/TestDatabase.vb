@@ -11,7 +11,7 @@ Imports Clinic.Data
 Public Module TestDatabase
     Public Function Create() As SqlDataAccess
         Dim sFile As String = Path.Combine(Path.GetTempPath(), "clinic-test-" & Guid.NewGuid().ToString("N") & ".db")
-        Dim sScript As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Clinic.sql"))
+        Dim sScript As String = File.ReadAllText(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "Clinic.sql"))
         Using cn As New SqliteConnection("Data Source=" & sFile & ";Version=3")
             cn.Open()
             Using cmd As SqliteCommand = cn.CreateCommand()
@@ -20,6 +20,9 @@ Public Module TestDatabase
             End Using
         End Using
         GlobalData.ConnectionString = "Data Source=" & sFile
+        GlobalData.nCurrentUserId = 0
+        GlobalData.sCurrentUserName = ""
+        GlobalData.bUserTypeId = 0
         Return New SqlDataAccess(GlobalData.ConnectionString)
     End Function
 

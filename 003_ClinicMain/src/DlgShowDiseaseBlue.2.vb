@@ -56,6 +56,14 @@ Partial Public Class DlgShowDiseaseBlue
     End Sub
 
     ''' <summary>
+    ''' The callers tick the tests and fill and enable the result boxes before ShowDialog, so
+    ''' nothing is reset here.
+    ''' </summary>
+    Private Sub DlgShowDiseaseBlue_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    ''' <summary>
     ''' Only the id is reset. Results keeps whatever name was loaded earlier, so after a failed
     ''' lookup the id is 0 but the old name can remain.
     ''' </summary>

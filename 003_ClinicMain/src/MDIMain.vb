@@ -150,7 +150,8 @@ Public Class MdiMain
             Me.Show()
             TsbUserName.Text = GlobalData.sCurrentUserName + " '' ใช้งานอยู่ "
         Else
-            Me.Close()
+            ' Closed once Load has returned: Mono cannot close a maximized form inside its Load.
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             Return
         End If
 

@@ -5,6 +5,7 @@
 // the T-SQL forms it uses are turned into SQLite's before running.
 using System;
 using System.Collections;
+using System.Collections.Generic;
 using System.Data;
 using System.Data.SqlClient;
 using System.Globalization;
@@ -69,10 +70,8 @@ namespace Microsoft.ApplicationBlocks.Data
             return Run(connectionString, commandText, commandParameters, (cn, sql) =>
             {
                 DataSet ds = new DataSet();
-                using (SqliteDataAdapter da = new SqliteDataAdapter(Command(cn, sql, commandParameters)))
-                    da.Fill(ds);
-                foreach (DataTable dt in ds.Tables)
-                    NarrowIntegers(dt);
+                using (SqliteDataReader reader = Command(cn, sql, commandParameters).ExecuteReader())
+                    ds.Tables.Add(Load(reader));
                 return ds;
             });
         }
@@ -156,24 +155,38 @@ namespace Microsoft.ApplicationBlocks.Data
             return value;
         }
 
-        /// <summary>SQL Server's int columns come back as Int32; SQLite hands every integer out as Int64.</summary>
-        private static void NarrowIntegers(DataTable dt)
+        /// <summary>
+        /// Reads the rows as SQL Server would hand them over: a later column whose name is taken is
+        /// called Name1, Name2 ...; integers come back as Int32, and a computed column that holds
+        /// fractions (a sum of money) as Decimal, whatever type its first row suggested.
+        /// </summary>
+        private static DataTable Load(SqliteDataReader reader)
         {
-            foreach (DataColumn col in dt.Columns.Cast<DataColumn>().Where(c => c.DataType == typeof(long)).ToList())
+            DataTable dt = new DataTable("Table");
+            List<object[]> rows = new List<object[]>();
+            while (reader.Read())
             {
-                if (dt.Rows.Cast<DataRow>().Any(r => !(r[col] is DBNull) && ((long)r[col] < int.MinValue || (long)r[col] > int.MaxValue)))
-                    continue;
-                DataColumn narrow = new DataColumn(col.ColumnName + "\u0001", typeof(int));
-                dt.Columns.Add(narrow);
-                foreach (DataRow r in dt.Rows)
-                    r[narrow] = r[col] is DBNull ? (object)DBNull.Value : Convert.ToInt32(r[col]);
-                int ordinal = col.Ordinal;
-                string name = col.ColumnName;
-                dt.Columns.Remove(col);
-                narrow.ColumnName = name;
-                narrow.SetOrdinal(ordinal);
+                object[] values = new object[reader.FieldCount];
+                reader.GetValues(values);
+                rows.Add(values);
             }
+            for (int i = 0; i < reader.FieldCount; i++)
+            {
+                string name = reader.GetName(i);
+                for (int n = 1; dt.Columns.Contains(name); n++)
+                    name = reader.GetName(i) + n;
+                List<object> values = rows.Select(r => r[i]).Where(v => !(v is DBNull)).ToList();
+                Type type = reader.GetFieldType(i);
+                if (values.Any(v => v is double) && string.IsNullOrEmpty(reader.GetDataTypeName(i)))
+                    type = typeof(decimal);
+                else if (type == typeof(long) && values.All(v => v is long && (long)v >= int.MinValue && (long)v <= int.MaxValue))
+                    type = typeof(int);
+                dt.Columns.Add(name, type);
+            }
+            foreach (object[] values in rows)
+                dt.Rows.Add(values);
             dt.AcceptChanges();
+            return dt;
         }
     }
 }

@@ -1,0 +1,108 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ReportByYearGraph
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnShowReport = New Telerik.WinControls.UI.RadButton()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.pnlGraph = New Clinic.Main.BarGraph()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.dtpYear = New System.Windows.Forms.DateTimePicker()
+        CType(Me.btnShowReport, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'btnShowReport
+        '
+        Me.btnShowReport.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnShowReport.BackColor = System.Drawing.SystemColors.Control
+        Me.btnShowReport.Location = New System.Drawing.Point(571, 25)
+        Me.btnShowReport.Name = "btnShowReport"
+        Me.btnShowReport.Size = New System.Drawing.Size(104, 44)
+        Me.btnShowReport.TabIndex = 1
+        Me.btnShowReport.Text = "แสดงรายงาน"
+        Me.btnShowReport.ThemeName = "ControlDefault"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(10, 49)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(22, 13)
+        Me.Label1.TabIndex = 142
+        Me.Label1.Text = "ปี :"
+        '
+        'pnlGraph
+        '
+        Me.pnlGraph.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.pnlGraph.BackColor = System.Drawing.Color.White
+        Me.pnlGraph.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pnlGraph.Location = New System.Drawing.Point(13, 75)
+        Me.pnlGraph.Name = "pnlGraph"
+        Me.pnlGraph.Size = New System.Drawing.Size(662, 432)
+        Me.pnlGraph.TabIndex = 2
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label5.Location = New System.Drawing.Point(10, 13)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(150, 17)
+        Me.Label5.TabIndex = 137
+        Me.Label5.Text = "รายงานยอดขายแบบกราฟ"
+        '
+        'dtpYear
+        '
+        Me.dtpYear.CustomFormat = "yyyy"
+        Me.dtpYear.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpYear.Location = New System.Drawing.Point(49, 46)
+        Me.dtpYear.Name = "dtpYear"
+        Me.dtpYear.ShowUpDown = True
+        Me.dtpYear.Size = New System.Drawing.Size(80, 20)
+        Me.dtpYear.TabIndex = 0
+        '
+        'ReportByYearGraph
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.Controls.Add(Me.btnShowReport)
+        Me.Controls.Add(Me.dtpYear)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.pnlGraph)
+        Me.Controls.Add(Me.Label5)
+        Me.Name = "ReportByYearGraph"
+        Me.Size = New System.Drawing.Size(685, 524)
+        CType(Me.btnShowReport, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents btnShowReport As Telerik.WinControls.UI.RadButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents pnlGraph As Clinic.Main.BarGraph
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents dtpYear As System.Windows.Forms.DateTimePicker
+
+End Class
