@@ -186,6 +186,13 @@ Public Class SqlDataAccess
         params(0) = New SqlParameter("@IdCard", If(nIdCard, ""))
         Return DataManager.ConvertToInteger(SqlHelper.ExecuteScalar(ConnectionString, CommandType.Text, _sql, params)) > 0
     End Function
+    Public Function IsExistUpdateUserIdCard(ByVal nIdCard As String, ByVal nUserId As Integer) As Boolean
+        Dim _sql As String = "SELECT COUNT(IdCard) FROM Users WHERE IdCard=@IdCard AND UserId!=@UserId"
+        Dim params(1) As SqlParameter
+        params(0) = New SqlParameter("@IdCard", If(nIdCard, ""))
+        params(1) = New SqlParameter("@UserId", nUserId)
+        Return DataManager.ConvertToInteger(SqlHelper.ExecuteScalar(ConnectionString, CommandType.Text, _sql, params)) > 0
+    End Function
     Public Function SearchName(ByVal sFilter As String) As DataSet
         Dim _sql As String = "SELECT * FROM Users ORDER BY FirstName"
         If sFilter <> "" Then
