@@ -56,12 +56,12 @@ Partial Public Class GreenPane
                 txt_n_max_anti_hiv.Text = _max_value
             End If
             If _slug_name = "txt_p_hbs_ag" Then
-                txt_p_hbs_ab.Text = _price
+                txt_p_hbs_ag.Text = _price
                 txt_n_min_hbs_ag.Text = _min_value
                 txt_n_max_hbs_ag.Text = _max_value
             End If
             If _slug_name = "txt_p_hbs_ab" Then
-                txt_p_hbc_ab.Text = _price
+                txt_p_hbs_ab.Text = _price
                 txt_n_min_hbs_ab.Text = _min_value
                 txt_n_max_hbs_ab.Text = _max_value
             End If
@@ -126,7 +126,7 @@ Partial Public Class GreenPane
                 txt_n_max_tsh.Text = _max_value
             End If
             If _slug_name = "txt_p_afp" Then
-                txt_p_cea.Text = _price
+                txt_p_afp.Text = _price
                 txt_n_min_afp.Text = _min_value
                 txt_n_max_afp.Text = _max_value
             End If
@@ -183,14 +183,14 @@ Partial Public Class GreenPane
         DataAccess.UpdateTreatmentList(_bllt)
 
         Dim _bll_t As New TreatmentList
-        _bll_t.TreatmentListPrice = CDec(txt_p_hbs_ab.Text)
+        _bll_t.TreatmentListPrice = CDec(txt_p_hbs_ag.Text)
         _bll_t.TreatmentListSlug = "txt_p_hbs_ag"
         _bll_t.MinValueM = CDbl(txt_n_min_hbs_ag.Text)
         _bll_t.MaxValueM = CDbl(txt_n_max_hbs_ag.Text)
         DataAccess.UpdateTreatmentList(_bll_t)
 
         Dim _blltre As New TreatmentList
-        _blltre.TreatmentListPrice = CDec(txt_p_hbc_ab.Text)
+        _blltre.TreatmentListPrice = CDec(txt_p_hbs_ab.Text)
         _blltre.TreatmentListSlug = "txt_p_hbs_ab"
         _blltre.MinValueM = CDbl(txt_n_min_hbs_ab.Text)
         _blltre.MaxValueM = CDbl(txt_n_max_hbs_ab.Text)
@@ -281,7 +281,7 @@ Partial Public Class GreenPane
         DataAccess.UpdateTreatmentList(_something)
 
         Dim _no As New TreatmentList
-        _no.TreatmentListPrice = CDec(txt_p_cea.Text)
+        _no.TreatmentListPrice = CDec(txt_p_afp.Text)
         _no.TreatmentListSlug = "txt_p_afp"
         _no.MinValueM = CDbl(txt_n_min_afp.Text)
         _no.MaxValueM = CDbl(txt_n_max_afp.Text)

@@ -55,9 +55,7 @@ Partial Public Class OrangePane
 
         Dim Treatment11 As New TreatmentList
         Treatment11.TreatmentListPrice = CDec(txt_p_protein.Text)
-        ' This slug is spelled differently from the name of the price box it reads. Only the
-        ' literal on this line is passed, never the control's name.
-        Treatment11.TreatmentListSlug = "txt_p_probein"
+        Treatment11.TreatmentListSlug = "txt_p_protein"
         Treatment11.MinValueM = CDbl(txt_n_min_protein.Text)
         Treatment11.MaxValueM = CDbl(txt_n_max_protein.Text)
         DataAccess.UpdateTreatmentList(Treatment11)

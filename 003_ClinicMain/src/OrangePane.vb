@@ -117,13 +117,13 @@ Partial Public Class OrangePane
                 txt_n_min_ph.Text = MinValue
                 txt_n_max_ph.Text = MaxValue
             End If
-            If (slugname = "txt_p_probein") Then
+            If (slugname = "txt_p_protein") Then
                 txt_p_protein.Text = Price
                 txt_n_min_protein.Text = MinValue
                 txt_n_max_protein.Text = MaxValue
             End If
             If (slugname = "txt_p_sugar") Then
-                g_sugar.Text = Price
+                txt_p_sugar.Text = Price
                 txt_n_min_sugar.Text = MinValue
                 txt_n_max_sugar.Text = MaxValue
             End If
@@ -158,7 +158,7 @@ Partial Public Class OrangePane
                 txt_n_max_mucous.Text = MaxValue
             End If
             If (slugname = "txt_p_amoprhus") Then
-                ggg.Text = Price
+                txt_p_amoprhus.Text = Price
                 txt_n_min_amoprhus.Text = MinValue
                 txt_n_max_amoprhus.Text = MaxValue
             End If

@@ -58,8 +58,8 @@ Partial Public Class PinkPane
             End If
             If name = "txt_p_wbc" Then
                 Me.txt_p_wbc.Text = price
-                Me.txt_n_m_min_hemoglobin.Text = minvalue
-                Me.txt_n_m_max_hemoglobin.Text = maxvalue
+                Me.txt_n_m_min_wbc.Text = minvalue
+                Me.txt_n_m_max_wbc.Text = maxvalue
             End If
             If name = "txt_p_rbc" Then
                 Me.txt_p_rbc.Text = price

@@ -54,7 +54,7 @@ Public Class PrefixPane
         End If
     End Sub
 
-    Private Sub LstPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub LstPrefix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LstPrefix.KeyUp
         If e.KeyCode = Windows.Forms.Keys.Delete Then
             DeleteData()
         End If
@@ -211,7 +211,7 @@ Public Class PrefixPane
         LstPrefix.Items.Add(li)
     End Sub
 
-    Private Sub txtPrefixName_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub txtPrefixName_KeyUp(sender As Object, e As KeyEventArgs) Handles txtPrefixName.KeyUp
         If e.KeyCode = Keys.Enter Then
             btnSave_Click(sender, e)
         End If

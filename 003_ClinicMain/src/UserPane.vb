@@ -164,7 +164,7 @@ Public Class UserPane
             txtFirtName.Select()
             Return
         End If
-        Dim resultIdcard As Boolean = DataAccess.IsExistUserIdCard(txtIdCard.Text)
+        Dim resultIdcard As Boolean = DataAccess.IsExistUpdateUserIdCard(txtIdCard.Text, m_nCurrentUserId)
         If resultIdcard = True Then
             MessageBox.Show("เลขบัตรประชาชนมีผู้ใช้ไปแล้ว กรุณาลองใหม่", "แจ้งเตือน", _
              MessageBoxButtons.OK, MessageBoxIcon.Error)
