@@ -36,8 +36,8 @@ INSERT INTO UserType (UserTypeName, InsertDate) VALUES ('ผู้ดูแล�
 INSERT INTO Prefix (PrefixName, InsertDate) VALUES ('นาย', datetime('now','localtime')), ('นาง', datetime('now','localtime')),
   ('นางสาว', datetime('now','localtime')), ('เด็กชาย', datetime('now','localtime')), ('เด็กหญิง', datetime('now','localtime'));
 INSERT INTO Users (PrefixId, UserTypeId, FirstName, LastName, UserName, Password, Address, License, IdCard, InsertDate) VALUES
-  (1, 1, 'ผู้ดูแล', 'ระบบ', 'admin', 'admin', '-', '', '', datetime('now','localtime')),
-  (1, 3, 'เจ้าหน้าที่', 'ทดสอบ', 'staff', 'staff', '-', '', '', datetime('now','localtime'));
+  (1, 1, 'ผู้ดูแล', 'ระบบ', 'admin', 'admin', '-', '', '1100000000001', datetime('now','localtime')),
+  (1, 3, 'เจ้าหน้าที่', 'ทดสอบ', 'staff', 'staff', '-', '', '1100000000002', datetime('now','localtime'));
 INSERT INTO Printers (PrinterName, PrinterValue) VALUES ('PrinterReceipt', ''), ('NormalPrinter', ''),
   ('PrintReceiptAway', 'False'), ('PrintAway', '');
 INSERT INTO TreatmentType VALUES (1, 'IMMUNOLOGY'), (2, 'HEMATOLOGY'), (3, 'URINE ANALYSIS'), (4, 'BIOCHEMICAL');
