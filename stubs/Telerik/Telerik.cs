@@ -23,6 +23,9 @@ namespace Telerik.WinControls.UI
 
     public class RadCheckBox : CheckBox, ISupportInitialize
     {
+        // Sizes itself to its text, as the control it stands in for does.
+        public RadCheckBox() { AutoSize = true; }
+
         public string ThemeName { get; set; }
 
         public void BeginInit() { }
