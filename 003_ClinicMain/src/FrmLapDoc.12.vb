@@ -506,6 +506,8 @@ Partial Public Class FrmLapDoc
 			' Saving needs at least one listed test. An empty list leaves the data untouched.
 			If Me.ListViewStatusAppItem.Items.Count > 0 Then
 				UpdateDataWithApp()
+				' The id is reset to 0 only by a save; after "please enter the results" it stays.
+				If m_nCurrentTreatmentIdWithApp > 0 Then Return
 
 				MessageBox.Show("แก้ไขข้อมูลเรียบร้อย", "แจ้งเตือน", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

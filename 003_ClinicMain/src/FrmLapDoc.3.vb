@@ -62,9 +62,9 @@ Partial Public Class FrmLapDoc
     End Sub
     Private Sub LstTreatmentDate_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles LstTreatmentDate.SelectedIndexChanged
         If LstTreatmentDate.SelectedItems.Count > 0 Then
-            ' Each treatment-date row carries its treatment id in Tag.
-            m_nCurrentTreatmentId = LstTreatmentDate.SelectedItems(0).Tag
-            ShowHisTreatmentOnControl(m_nCurrentTreatmentId)
+            ' Each treatment-date row carries its treatment id in Tag. The picked order's
+            ' m_nCurrentTreatmentId stays, so a later Save still writes to that order.
+            ShowHisTreatmentOnControl(LstTreatmentDate.SelectedItems(0).Tag)
         End If
     End Sub
     Public Sub ShowHisTreatmentOnControl(ByVal nTreatmentId As Integer)
@@ -73,7 +73,8 @@ Partial Public Class FrmLapDoc
         Dim i As Integer
         Dim nHasAppointment As Integer
         ' Only the item list is cleared here. The appointment remark and date are written only
-        ' when the treatment has an appointment.
+        ' when the treatment has an appointment; a date before the picker's MinDate (tomorrow)
+        ' is not shown.
         lstItemHist.Items.Clear()
         For i = 0 To dsTreatments.Tables(0).Rows.Count - 1
             ShowItemInListItem(dsTreatments.Tables(0).Rows(i))
@@ -98,7 +99,7 @@ Partial Public Class FrmLapDoc
                     AppointObj.FullName = Ds_Appoint.Tables(0).Rows(0).Item("FirstName").ToString & " " & Ds_Appoint.Tables(0).Rows(0).Item("LastName").ToString
                     AppointObj.UserName = Ds_Appoint.Tables(0).Rows(0).Item("UserName").ToString
                     txtAppointmentRemark.Text = AppointObj.Remark
-                    dptAppointmentDate.Value = AppointObj.AppointmentDate
+                    If AppointObj.AppointmentDate >= dptAppointmentDate.MinDate Then dptAppointmentDate.Value = AppointObj.AppointmentDate
                 Else
                 End If
             Else
@@ -112,7 +113,7 @@ Partial Public Class FrmLapDoc
                     AppointObj.FullName = Ds_Appoint.Tables(0).Rows(0).Item("FirstName").ToString & " " & Ds_Appoint.Tables(0).Rows(0).Item("LastName").ToString
                     AppointObj.UserName = Ds_Appoint.Tables(0).Rows(0).Item("UserName").ToString
                     txtAppointmentRemark.Text = AppointObj.Remark
-                    dptAppointmentDate.Value = AppointObj.AppointmentDate
+                    If AppointObj.AppointmentDate >= dptAppointmentDate.MinDate Then dptAppointmentDate.Value = AppointObj.AppointmentDate
 
                 Else
                 End If
