@@ -228,9 +228,9 @@ Public Class FrmResult
         Dim yrs As Integer
         yrs = Today.Year - dob.Year
         ' A 29 February birthday counts as reached on 1 March in non-leap years, because
-        ' Today.AddYears lands on 28 February. Today has no time of day, so a dob that carries a
-        ' time is treated as not yet reached on the birthday itself.
-        If dob > Today.AddYears(-yrs) Then yrs -= 1
+        ' Today.AddYears lands on 28 February. The time of day a stored birthday carries is
+        ' dropped, so the birthday itself counts as reached.
+        If dob.Date > Today.AddYears(-yrs) Then yrs -= 1
         Return yrs
     End Function
 

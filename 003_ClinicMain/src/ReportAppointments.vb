@@ -22,8 +22,8 @@ Public Class ReportAppointments
 
     Private Sub btnShowReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowReport.Click
         Dim rptDocument As rptAppointment = New rptAppointment()
-        ' Only the date parts are passed, so the time of day on the pickers has no effect.
-        Dim dataSet As DataSet = DataAccess.GetReportApp(dtpFromDate.Value.Date, dtpToDate.Value.Date)
+        ' The end bound is the last second of the To day, so that whole day is included.
+        Dim dataSet As DataSet = DataAccess.GetReportApp(dtpFromDate.Value.Date, dtpToDate.Value.Date.AddDays(1).AddSeconds(-1))
 
         ' On an empty result the viewer keeps whatever report it showed before.
         If dataSet.Tables(0).Rows.Count = 0 Then
