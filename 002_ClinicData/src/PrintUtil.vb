@@ -15,9 +15,10 @@ Public Class PrintUtil
     Private m_pSmallFont As System.Drawing.Font
     Private m_pBigFont As System.Drawing.Font '+DMS-580-2011-03-10
     Private m_pVeryBigFont As System.Drawing.Font '+DMS-580-2011-03-10
-    Private m_MiddleFormat As New System.Drawing.StringFormat
-    Private m_NormalFormat As New System.Drawing.StringFormat
-    Private m_RightFormat As New System.Drawing.StringFormat
+    ' NoClip: on Mono's printer graphics the clip of the first layout box stays in force, so no later line would print.
+    Private m_MiddleFormat As New System.Drawing.StringFormat(StringFormatFlags.NoClip)
+    Private m_NormalFormat As New System.Drawing.StringFormat(StringFormatFlags.NoClip)
+    Private m_RightFormat As New System.Drawing.StringFormat(StringFormatFlags.NoClip)
     Private m_CurrentFormat As System.Drawing.StringFormat
     Private m_pForeBrush As New System.Drawing.SolidBrush(Drawing.Color.Black)
     ''' <summary>
