@@ -204,6 +204,7 @@ Partial Public Class FrmLap
             Else : rdbMale.Checked = True
             End If
             lblCusNow.Text = "ทำการตรวจคุณ : " & patient.FirstName & "  " & patient.LastName
+            lblPatientName.Text = patient.FirstName & " " & patient.LastName
 
         Else
             ClearData()

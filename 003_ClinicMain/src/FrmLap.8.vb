@@ -47,7 +47,7 @@ Partial Public Class FrmLap
         If strPrinterReceipt.Length = 0 Then Exit Sub
 
 
-        pdocPrintReceipt.PrinterSettings.PrinterName = strPrinterReceipt
+        pdocPrintAppointment.PrinterSettings.PrinterName = strPrinterReceipt
         pdocPrintAppointment.Print()
     End Sub
 #End Region
