@@ -70,7 +70,7 @@ Public Class FrmAppointment
         ' shows.
         F.SubItems.Add(dr("Remark"))
         F.SubItems.Add(dr("AppType"))
-        m_nCurrentTreatmentId = DataManager.ConvertToInteger(dr("TreatmentId"), 0)
+        F.SubItems.Add(dr("TreatmentId"))
         ' Tag carries AppId, read back into m_nAppointmentId when a row is selected.
         F.Tag = dr("AppId")
         LstPatient.Items.Add(F)
@@ -87,6 +87,7 @@ Public Class FrmAppointment
         If LstPatient.SelectedItems.Count > 0 Then
             groupWrapStatus.Enabled = True
             m_nAppointmentId = LstPatient.SelectedItems.Item(0).Tag
+            m_nCurrentTreatmentId = DataManager.ConvertToInteger(LstPatient.SelectedItems.Item(0).SubItems.Item(3).Text, 0)
             txt_app_detail.Text = LstPatient.SelectedItems.Item(0).SubItems.Item(1).Text
             Dim sAppointType As String = LstPatient.SelectedItems.Item(0).SubItems.Item(2).Text
 
@@ -224,7 +225,7 @@ Public Class FrmAppointment
     ''' print time and AppEndDate takes the row's DateTime.
     ''' </summary>
     Private Sub pdocPrintAppointment_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pdocPrintAppointment.PrintPage
-        Dim ds As DataSet = DataAccess.GetAppByTreatmentIdForAppCard(m_nCurrentTreatmentId)
+        Dim ds As DataSet = DataAccess.GetAppByTreatmentIdForAppCard(If(TabControl1.SelectedTab Is TabPage2, m_nCurrentTreatmentIdResult, m_nCurrentTreatmentId))
         Dim PrintApp As New Clinic.Data.PrintAppointment
         For X As Integer = 0 To ds.Tables(0).Rows.Count - 1
             Dim dr As DataRow = ds.Tables(0).Rows(X)
@@ -304,6 +305,7 @@ Public Class FrmAppointment
         If LstPatientResult.SelectedItems.Count > 0 Then
             groupWrapStatusResult.Enabled = True
             m_nAppointmentIdResult = LstPatientResult.SelectedItems.Item(0).Tag
+            m_nCurrentTreatmentIdResult = DataManager.ConvertToInteger(LstPatientResult.SelectedItems.Item(0).SubItems.Item(3).Text, 0)
             txt_app_detail_result.Text = LstPatientResult.SelectedItems.Item(0).SubItems.Item(1).Text
             Dim sAppointType As String = LstPatientResult.SelectedItems.Item(0).SubItems.Item(2).Text
 
@@ -332,7 +334,7 @@ Public Class FrmAppointment
         Dim F As New ListViewItem(sFullName)
         F.SubItems.Add(dr("Remark"))
         F.SubItems.Add(dr("AppType"))
-        m_nCurrentTreatmentIdResult = DataManager.ConvertToInteger(dr("TreatmentId"), 0)
+        F.SubItems.Add(dr("TreatmentId"))
         F.Tag = dr("AppId")
         LstPatientResult.Items.Add(F)
     End Sub
