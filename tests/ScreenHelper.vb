@@ -1,0 +1,46 @@
+Imports System.Drawing
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports Clinic.Main
+
+''' <summary>
+''' Steps the screen tests share: logging in as the seeded type-3 user through MdiMain, and
+''' drawing a card on a Bitmap, either from a print class or through a form's PrintPage handler
+''' as PrintDocument.Print would raise it (no printer is needed).
+''' </summary>
+Public Module ScreenHelper
+    Public Sub LogInAsStaff(ByVal pMain As MdiMain, ByVal pDriver As ModalDriver)
+        pDriver.WhenShown(Of DlgLogin)(Sub(dlg)
+                                           dlg.txtUserName.Text = "staff"
+                                           dlg.txtPassWord.Text = "staff"
+                                           dlg.btnSubmit.PerformClick()
+                                       End Sub)
+        pMain.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Function DrawCard(ByVal pDraw As Action(Of Graphics)) As Bitmap
+        Dim bmp As New Bitmap(300, 320)
+        Using g As Graphics = Graphics.FromImage(bmp)
+            g.Clear(Color.White)
+            pDraw(g)
+        End Using
+        Return bmp
+    End Function
+
+    ''' <summary>Runs the Private PrintPage handler sHandler of pForm for pDocument on a Bitmap.</summary>
+    Public Function DrawPrintPage(ByVal pForm As Form, ByVal pDocument As PrintDocument, ByVal sHandler As String) As Bitmap
+        Dim pHandler As MethodInfo = pForm.GetType().GetMethod(sHandler, BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim rPage As New Rectangle(0, 0, 300, 320)
+        Return DrawCard(Sub(g) pHandler.Invoke(pForm, New Object() {pDocument, New PrintPageEventArgs(g, rPage, rPage, Nothing)}))
+    End Function
+
+    Public Function SameImage(ByVal a As Bitmap, ByVal b As Bitmap) As Boolean
+        For y As Integer = 0 To a.Height - 1
+            For x As Integer = 0 To a.Width - 1
+                If a.GetPixel(x, y) <> b.GetPixel(x, y) Then Return False
+            Next
+        Next
+        Return True
+    End Function
+End Module
