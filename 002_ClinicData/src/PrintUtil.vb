@@ -115,11 +115,6 @@ Public Class PrintUtil
         m_NormalFormat.Alignment = System.Drawing.StringAlignment.Near
         m_MiddleFormat.Alignment = System.Drawing.StringAlignment.Center
         m_RightFormat.Alignment = System.Drawing.StringAlignment.Far
-        ' Mono's printer Graphics places text in points but clips it to the layout box in the page
-        ' unit, which cuts off everything below the second line; NoClip keeps the text whole.
-        m_NormalFormat.FormatFlags = StringFormatFlags.NoClip
-        m_MiddleFormat.FormatFlags = StringFormatFlags.NoClip
-        m_RightFormat.FormatFlags = StringFormatFlags.NoClip
         m_CurrentFormat = m_NormalFormat
 
         ' Starting cursor; the print routines here overwrite both values before drawing.
