@@ -27,7 +27,7 @@ Public Class AppointmentTests
     End Function
 
     Private Shared Function OpenAppointments(ByVal pMain As MdiMain, ByVal pDriver As ModalDriver) As FrmAppointment
-        LogInAsStaff(pMain, pDriver)
+        LogIn(pMain, pDriver, "staff")
         pMain.TsbAppointment.PerformClick()
         Application.DoEvents()
         Return pMain.ActiveMdiChild

@@ -30,13 +30,7 @@ Public Class DoctorTests
     End Function
 
     Private Shared Function OpenDoctorScreen(ByVal pMain As MdiMain, ByVal pDriver As ModalDriver) As FrmLapDoc
-        pDriver.WhenShown(Of DlgLogin)(Sub(dlg)
-                                           dlg.txtUserName.Text = "admin"
-                                           dlg.txtPassWord.Text = "admin"
-                                           dlg.btnSubmit.PerformClick()
-                                       End Sub)
-        pMain.Show()
-        Application.DoEvents()
+        LogIn(pMain, pDriver, "admin")
         Return CType(pMain.ActiveMdiChild, FrmLapDoc)
     End Function
 

@@ -15,14 +15,7 @@ Public Class LabTests
 
     ''' <summary>Logs in as staff and presses the Lap button, as a user does.</summary>
     Private Shared Function OpenLap(ByVal pMain As MdiMain, ByVal pDriver As ModalDriver) As FrmLap
-        pDriver.WhenShown(Of DlgLogin)(Sub(dlg)
-                                           dlg.txtUserName.Text = "staff"
-                                           dlg.txtPassWord.Text = "staff"
-                                           dlg.btnSubmit.PerformClick()
-                                       End Sub)
-        pMain.Show()
-        pMain.TsbLap.PerformClick()
-        Application.DoEvents()
+        LogIn(pMain, pDriver, "staff", pMain.TsbLap)
         Return pMain.Lap
     End Function
 

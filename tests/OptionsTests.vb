@@ -12,14 +12,7 @@ Public Class OptionsTests
     Private ReadOnly m_pData As SqlDataAccess = TestDatabase.Create()
 
     Private Shared Function OpenPane(Of T As Control)(ByVal pMain As MdiMain, ByVal pDriver As ModalDriver, ByVal sTag As String) As T
-        pDriver.WhenShown(Of DlgLogin)(Sub(dlg)
-                                           dlg.txtUserName.Text = "admin"
-                                           dlg.txtPassWord.Text = "admin"
-                                           dlg.btnSubmit.PerformClick()
-                                       End Sub)
-        pMain.Show()
-        pMain.TsbOptions.PerformClick()
-        Application.DoEvents()
+        LogIn(pMain, pDriver, "admin", pMain.TsbOptions)
         Return ShowPane(Of T)(pMain.SelectOptions, sTag)
     End Function
 

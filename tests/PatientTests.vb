@@ -21,7 +21,7 @@ Public Class PatientTests
     <Fact>
     Public Sub Register_EachCheckRefusesAndSavesNothing_ThenTheRowIsSaved()
         Using pMain As New MdiMain, pDriver As New ModalDriver
-            LogInAsStaff(pMain, pDriver)
+            LogIn(pMain, pDriver, "staff")
             Dim f As FrmPatient = pMain.ActiveMdiChild
             f.txtIdCard.Text = "1234567890123"
             f.txtFirstName.Text = "สมชาย"
@@ -68,7 +68,7 @@ Public Class PatientTests
         AddPatient("สมชาย", "1111111111111")
         Dim nId As Integer = AddPatient("สมหญิง", "2222222222222")
         Using pMain As New MdiMain, pDriver As New ModalDriver
-            LogInAsStaff(pMain, pDriver)
+            LogIn(pMain, pDriver, "staff")
             Dim f As FrmPatient = pMain.ActiveMdiChild
             f.txtSearch.Text = "หญิง"
             f.btnSearch.PerformClick()
@@ -97,7 +97,7 @@ Public Class PatientTests
     Public Sub PatientCard_ShowsThePickedPatient_AndSkipsPrintingWithNoPrinterChosen()
         Dim nId As Integer = AddPatient("สมหญิง", "2222222222222")
         Using pMain As New MdiMain, pDriver As New ModalDriver
-            LogInAsStaff(pMain, pDriver)
+            LogIn(pMain, pDriver, "staff")
             Dim f As FrmPatient = pMain.ActiveMdiChild
             f.btnSearch.PerformClick()
             Pick(f, nId)

@@ -12,7 +12,7 @@ Public Class ReportTests
 
     ''' <summary>Logs in as admin, opens the report screen and picks the report with that id.</summary>
     Private Shared Function OpenPanel(Of T As Control)(ByVal pMain As MdiMain, ByVal pDriver As ModalDriver, ByVal nReportId As Integer) As T
-        If IsNothing(pMain.ActiveMdiChild) Then LabRows.LogInAndClick(pMain, pDriver, "admin", pMain.TsbReport)
+        If IsNothing(pMain.ActiveMdiChild) Then LogIn(pMain, pDriver, "admin", pMain.TsbReport)
         pMain.Report.LstReport.SelectedItems.Clear()
         pMain.Report.LstReport.Items.Cast(Of ListViewItem).First(Function(i) CInt(i.Tag) = nReportId).Selected = True
         Application.DoEvents()

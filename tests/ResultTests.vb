@@ -21,7 +21,7 @@ Public Class ResultTests
         LabRows.AddVisit(nPatientId, 1, tVisit, 2, 1, "")
         LabRows.AddVisit(nPatientId, 3, tVisit.AddDays(-1), 2, 1, "99")
         Using pMain As New MdiMain, pDriver As New ModalDriver
-            LabRows.LogInAndClick(pMain, pDriver, "staff", pMain.TsbResult)
+            LogIn(pMain, pDriver, "staff", pMain.TsbResult)
             Dim pResult As FrmResult = pMain.Result
             Assert.Equal(1, pResult.LstPatientResult.Items.Count)
             Assert.False(pResult.btnBlue.Enabled)
@@ -58,7 +58,7 @@ Public Class ResultTests
         LabRows.AddVisit(nPatientId, 7, Date.Today.AddDays(-30), 1, 1, "100", 65, "12")
         LabRows.AddVisit(nPatientId, 5, Date.Now, 1, 1, "120")
         Using pMain As New MdiMain, pDriver As New ModalDriver
-            LabRows.LogInAndClick(pMain, pDriver, "admin", pMain.TsbResult)
+            LogIn(pMain, pDriver, "admin", pMain.TsbResult)
             Dim pResult As FrmResult = pMain.Result
             pResult.TabControl1.SelectedTab = pResult.TabPage2
             pResult.txtSearch.Text = "ใจดี"
@@ -98,18 +98,6 @@ Friend Module LabRows
         Next
         Return nId
     End Function
-
-    ''' <summary>Logs in through MdiMain (password = user name) and clicks a toolbar button.</summary>
-    Friend Sub LogInAndClick(ByVal pMain As MdiMain, ByVal pDriver As ModalDriver, ByVal sUser As String, ByVal pButton As ToolStripButton)
-        pDriver.WhenShown(Of DlgLogin)(Sub(dlg)
-                                           dlg.txtUserName.Text = sUser
-                                           dlg.txtPassWord.Text = sUser
-                                           dlg.btnSubmit.PerformClick()
-                                       End Sub)
-        pMain.Show()
-        pButton.PerformClick()
-        Application.DoEvents()
-    End Sub
 
     ''' <summary>Name and text of every text object of the report the viewer shows.</summary>
     Friend Function ViewerTexts(ByVal pViewer As CrystalDecisions.Windows.Forms.CrystalReportViewer) As Dictionary(Of String, String)

@@ -4,18 +4,20 @@ Imports System.Reflection
 Imports Clinic.Main
 
 ''' <summary>
-''' Steps the screen tests share: logging in as the seeded type-3 user through MdiMain, and
+''' Steps the screen tests share: logging in as a seeded user through MdiMain, and
 ''' drawing a card on a Bitmap, either from a print class or through a form's PrintPage handler
 ''' as PrintDocument.Print would raise it (no printer is needed).
 ''' </summary>
 Public Module ScreenHelper
-    Public Sub LogInAsStaff(ByVal pMain As MdiMain, ByVal pDriver As ModalDriver)
+    ''' <summary>Logs in through MdiMain (password = user name), then clicks pButton when given.</summary>
+    Public Sub LogIn(ByVal pMain As MdiMain, ByVal pDriver As ModalDriver, ByVal sUser As String, Optional ByVal pButton As ToolStripButton = Nothing)
         pDriver.WhenShown(Of DlgLogin)(Sub(dlg)
-                                           dlg.txtUserName.Text = "staff"
-                                           dlg.txtPassWord.Text = "staff"
+                                           dlg.txtUserName.Text = sUser
+                                           dlg.txtPassWord.Text = sUser
                                            dlg.btnSubmit.PerformClick()
                                        End Sub)
         pMain.Show()
+        If pButton IsNot Nothing Then pButton.PerformClick()
         Application.DoEvents()
     End Sub
 
