@@ -21,7 +21,5 @@ lpstat -r 2>/dev/null | grep -q "is running" || { $SUDO cupsd; sleep 1; }
 lpstat -p PDF >/dev/null 2>&1 || $SUDO lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd
 
 cd "$BIN"
-if [ -n "$DISPLAY" ]; then
-    exec env MONO_IOMAP=all mono ClinicMain.exe
-fi
+[ -n "$DISPLAY" ] && exec env MONO_IOMAP=all mono ClinicMain.exe
 exec env MONO_IOMAP=all xvfb-run -a -s "-screen 0 1366x768x24" mono ClinicMain.exe

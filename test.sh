@@ -10,11 +10,9 @@ install_needed
 dotnet build Clinic.sln -nologo -v q
 RUNNER="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e
-if [ -n "$DISPLAY" ]; then
-    MONO_IOMAP=all mono "$RUNNER" tests/bin/Debug/net48/ClinicTests.dll -noshadow -noappdomain "$@" | tee test-results.txt
-else
-    MONO_IOMAP=all xvfb-run -a mono "$RUNNER" tests/bin/Debug/net48/ClinicTests.dll -noshadow -noappdomain "$@" | tee test-results.txt
-fi
+XVFB=""
+[ -z "$DISPLAY" ] && XVFB="xvfb-run -a"
+MONO_IOMAP=all $XVFB mono "$RUNNER" tests/bin/Debug/net48/ClinicTests.dll -noshadow -noappdomain "$@" | tee test-results.txt
 set -e
 SUMMARY=$(grep -E "Total: [0-9]+" test-results.txt | tail -1)
 rm -f test-results.txt

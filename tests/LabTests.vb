@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Reflection
 Imports Clinic.BLL
 Imports Clinic.Data
 Imports Clinic.Main
@@ -43,11 +42,6 @@ Public Class LabTests
     Private Shared Sub TickAll(ByVal chkAll As CheckBox, ByVal btnSubmit As Button)
         chkAll.Checked = True
         btnSubmit.PerformClick()
-    End Sub
-
-    ''' <summary>Raises KeyUp on the control, which runs the handler the form joined to it.</summary>
-    Private Shared Sub KeyUp(ByVal pControl As Control, ByVal eKey As Keys)
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pControl, New Object() {New KeyEventArgs(eKey)})
     End Sub
 
     <Fact>

@@ -1,5 +1,4 @@
 Imports System.Drawing.Printing
-Imports System.Reflection
 Imports Clinic.BLL
 Imports Clinic.Data
 Imports Clinic.Main
@@ -38,11 +37,6 @@ Public Class OptionsTests
     Private Shared Function Price(ByVal sSlug As String) As Decimal
         Return CDec(Scalar("SELECT Price FROM TreatmentList WHERE Slug_name = '" & sSlug & "'"))
     End Function
-
-    ''' <summary>Raises a key-up on the control, which reaches only handlers joined to it.</summary>
-    Private Shared Sub KeyUp(ByVal pControl As Control, ByVal nKey As Keys)
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pControl, {New KeyEventArgs(nKey)})
-    End Sub
 
     <Fact>
     Public Sub Titles_AddEditSearchDelete_RefusingEmptyAndUsedNames()

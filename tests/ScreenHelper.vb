@@ -21,6 +21,11 @@ Public Module ScreenHelper
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Raises KeyUp on pControl as a key press there would.</summary>
+    Public Sub KeyUp(ByVal pControl As Control, ByVal eKey As Keys)
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pControl, New Object() {New KeyEventArgs(eKey)})
+    End Sub
+
     Public Function DrawCard(ByVal pDraw As Action(Of Graphics)) As Bitmap
         Dim bmp As New Bitmap(300, 320)
         Using g As Graphics = Graphics.FromImage(bmp)

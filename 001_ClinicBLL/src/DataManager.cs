@@ -50,11 +50,6 @@ namespace Clinic.BLL
             return DateTime.TryParse(Convert.ToString(value), out tValue) ? tValue : DateTime.MinValue;
         }
 
-        public static bool ConvertToBoolean(object value)
-        {
-            return ConvertToBoolean(value, false);
-        }
-
         public static bool ConvertToBoolean(object value, bool bDefault)
         {
             if (value == null || value is DBNull)

@@ -6,7 +6,11 @@ Imports CrystalDecisions.CrystalReports.Engine
 Public MustInherit Class ReportWithHeader
     Inherits ReportClass
 
-    Protected Sub New(ByVal ParamArray sSectionNames() As String)
+    Protected Sub New()
+        MyBase.New("Section1")
+    End Sub
+
+    Protected Sub New(ByVal sSectionNames() As String)
         MyBase.New(sSectionNames)
     End Sub
 
@@ -25,7 +29,7 @@ Public MustInherit Class ResultReport
     Inherits ReportWithHeader
 
     Protected Sub New()
-        MyBase.New("Section1", "Section2")
+        MyBase.New(New String() {"Section1", "Section2"})
     End Sub
 
     Public ReadOnly Property Section2() As Section
@@ -58,26 +62,14 @@ End Class
 ''' <summary>Appointments in a date range; the header shows the range.</summary>
 Public Class rptAppointment
     Inherits ReportWithHeader
-
-    Public Sub New()
-        MyBase.New("Section1")
-    End Sub
 End Class
 
 ''' <summary>All sales per test and user; the header shows the range.</summary>
 Public Class rptSaleForAdmin
     Inherits ReportWithHeader
-
-    Public Sub New()
-        MyBase.New("Section1")
-    End Sub
 End Class
 
 ''' <summary>Sales of a day per test and user; the header shows the day.</summary>
 Public Class rptSaleForUser
     Inherits ReportWithHeader
-
-    Public Sub New()
-        MyBase.New("Section1")
-    End Sub
 End Class

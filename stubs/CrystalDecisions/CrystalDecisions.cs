@@ -38,8 +38,6 @@ namespace CrystalDecisions.CrystalReports.Engine
             }
         }
 
-        public int Count { get { return items.Count; } }
-
         public IEnumerator<ReportObject> GetEnumerator() { return items.GetEnumerator(); }
         IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }
     }
@@ -60,9 +58,7 @@ namespace CrystalDecisions.CrystalReports.Engine
 
         internal void Add(Section section) { items.Add(section); }
 
-        public Section this[int index] { get { return items[index]; } }
         public Section this[string name] { get { return items.First(s => string.Equals(s.Name, name, StringComparison.OrdinalIgnoreCase)); } }
-        public int Count { get { return items.Count; } }
 
         public IEnumerator<Section> GetEnumerator() { return items.GetEnumerator(); }
         IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }

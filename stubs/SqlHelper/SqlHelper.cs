@@ -29,7 +29,7 @@ namespace Microsoft.ApplicationBlocks.Data
 
         public static int ExecuteNonQuery(string connectionString, CommandType commandType, string commandText, params SqlParameter[] commandParameters)
         {
-            return Run(connectionString, commandText, commandParameters, (cn, sql) =>
+            return Run(connectionString, commandText, (cn, sql) =>
             {
                 Match m = Regex.Match(sql, @"^\s*IF\s*\((SELECT\b.*?)\)\s*>\s*(\d+)\s+(UPDATE\b.*?)\s+ELSE\s+(INSERT\b.*)$",
                     RegexOptions.IgnoreCase | RegexOptions.Singleline);
@@ -49,7 +49,7 @@ namespace Microsoft.ApplicationBlocks.Data
 
         public static object ExecuteScalar(string connectionString, CommandType commandType, string commandText, params SqlParameter[] commandParameters)
         {
-            return Run(connectionString, commandText, commandParameters, (cn, sql) =>
+            return Run(connectionString, commandText, (cn, sql) =>
             {
                 Match m = Regex.Match(sql, @"^(.*?)\s*SELECT\s+@@Identity\s*;?\s*$", RegexOptions.IgnoreCase | RegexOptions.Singleline);
                 if (!m.Success)
@@ -67,7 +67,7 @@ namespace Microsoft.ApplicationBlocks.Data
 
         public static DataSet ExecuteDataset(string connectionString, CommandType commandType, string commandText, params SqlParameter[] commandParameters)
         {
-            return Run(connectionString, commandText, commandParameters, (cn, sql) =>
+            return Run(connectionString, commandText, (cn, sql) =>
             {
                 DataSet ds = new DataSet();
                 using (SqliteDataReader reader = Command(cn, sql, commandParameters).ExecuteReader())
@@ -81,7 +81,7 @@ namespace Microsoft.ApplicationBlocks.Data
             paramCache[connectionString + ":" + commandText] = commandParameters;
         }
 
-        private static T Run<T>(string connectionString, string commandText, SqlParameter[] commandParameters, Func<SqliteConnection, string, T> action)
+        private static T Run<T>(string connectionString, string commandText, Func<SqliteConnection, string, T> action)
         {
             using (SqliteConnection cn = new SqliteConnection(SqliteConnectionString(connectionString)))
             {
