@@ -78,6 +78,10 @@ Public Class PatientTests
             Assert.Equal(3, CInt(f.cbxTitle.SelectedValue))
             Assert.True(f.rdbFemale.Checked)
 
+            f.cbxTitle.SelectedIndex = 0
+            f.btnSave.PerformClick()
+            Assert.Equal(3, CInt(TestDatabase.Query("SELECT PrefixId FROM Patient WHERE PatientId = " & nId).Rows(0)(0)))
+            f.cbxTitle.SelectedValue = 3
             f.txtLastName.Text = "ใจงาม"
             f.btnSave.PerformClick()
             Assert.Equal("ใจงาม", TestDatabase.Query("SELECT LastName FROM Patient WHERE PatientId = " & nId).Rows(0)(0))
@@ -89,7 +93,7 @@ Public Class PatientTests
             pDriver.AnswerNo = False
             f.btnDelete.PerformClick()
             Assert.Equal(0, TestDatabase.Query("SELECT * FROM Patient WHERE PatientId = " & nId).Rows.Count)
-            Assert.Equal({"แก้ไขข้อมูลเรียบร้อยแล้ว", "กรุณายืนยันการลบข้อมูล", "กรุณายืนยันการลบข้อมูล", "เสร็จสิ้นการลบข้อมูล"}, pDriver.Messages)
+            Assert.Equal({"กรุณาเลือกคำนำหน้าชื่อ", "แก้ไขข้อมูลเรียบร้อยแล้ว", "กรุณายืนยันการลบข้อมูล", "กรุณายืนยันการลบข้อมูล", "เสร็จสิ้นการลบข้อมูล"}, pDriver.Messages)
         End Using
     End Sub
 

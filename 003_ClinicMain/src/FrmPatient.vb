@@ -100,7 +100,7 @@ Public Class FrmPatient
             MessageBox.Show("เลขบัตรประชาชนไม่ควรเกิน 13 หลัก", "แจ้งเตือน", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtIdCard.Select()
             Exit Sub
-        ElseIf (cbxTitle.SelectedIndex < 0) Then
+        ElseIf (cbxTitle.SelectedIndex <= 0) Then
             MessageBox.Show("กรุณาเลือกคำนำหน้าชื่อ", "แจ้งเตือน", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         ElseIf (txtFirstName.Text = "") Then
