@@ -78,7 +78,7 @@ Public Class PrintAppointment
     ''' Each row draws its label without advancing and its value at column 90 with a WriteLine
     ''' call, as the membership card does. A date that was never set prints as "-".
     ''' </summary>
-    Public Function Print_AppCard(ByVal g As Drawing.Graphics) As Integer
+    Public Sub Print_AppCard(ByVal g As Drawing.Graphics)
         Dim tAppDate As Date = m_tAppEndDate
         Dim sDetail As String = m_sDetail
         Dim sUserName As String = m_sUserName
@@ -127,17 +127,14 @@ Public Class PrintAppointment
         pPrint.CurrentX = nLeft + 90
         pPrint.WriteLineSmall(sUserName)
 
-        Dim gap As Integer
         pPrint.CurrentY -= 3
         pPrint.SetLeftScreen()
         pPrint.CurrentX = nLeft
         pPrint.WriteLine("- - - - - - - - - - - - - - - - - - - - - - - - - - - - ")
         pPrint.CurrentX = nLeft + 2
         pPrint.WriteSmallText("เวลาเปิดทำการ : จ-ศ 8.00-17.00 น., ส-อา 8.00-12.00 น.")
-        pPrint.CurrentX = nLeft
         pPrint.Dispose()
-        Return gap
-    End Function
+    End Sub
 
     Private Shared Function DateText(ByVal tDate As Date, ByVal sFormat As String) As String
         If tDate = Date.MinValue Then Return "-"

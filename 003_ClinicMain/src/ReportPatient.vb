@@ -36,7 +36,7 @@ Public Class ReportPatient
             End If
             dCounts(nIndex) += 1
         Next
-        pnlGraph.SetValues(CType(s_sBloodGroups.Clone(), String()), dCounts)
+        pnlGraph.SetValues(s_sBloodGroups, dCounts)
     End Sub
 
 End Class
