@@ -14,7 +14,7 @@ namespace Clinic.BLL
         private int m_nUserId;
         private int m_nPatientId;
         private DateTime m_tTreatmentDate;
-        private int m_nTotalPrice;
+        private decimal m_nTotalPrice;
         private int m_nTreatmentStatus;
         private bool m_bIsPaid;
         private bool m_bHasAppoinment;
@@ -26,13 +26,12 @@ namespace Clinic.BLL
         }
 
         /// <summary>
-        /// Exposed as decimal but stored as int: Convert.ToInt32 rounds to nearest, ties to even,
-        /// so 12.5 becomes 12 and 13.5 becomes 14; values beyond int range throw OverflowException.
+        /// Exposed and stored as decimal, so fractional amounts are kept as given.
         /// </summary>
         public decimal TotalPrice 
         {
             get { return m_nTotalPrice; }
-            set { m_nTotalPrice = Convert.ToInt32(value); }
+            set { m_nTotalPrice = value; }
         }
 
         public DateTime TreatmentDate 
@@ -82,9 +81,9 @@ namespace Clinic.BLL
             m_nPatientId = Convert.ToInt32(dr["PatientId"]);
             m_nUserId = Convert.ToInt32(dr["UserId"]);
             m_tTreatmentDate = Convert.ToDateTime(dr["TreatmentDate"]);
-            // The column is read as decimal first so a money value converts with the same rounding
-            // as the setter.
-            m_nTotalPrice = Convert.ToInt32(Convert.ToDecimal(dr["TotalPrice"]));
+            // The column is read as decimal so a money value keeps its fractional part, as in
+            // the setter.
+            m_nTotalPrice = Convert.ToDecimal(dr["TotalPrice"]);
             m_nTreatmentStatus = Convert.ToInt32(dr["TreatmentStatus"]);
             // Column is "isPaid" in lower camel case; DataRow lookups ignore case only when the
             // table's CaseSensitive is false.
