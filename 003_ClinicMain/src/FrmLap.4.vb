@@ -441,24 +441,20 @@ Partial Public Class FrmLap
     End Sub
 
     ''' <summary>
-    ''' Works out the change from txtTendered and txtSubTotal and writes it to txtChange as a whole
-    ''' amount with ".00".
+    ''' Works out the change from txtTendered and txtSubTotal and writes it to txtChange with two
+    ''' decimal places.
     ''' </summary>
     Private Sub SumPayment()
-        Dim sumChange As Integer = 0
+        Dim sumChange As Decimal = 0
         Dim Tendered As Decimal = DataManager.ConvertToDecimal(txtTendered.Text)
         Dim SubTotal As Decimal = DataManager.ConvertToDecimal(txtSubTotal.Text)
         sumChange = 0
         If Tendered = 0 Then
             ' With nothing tendered, the change box shows the subtotal itself instead of a
             ' negative amount.
-            sumChange = Convert.ToInt32(SubTotal)
+            sumChange = SubTotal
         Else
-            ' Convert.ToInt32 rounds to whole units, halves going to the even neighbour, before
-            ' ".00" is added. Tendered 1,500 against a subtotal of 1,400.50 gives 99.5, shown as
-            ' "100.00"; against 1,401.50 it gives 98.5, shown as "98.00". A difference outside the
-            ' Int32 range throws OverflowException.
-            sumChange = Convert.ToInt32(Tendered - SubTotal)
+            sumChange = Tendered - SubTotal
         End If
         txtChange.Text = DataManager.ConvertToString(sumChange.ToString("#,##0.00"), "")
         If sumChange < 0 Then
