@@ -84,7 +84,7 @@ Partial Public Class FrmLap
 
         Dim itemlist As ListViewItem = New ListViewItem(DataManager.ConvertToString(dr("TreatmentListName"), ""))
         itemlist.SubItems.Add(DataManager.ConvertToString(dr("TreatmentTypeName"), ""))
-        itemlist.SubItems.Add(DataManager.ConvertToInteger(dr("Price")).ToString("#,##0.00"))
+        itemlist.SubItems.Add(DataManager.ConvertToDecimal(dr("Price")).ToString("#,##0.00"))
         itemlist.SubItems.Add(dr("Price").ToString())
         itemlist.SubItems.Add(dr("TreatmentListId").ToString())
         itemlist.Tag = dr("TreatmentListId").ToString()
@@ -96,7 +96,7 @@ Partial Public Class FrmLap
         Dim itemlist As ListViewItem = New ListViewItem(CStr(LstTreatmentStatusItem.Items.Count + 1))
         itemlist.SubItems.Add(DataManager.ConvertToString(dr("TreatmentListName"), ""))
         itemlist.SubItems.Add(DataManager.ConvertToString(dr("TreatmentTypeName"), ""))
-        itemlist.SubItems.Add(DataManager.ConvertToInteger(dr("Price")).ToString("#,##0.00"))
+        itemlist.SubItems.Add(DataManager.ConvertToDecimal(dr("Price")).ToString("#,##0.00"))
         itemlist.SubItems.Add(dr("Price").ToString())
         itemlist.SubItems.Add(dr("TreatmentListId").ToString())
         itemlist.Tag = dr("TreatmentListId").ToString()

@@ -12,7 +12,7 @@ Partial Public Class FrmLapDoc
         oItem.SubItems.Add(ConvertToString(dr("TreatmentTypeName"), ""))
         ' Price must stay at SubItems index 2, because TotalPrice reads that index. A price of
         ' 1500 shows as "1,500.00".
-        oItem.SubItems.Add(ConvertToInteger(dr("Price")).ToString("#,##0.00"))
+        oItem.SubItems.Add(ConvertToDecimal(dr("Price")).ToString("#,##0.00"))
         oItem.SubItems.Add(dr("Results").ToString)
         oItem.SubItems.Add(dr("TreatmentListId").ToString)
         oItem.Tag = dr("TreatmentListId").ToString
@@ -25,7 +25,7 @@ Partial Public Class FrmLapDoc
         oItem = New ListViewItem(ConvertToString(dr("TreatmentListName"), ""))
 
         oItem.SubItems.Add(ConvertToString(dr("TreatmentTypeName"), ""))
-        oItem.SubItems.Add(ConvertToInteger(dr("Price")).ToString("#,##0.00"))
+        oItem.SubItems.Add(ConvertToDecimal(dr("Price")).ToString("#,##0.00"))
         oItem.SubItems.Add(dr("Results").ToString)
         oItem.SubItems.Add(dr("TreatmentListId").ToString)
         oItem.Tag = dr("TreatmentListId").ToString

@@ -151,9 +151,8 @@ Public Class FrmResult
         Dim ltvItem As New ListViewItem(DataManager.ConvertToString(dr("TreatmentListName"), ""))
         ltvItem.SubItems.Add(DataManager.ConvertToString(dr("TreatmentTypeName"), ""))
         ' Formatted with a thousands separator and two decimals, so 1500 shows as 1,500.00. The
-        ' value passes through ConvertToInteger first. The unformatted value follows in the next
-        ' sub-item.
-        ltvItem.SubItems.Add(DataManager.ConvertToInteger(dr("Price")).ToString("#,##0.00"))
+        ' unformatted value follows in the next sub-item.
+        ltvItem.SubItems.Add(DataManager.ConvertToDecimal(dr("Price")).ToString("#,##0.00"))
         ltvItem.SubItems.Add(dr("Price").ToString)
         ltvItem.SubItems.Add(dr("TreatmentListId").ToString)
         ' This Tag holds TreatmentId as a string. The other lists on this form keep the raw column
