@@ -101,6 +101,7 @@ Public Class LabTests
 
     <Fact>
     Public Sub SaveNewOrder_WritesStatusOneAndOneDetailPerTest_AfterItsChecks()
+        m_pDataAccess.UpdateTreatmentList(New TreatmentList With {.TreatmentListSlug = "txt_p_color", .TreatmentListPrice = 20.25D})
         Using pMain As New MdiMain, pDriver As New ModalDriver
             Dim pLap As FrmLap = OpenLap(pMain, pDriver)
             pLap.TabControl1.SelectedIndex = 1
@@ -117,7 +118,7 @@ Public Class LabTests
             Assert.Equal(New String() {"กรุณาเลือกรายชื่อลูกค้าก่อนทำการบันทึก", "กรุณาเลือกรายตรวจก่อนการบันทึก", "บันทึกข้อมูลเรียบร้อย"}, pDriver.Messages.ToArray())
 
             Dim row As DataRow = TestDatabase.Query("SELECT * FROM Treatments").Rows(0)
-            Assert.Equal(New Object() {m_nPatientId, 2, 1, 40D, False},
+            Assert.Equal(New Object() {m_nPatientId, 2, 1, 40.25D, False},
                          New Object() {CInt(row("PatientId")), CInt(row("UserId")), CInt(row("TreatmentStatus")), CDec(row("TotalPrice")), CBool(row("IsPaid"))})
             Assert.Equal(2, TestDatabase.Query("SELECT * FROM TreatmentDetail d JOIN TreatmentList l ON l.TreatmentListId = d.TreatmentListId " &
                                                "WHERE l.Slug_name IN ('txt_p_color', 'txt_p_ph') AND d.TreatmentId = " & row("TreatmentId")).Rows.Count)
@@ -130,6 +131,7 @@ Public Class LabTests
     Public Sub StatusList_ShowsTheUnpaidWithTheirStatus_AndAPickShowsTestsTotalAndAppointment()
         AddOrder(1, False, 1)
         AddOrder(5, False, 1)
+        m_pDataAccess.UpdateTreatmentList(New TreatmentList With {.TreatmentListSlug = "txt_p_vdrl_rpr", .TreatmentListPrice = 99.75D})
         Dim nAppId As Integer = AddOrder(4, True, 23, 24)
         m_pDataAccess.SaveAppByPatientId(New Appointment With {.PatientId = m_nPatientId, .TreatmentId = nAppId, .UserId = 1,
             .AppointmentDate = Date.Today.AddDays(3), .Remark = "Fasting 8 hours", .AppType = True})
@@ -143,8 +145,8 @@ Public Class LabTests
             Assert.Equal(Color.PaleGreen, pLap.lstTreatmentStatus.Items(1).BackColor)
 
             pLap.lstTreatmentStatus.Items(1).Selected = True
-            Assert.Equal(2, pLap.LstTreatmentStatusItem.Items.Count)
-            Assert.Equal("250.00", pLap.txtSubTotal.Text)
+            Assert.Equal(New String() {"99.75", "150.00"}, pLap.LstTreatmentStatusItem.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(3).Text).ToArray())
+            Assert.Equal("249.75", pLap.txtSubTotal.Text)
             Assert.True(pLap.chkAppointment.Checked And pLap.btnCheckout.Enabled)
             Assert.Equal("Fasting 8 hours", pLap.txtAppointmentRemark.Text)
             Assert.Equal(Date.Today.AddDays(3), pLap.dptAppointmentDate.Value)
@@ -177,6 +179,7 @@ Public Class LabTests
     <Fact>
     Public Sub Checkout_RefusesTooLittle_ThenMarksPaidWithStatusFive_OrSevenWithAnAppointment()
         Dim nPlainId As Integer = AddOrder(2, False, 1, 3)
+        m_pDataAccess.UpdateTreatmentList(New TreatmentList With {.TreatmentListSlug = "txt_p_vdrl_rpr", .TreatmentListPrice = 99.75D})
         Dim nAppId As Integer = AddOrder(4, True, 23)
         m_pDataAccess.SaveAppByPatientId(New Appointment With {.PatientId = m_nPatientId, .TreatmentId = nAppId, .UserId = 1,
             .AppointmentDate = Date.Today.AddDays(3), .Remark = "", .AppType = True})
@@ -200,6 +203,8 @@ Public Class LabTests
             pLap.lstTreatmentStatus.Items(0).Selected = True
             pLap.chkIsPayment.Checked = True
             pLap.txtTendered.Text = "100"
+            KeyUp(pLap.txtTendered, Keys.D0)
+            Assert.Equal("0.25", pLap.txtChange.Text)
             pLap.btnCheckout.PerformClick()
             Assert.Equal(0, pLap.lstTreatmentStatus.Items.Count)
             Assert.Single(pDriver.Messages)
