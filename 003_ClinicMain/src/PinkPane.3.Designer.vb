@@ -1,4 +1,0 @@
-Partial Class PinkPane
-    Inherits System.Windows.Forms.UserControl
-
-End Class
