@@ -1,5 +1,5 @@
 #!/bin/sh
-# Starts the program: builds it, makes the database from 002_ClinicData/db/Clinic.sql the first
+# Starts the program: builds it, makes the database from ClinicData/db/Clinic.sql the first
 # time, starts the CUPS printer "PDF" (PDF files in ~/PDF), then runs it under Mono, inside Xvfb
 # when there is no display.
 set -e
@@ -13,9 +13,9 @@ need cupsd cups
 fc-list :lang=th | grep -q . || MISSING="$MISSING fonts-thai-tlwg"
 install_needed
 
-dotnet build 003_ClinicMain/src/ClinicMain.vbproj -nologo -v q
-BIN=003_ClinicMain/src/bin/Debug/net48
-[ -f "$BIN/clinic.db" ] || sqlite3 "$BIN/clinic.db" < 002_ClinicData/db/Clinic.sql
+dotnet build ClinicMain/src/ClinicMain.vbproj -nologo -v q
+BIN=ClinicMain/src/bin/Debug/net48
+[ -f "$BIN/clinic.db" ] || sqlite3 "$BIN/clinic.db" < ClinicData/db/Clinic.sql
 
 lpstat -r 2>/dev/null | grep -q "is running" || { $SUDO cupsd; sleep 1; }
 lpstat -p PDF >/dev/null 2>&1 || $SUDO lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd
