@@ -202,7 +202,7 @@ Public Class OptionsTests
     Public Sub Orange_UnchangedSaveKeepsSugarAndAmorphousPrices()
         Using pMain As New MdiMain, pDriver As New ModalDriver
             Dim pPane As OrangePane = OpenPane(Of OrangePane)(pMain, pDriver, "Orange")
-            Assert.Equal({"SUGAR", "20", "AMOPRHUS", "20"}, {pPane.g_sugar.Text, pPane.txt_p_sugar.Text, pPane.ggg.Text, pPane.txt_p_amoprhus.Text})
+            Assert.Equal({"SUGAR", "20", "AMOPRHUS", "20"}, {pPane.g_sugar.Text, pPane.txt_p_sugar.Text, pPane.g_amoprhus.Text, pPane.txt_p_amoprhus.Text})
             pPane.btnSave.PerformClick()
             Assert.Equal({20D, 20D}, {Price("txt_p_sugar"), Price("txt_p_amoprhus")})
         End Using

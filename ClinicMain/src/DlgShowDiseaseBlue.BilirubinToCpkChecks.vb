@@ -21,19 +21,19 @@ Partial Public Class DlgShowDiseaseBlue
             ' here leaves the label as it was.
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
-                Dim ox As Integer = 0
+                Dim diease_value As Integer = 0
                 ' The full box text is converted, not the key just released. The label therefore
                 ' always follows the current contents of the box.
-                ox = DataManager.ConvertToInteger(txt_total_billrubin_result.Text, 0)
+                diease_value = DataManager.ConvertToInteger(txt_total_billrubin_result.Text, 0)
                 ' Zero, and any text the conversion turns into zero, clears the label rather than
                 ' marking it low.
-                If ox > 0 Then
+                If diease_value > 0 Then
                     ' The bounds are inclusive and compared as whole numbers. 1 to 3 shows as
                     ' normal and 4 shows as above the range.
-                    If ox < 1 Then
+                    If diease_value < 1 Then
                         rs_total_bilrubin.Text = "ต่ำกว่ามารตฐาน"
                         rs_total_bilrubin.ForeColor = Color.Red
-                    ElseIf ox > 3 Then
+                    ElseIf diease_value > 3 Then
                         rs_total_bilrubin.Text = "สูงกว่ามารตฐาน"
                         rs_total_bilrubin.ForeColor = Color.Red
                     Else
@@ -51,16 +51,16 @@ Partial Public Class DlgShowDiseaseBlue
             Else
                 ' Any key whose tested code falls between 47 and 57 refreshes the label from the
                 ' full text.
-                Dim o As Integer = 0
+                Dim diease_value As Integer = 0
                 e.Handled = False
                 ' These bounds must stay equal to the ones in the branch above. Otherwise the
                 ' label would depend on which key happened to be released last.
-                o = DataManager.ConvertToInteger(txt_total_billrubin_result.Text, 0)
-                If o > 0 Then
-                    If o < 1 Then
+                diease_value = DataManager.ConvertToInteger(txt_total_billrubin_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 1 Then
                         rs_total_bilrubin.Text = "ต่ำกว่ามารตฐาน"
                         rs_total_bilrubin.ForeColor = Color.Red
-                    ElseIf o > 3 Then
+                    ElseIf diease_value > 3 Then
                         rs_total_bilrubin.Text = "สูงกว่ามารตฐาน"
                         rs_total_bilrubin.ForeColor = Color.Red
                     Else
@@ -87,13 +87,13 @@ Partial Public Class DlgShowDiseaseBlue
             ' into both.
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
-                Dim ox As Integer = 0
-                ox = DataManager.ConvertToInteger(txt_direct_billirubin_result.Text, 0)
-                If ox > 0 Then
-                    If ox < 1 Then
+                Dim diease_value As Integer = 0
+                diease_value = DataManager.ConvertToInteger(txt_direct_billirubin_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 1 Then
                         rs_direct_billirubin.Text = "ต่ำกว่ามารตฐาน"
                         rs_direct_billirubin.ForeColor = Color.Red
-                    ElseIf ox > 1 Then
+                    ElseIf diease_value > 1 Then
                         rs_direct_billirubin.Text = "สูงกว่ามารตฐาน"
                         rs_direct_billirubin.ForeColor = Color.Red
                     Else
@@ -109,14 +109,14 @@ Partial Public Class DlgShowDiseaseBlue
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
             Else
-                Dim o As Integer = 0
+                Dim diease_value As Integer = 0
                 e.Handled = False
-                o = DataManager.ConvertToInteger(txt_direct_billirubin_result.Text, 0)
-                If o > 0 Then
-                    If o < 1 Then
+                diease_value = DataManager.ConvertToInteger(txt_direct_billirubin_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 1 Then
                         rs_direct_billirubin.Text = "ต่ำกว่ามารตฐาน"
                         rs_direct_billirubin.ForeColor = Color.Red
-                    ElseIf o > 1 Then
+                    ElseIf diease_value > 1 Then
                         rs_direct_billirubin.Text = "สูงกว่ามารตฐาน"
                         rs_direct_billirubin.ForeColor = Color.Red
                     Else
@@ -138,15 +138,15 @@ Partial Public Class DlgShowDiseaseBlue
             e.Handled = True
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
-                Dim ox As Integer = 0
-                ox = DataManager.ConvertToInteger(txt_sgot_result.Text, 0)
-                If ox > 0 Then
+                Dim diease_value As Integer = 0
+                diease_value = DataManager.ConvertToInteger(txt_sgot_result.Text, 0)
+                If diease_value > 0 Then
                     ' A value reaching this test is already above zero. The upper bound is the
                     ' only one that changes the outcome here.
-                    If ox < 0 Then
+                    If diease_value < 0 Then
                         rs_sgot.Text = "ต่ำกว่ามารตฐาน"
                         rs_sgot.ForeColor = Color.Red
-                    ElseIf ox > 40 Then
+                    ElseIf diease_value > 40 Then
                         rs_sgot.Text = "สูงกว่ามารตฐาน"
                         rs_sgot.ForeColor = Color.Red
                     Else
@@ -162,14 +162,14 @@ Partial Public Class DlgShowDiseaseBlue
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
             Else
-                Dim o As Integer = 0
+                Dim diease_value As Integer = 0
                 e.Handled = False
-                o = DataManager.ConvertToInteger(txt_sgot_result.Text, 0)
-                If o > 0 Then
-                    If o < 0 Then
+                diease_value = DataManager.ConvertToInteger(txt_sgot_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 0 Then
                         rs_sgot.Text = "ต่ำกว่ามารตฐาน"
                         rs_sgot.ForeColor = Color.Red
-                    ElseIf o > 40 Then
+                    ElseIf diease_value > 40 Then
                         rs_sgot.Text = "สูงกว่ามารตฐาน"
                         rs_sgot.ForeColor = Color.Red
                     Else
@@ -191,13 +191,13 @@ Partial Public Class DlgShowDiseaseBlue
             e.Handled = True
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
-                Dim ox As Integer = 0
-                ox = DataManager.ConvertToInteger(txt_sgpt_result.Text, 0)
-                If ox > 0 Then
-                    If ox < 0 Then
+                Dim diease_value As Integer = 0
+                diease_value = DataManager.ConvertToInteger(txt_sgpt_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 0 Then
                         rs_sgpt.Text = "ต่ำกว่ามารตฐาน"
                         rs_sgpt.ForeColor = Color.Red
-                    ElseIf ox > 35 Then
+                    ElseIf diease_value > 35 Then
                         rs_sgpt.Text = "สูงกว่ามารตฐาน"
                         rs_sgpt.ForeColor = Color.Red
                     Else
@@ -213,14 +213,14 @@ Partial Public Class DlgShowDiseaseBlue
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
             Else
-                Dim o As Integer = 0
+                Dim diease_value As Integer = 0
                 e.Handled = False
-                o = DataManager.ConvertToInteger(txt_sgpt_result.Text, 0)
-                If o > 0 Then
-                    If o < 0 Then
+                diease_value = DataManager.ConvertToInteger(txt_sgpt_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 0 Then
                         rs_sgpt.Text = "ต่ำกว่ามารตฐาน"
                         rs_sgpt.ForeColor = Color.Red
-                    ElseIf o > 35 Then
+                    ElseIf diease_value > 35 Then
                         rs_sgpt.Text = "สูงกว่ามารตฐาน"
                         rs_sgpt.ForeColor = Color.Red
                     Else
@@ -243,13 +243,13 @@ Partial Public Class DlgShowDiseaseBlue
             e.Handled = True
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
-                Dim ox As Integer = 0
-                ox = DataManager.ConvertToInteger(txt_alkaline_phos_result.Text, 0)
-                If ox > 0 Then
-                    If ox < 53 Then
+                Dim diease_value As Integer = 0
+                diease_value = DataManager.ConvertToInteger(txt_alkaline_phos_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 53 Then
                         rs_akaline_phos.Text = "ต่ำกว่ามารตฐาน"
                         rs_akaline_phos.ForeColor = Color.Red
-                    ElseIf ox > 128 Then
+                    ElseIf diease_value > 128 Then
                         rs_akaline_phos.Text = "สูงกว่ามารตฐาน"
                         rs_akaline_phos.ForeColor = Color.Red
                     Else
@@ -265,14 +265,14 @@ Partial Public Class DlgShowDiseaseBlue
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
             Else
-                Dim o As Integer = 0
+                Dim diease_value As Integer = 0
                 e.Handled = False
-                o = DataManager.ConvertToInteger(txt_alkaline_phos_result.Text, 0)
-                If o > 0 Then
-                    If o < 53 Then
+                diease_value = DataManager.ConvertToInteger(txt_alkaline_phos_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 53 Then
                         rs_akaline_phos.Text = "ต่ำกว่ามารตฐาน"
                         rs_akaline_phos.ForeColor = Color.Red
-                    ElseIf o > 128 Then
+                    ElseIf diease_value > 128 Then
                         rs_akaline_phos.Text = "สูงกว่ามารตฐาน"
                         rs_akaline_phos.ForeColor = Color.Red
                     Else
@@ -294,13 +294,13 @@ Partial Public Class DlgShowDiseaseBlue
             e.Handled = True
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
-                Dim ox As Integer = 0
-                ox = DataManager.ConvertToInteger(txt_sodium_result.Text, 0)
-                If ox > 0 Then
-                    If ox < 135 Then
+                Dim diease_value As Integer = 0
+                diease_value = DataManager.ConvertToInteger(txt_sodium_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 135 Then
                         rs_sodium.Text = "ต่ำกว่ามารตฐาน"
                         rs_sodium.ForeColor = Color.Red
-                    ElseIf ox > 140 Then
+                    ElseIf diease_value > 140 Then
                         rs_sodium.Text = "สูงกว่ามารตฐาน"
                         rs_sodium.ForeColor = Color.Red
                     Else
@@ -316,14 +316,14 @@ Partial Public Class DlgShowDiseaseBlue
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
             Else
-                Dim o As Integer = 0
+                Dim diease_value As Integer = 0
                 e.Handled = False
-                o = DataManager.ConvertToInteger(txt_sodium_result.Text, 0)
-                If o > 0 Then
-                    If o < 135 Then
+                diease_value = DataManager.ConvertToInteger(txt_sodium_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 135 Then
                         rs_sodium.Text = "ต่ำกว่ามารตฐาน"
                         rs_sodium.ForeColor = Color.Red
-                    ElseIf o > 140 Then
+                    ElseIf diease_value > 140 Then
                         rs_sodium.Text = "สูงกว่ามารตฐาน"
                         rs_sodium.ForeColor = Color.Red
                     Else
@@ -346,13 +346,13 @@ Partial Public Class DlgShowDiseaseBlue
             e.Handled = True
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
-                Dim ox As Integer = 0
-                ox = DataManager.ConvertToInteger(txt_potassium_result.Text, 0)
-                If ox > 0 Then
-                    If ox < 3 Then
+                Dim diease_value As Integer = 0
+                diease_value = DataManager.ConvertToInteger(txt_potassium_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 3 Then
                         rs_potassium.Text = "ต่ำกว่ามารตฐาน"
                         rs_potassium.ForeColor = Color.Red
-                    ElseIf ox > 5 Then
+                    ElseIf diease_value > 5 Then
                         rs_potassium.Text = "สูงกว่ามารตฐาน"
                         rs_potassium.ForeColor = Color.Red
                     Else
@@ -368,14 +368,14 @@ Partial Public Class DlgShowDiseaseBlue
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
             Else
-                Dim o As Integer = 0
+                Dim diease_value As Integer = 0
                 e.Handled = False
-                o = DataManager.ConvertToInteger(txt_potassium_result.Text, 0)
-                If o > 0 Then
-                    If o < 3 Then
+                diease_value = DataManager.ConvertToInteger(txt_potassium_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 3 Then
                         rs_potassium.Text = "ต่ำกว่ามารตฐาน"
                         rs_potassium.ForeColor = Color.Red
-                    ElseIf o > 5 Then
+                    ElseIf diease_value > 5 Then
                         rs_potassium.Text = "สูงกว่ามารตฐาน"
                         rs_potassium.ForeColor = Color.Red
                     Else
@@ -397,13 +397,13 @@ Partial Public Class DlgShowDiseaseBlue
             e.Handled = True
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
-                Dim ox As Integer = 0
-                ox = DataManager.ConvertToInteger(txt_cholesterol_result.Text, 0)
-                If ox > 0 Then
-                    If ox < 95 Then
+                Dim diease_value As Integer = 0
+                diease_value = DataManager.ConvertToInteger(txt_cholesterol_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 95 Then
                         rs_cholesterol.Text = "ต่ำกว่ามารตฐาน"
                         rs_cholesterol.ForeColor = Color.Red
-                    ElseIf ox > 108 Then
+                    ElseIf diease_value > 108 Then
                         rs_cholesterol.Text = "สูงกว่ามารตฐาน"
                         rs_cholesterol.ForeColor = Color.Red
                     Else
@@ -419,14 +419,14 @@ Partial Public Class DlgShowDiseaseBlue
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
             Else
-                Dim o As Integer = 0
+                Dim diease_value As Integer = 0
                 e.Handled = False
-                o = DataManager.ConvertToInteger(txt_cholesterol_result.Text, 0)
-                If o > 0 Then
-                    If o < 95 Then
+                diease_value = DataManager.ConvertToInteger(txt_cholesterol_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 95 Then
                         rs_cholesterol.Text = "ต่ำกว่ามารตฐาน"
                         rs_cholesterol.ForeColor = Color.Red
-                    ElseIf o > 108 Then
+                    ElseIf diease_value > 108 Then
                         rs_cholesterol.Text = "สูงกว่ามารตฐาน"
                         rs_cholesterol.ForeColor = Color.Red
                     Else
@@ -448,13 +448,13 @@ Partial Public Class DlgShowDiseaseBlue
             e.Handled = True
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
-                Dim ox As Integer = 0
-                ox = DataManager.ConvertToInteger(txt_tco2_result.Text, 0)
-                If ox > 0 Then
-                    If ox < 21 Then
+                Dim diease_value As Integer = 0
+                diease_value = DataManager.ConvertToInteger(txt_tco2_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 21 Then
                         rs_tco2.Text = "ต่ำกว่ามารตฐาน"
                         rs_tco2.ForeColor = Color.Red
-                    ElseIf ox > 31 Then
+                    ElseIf diease_value > 31 Then
                         rs_tco2.Text = "สูงกว่ามารตฐาน"
                         rs_tco2.ForeColor = Color.Red
                     Else
@@ -470,14 +470,14 @@ Partial Public Class DlgShowDiseaseBlue
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
             Else
-                Dim o As Integer = 0
+                Dim diease_value As Integer = 0
                 e.Handled = False
-                o = DataManager.ConvertToInteger(txt_tco2_result.Text, 0)
-                If o > 0 Then
-                    If o < 21 Then
+                diease_value = DataManager.ConvertToInteger(txt_tco2_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 21 Then
                         rs_tco2.Text = "ต่ำกว่ามารตฐาน"
                         rs_tco2.ForeColor = Color.Red
-                    ElseIf o > 31 Then
+                    ElseIf diease_value > 31 Then
                         rs_tco2.Text = "สูงกว่ามารตฐาน"
                         rs_tco2.ForeColor = Color.Red
                     Else
@@ -499,13 +499,13 @@ Partial Public Class DlgShowDiseaseBlue
             e.Handled = True
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
-                Dim ox As Integer = 0
-                ox = DataManager.ConvertToInteger(txt_cpk_result.Text, 0)
-                If ox > 0 Then
-                    If ox < 0 Then
+                Dim diease_value As Integer = 0
+                diease_value = DataManager.ConvertToInteger(txt_cpk_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 0 Then
                         rs_cpk.Text = "ต่ำกว่ามารตฐาน"
                         rs_cpk.ForeColor = Color.Red
-                    ElseIf ox > 171 Then
+                    ElseIf diease_value > 171 Then
                         rs_cpk.Text = "สูงกว่ามารตฐาน"
                         rs_cpk.ForeColor = Color.Red
                     Else
@@ -521,14 +521,14 @@ Partial Public Class DlgShowDiseaseBlue
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
             Else
-                Dim o As Integer = 0
+                Dim diease_value As Integer = 0
                 e.Handled = False
-                o = DataManager.ConvertToInteger(txt_cpk_result.Text, 0)
-                If o > 0 Then
-                    If o < 0 Then
+                diease_value = DataManager.ConvertToInteger(txt_cpk_result.Text, 0)
+                If diease_value > 0 Then
+                    If diease_value < 0 Then
                         rs_cpk.Text = "ต่ำกว่ามารตฐาน"
                         rs_cpk.ForeColor = Color.Red
-                    ElseIf o > 171 Then
+                    ElseIf diease_value > 171 Then
                         rs_cpk.Text = "สูงกว่ามารตฐาน"
                         rs_cpk.ForeColor = Color.Red
                     Else

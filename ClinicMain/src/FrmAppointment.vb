@@ -64,16 +64,16 @@ Public Class FrmAppointment
     Private Sub AddDataToListView(ByVal dr As DataRow)
         Dim sFullName As String
         sFullName = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName").ToString, "")
-        Dim F As New ListViewItem(sFullName)
+        Dim lvItem As New ListViewItem(sFullName)
         ' Subitem 1 holds Remark and subitem 2 holds AppType. The selection handler reads them by
         ' these indexes, so keep this order. The second column has width 0, so only the name
         ' shows.
-        F.SubItems.Add(dr("Remark"))
-        F.SubItems.Add(dr("AppType"))
-        F.SubItems.Add(dr("TreatmentId"))
+        lvItem.SubItems.Add(dr("Remark"))
+        lvItem.SubItems.Add(dr("AppType"))
+        lvItem.SubItems.Add(dr("TreatmentId"))
         ' Tag carries AppId, read back into m_nAppointmentId when a row is selected.
-        F.Tag = dr("AppId")
-        LstPatient.Items.Add(F)
+        lvItem.Tag = dr("AppId")
+        LstPatient.Items.Add(lvItem)
     End Sub
 
     Private Sub txtSearch_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
@@ -102,9 +102,9 @@ Public Class FrmAppointment
         Next
     End Sub
     Private Function AddToListTreatmentDate(ByVal dr As DataRow)
-        Dim F As New ListViewItem(CStr(DataManager.ConvertToDateTime(dr("AppointmentDate").ToString)))
-        F.Tag = dr("TreatmentId")
-        Return F
+        Dim lvItem As New ListViewItem(CStr(DataManager.ConvertToDateTime(dr("AppointmentDate").ToString)))
+        lvItem.Tag = dr("TreatmentId")
+        Return lvItem
     End Function
 
     Private Sub EnableChangeAppDate()
@@ -331,12 +331,12 @@ Public Class FrmAppointment
     Private Sub AddDataToListViewResult(ByVal dr As DataRow)
         Dim sFullName As String
         sFullName = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName").ToString, "")
-        Dim F As New ListViewItem(sFullName)
-        F.SubItems.Add(dr("Remark"))
-        F.SubItems.Add(dr("AppType"))
-        F.SubItems.Add(dr("TreatmentId"))
-        F.Tag = dr("AppId")
-        LstPatientResult.Items.Add(F)
+        Dim lvItem As New ListViewItem(sFullName)
+        lvItem.SubItems.Add(dr("Remark"))
+        lvItem.SubItems.Add(dr("AppType"))
+        lvItem.SubItems.Add(dr("TreatmentId"))
+        lvItem.Tag = dr("AppId")
+        LstPatientResult.Items.Add(lvItem)
     End Sub
 
     Private Sub btnSearchResult_Click(sender As Object, e As EventArgs) Handles btnSearchResult.Click

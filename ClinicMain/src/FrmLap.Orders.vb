@@ -223,7 +223,7 @@ Partial Public Class FrmLap
 
 
             Dim TreatmentDetailUpdate As New TreatmentDetail
-            Dim demo123 As String = String.Empty
+            Dim detailIds As String = String.Empty
             ' One object is refilled per row; every field is set before each call.
             For Each item As ListViewItem In LstItem.Items
 
@@ -232,16 +232,16 @@ Partial Public Class FrmLap
                 ' LstItem must keep this layout.
                 Dim TreatmentResult As String = item.SubItems(3).Text
                 Dim treatmentListId As String = item.SubItems(4).Text
-                Dim statue As String
+                Dim detailId As String
 
                 TreatmentDetailUpdate.TreatmentListId = treatmentListId
                 TreatmentDetailUpdate.TreatmentId = m_nCurrentTreatmentId
                 TreatmentDetailUpdate.Result = TreatmentResult
-                statue = DataAccess.AddTreatmentDetail(TreatmentDetailUpdate)
+                detailId = DataAccess.AddTreatmentDetail(TreatmentDetailUpdate)
 
                 ' Ids come back joined with commas, for example "12,13,14," before the last comma
                 ' is cut off.
-                demo123 = demo123 + statue + ","
+                detailIds = detailIds + detailId + ","
 
             Next
             If chkIsPayment.Checked = True Then
@@ -250,8 +250,8 @@ Partial Public Class FrmLap
                 DataAccess.UpdateTreatmentWithAppointment(toUpdateTreatment)
                 ' With no list rows the string is empty and Substring(0, -1) throws; btnSave_Click
                 ' checks for rows first.
-                demo123 = demo123.Substring(0, demo123.Length - 1)
-                DsBillDesc = DataAccess.GetBillDetailByTreatmentId(demo123)
+                detailIds = detailIds.Substring(0, detailIds.Length - 1)
+                DsBillDesc = DataAccess.GetBillDetailByTreatmentId(detailIds)
                 ' A receipt prints only when the visit is marked paid and printing is ticked.
                 If chkPrintBill.Checked = True Then
                     Call PrintReceipt(toUpdateTreatment, DsBillDesc)
@@ -271,19 +271,19 @@ Partial Public Class FrmLap
         ' The new visit id is stored before the details so each detail row points to this visit.
         m_nCurrentTreatmentId = DataAccess.AddTreatments(LapTreatment)
         Dim treatmentDetail As New TreatmentDetail
-        Dim demo As String = String.Empty
+        Dim detailIds As String = String.Empty
 
         For Each item As ListViewItem In LstItem.Items
             Dim TreatmentResult As String = item.SubItems(3).Text
             Dim treatmentListId As String = item.SubItems(4).Text
-            Dim statue As String
+            Dim detailId As String
 
             treatmentDetail.TreatmentListId = treatmentListId
             treatmentDetail.TreatmentId = m_nCurrentTreatmentId
             treatmentDetail.Result = TreatmentResult
-            statue = DataAccess.AddTreatmentDetail(treatmentDetail)
+            detailId = DataAccess.AddTreatmentDetail(treatmentDetail)
 
-            demo = demo + statue + ","
+            detailIds = detailIds + detailId + ","
 
         Next
 
@@ -415,11 +415,11 @@ Partial Public Class FrmLap
                     btn_print_his_appointment.Enabled = True
                     ' At least one appointment row is needed; Rows(0) throws when none comes back.
                     Dim dsAppTreatment As DataSet = DataAccess.GetAppByTreatmentIdForAppCard(nTreatmentId)
-                    Dim appIistory As New Appointment
-                    appIistory.Remark = dsAppTreatment.Tables(0).Rows(0).Item("Remark").ToString
-                    appIistory.AppointmentDate = dsAppTreatment.Tables(0).Rows(0).Item("DateTime").ToString
-                    appIistory.FullName = dsAppTreatment.Tables(0).Rows(0).Item("FirstName").ToString + " " + dsAppTreatment.Tables(0).Rows(0).Item("LastName").ToString
-                    appIistory.UserName = dsAppTreatment.Tables(0).Rows(0).Item("UserName").ToString
+                    Dim appHistory As New Appointment
+                    appHistory.Remark = dsAppTreatment.Tables(0).Rows(0).Item("Remark").ToString
+                    appHistory.AppointmentDate = dsAppTreatment.Tables(0).Rows(0).Item("DateTime").ToString
+                    appHistory.FullName = dsAppTreatment.Tables(0).Rows(0).Item("FirstName").ToString + " " + dsAppTreatment.Tables(0).Rows(0).Item("LastName").ToString
+                    appHistory.UserName = dsAppTreatment.Tables(0).Rows(0).Item("UserName").ToString
                 Else
                     btn_print_his_appointment.Enabled = False
                 End If
@@ -432,11 +432,11 @@ Partial Public Class FrmLap
                 If bHasAppointment Then
                     btn_print_his_appointment.Enabled = True
                     Dim dsAppTreatment As DataSet = DataAccess.GetAppByTreatmentIdForAppCard(nTreatmentId)
-                    Dim appIistory As New Appointment
-                    appIistory.Remark = dsAppTreatment.Tables(0).Rows(0).Item("Remark").ToString
-                    appIistory.AppointmentDate = dsAppTreatment.Tables(0).Rows(0).Item("DateTime").ToString
-                    appIistory.FullName = dsAppTreatment.Tables(0).Rows(0).Item("FirstName").ToString + " " + dsAppTreatment.Tables(0).Rows(0).Item("LastName").ToString
-                    appIistory.UserName = dsAppTreatment.Tables(0).Rows(0).Item("UserName").ToString
+                    Dim appHistory As New Appointment
+                    appHistory.Remark = dsAppTreatment.Tables(0).Rows(0).Item("Remark").ToString
+                    appHistory.AppointmentDate = dsAppTreatment.Tables(0).Rows(0).Item("DateTime").ToString
+                    appHistory.FullName = dsAppTreatment.Tables(0).Rows(0).Item("FirstName").ToString + " " + dsAppTreatment.Tables(0).Rows(0).Item("LastName").ToString
+                    appHistory.UserName = dsAppTreatment.Tables(0).Rows(0).Item("UserName").ToString
                 Else
                     btn_print_his_appointment.Enabled = False
                 End If

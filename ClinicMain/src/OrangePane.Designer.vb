@@ -89,7 +89,7 @@ Partial Class OrangePane
         Me.Label88 = New System.Windows.Forms.Label()
         Me.Label89 = New System.Windows.Forms.Label()
         Me.Label90 = New System.Windows.Forms.Label()
-        Me.ggg = New System.Windows.Forms.GroupBox()
+        Me.g_amoprhus = New System.Windows.Forms.GroupBox()
         Me.txt_n_max_amoprhus = New System.Windows.Forms.TextBox()
         Me.txt_n_min_amoprhus = New System.Windows.Forms.TextBox()
         Me.Label316 = New System.Windows.Forms.Label()
@@ -232,7 +232,7 @@ Partial Class OrangePane
         Me.GroupBox25.SuspendLayout()
         Me.TabPage2.SuspendLayout()
         Me.GroupBox26.SuspendLayout()
-        Me.ggg.SuspendLayout()
+        Me.g_amoprhus.SuspendLayout()
         Me.GroupBox23.SuspendLayout()
         Me.GroupBox27.SuspendLayout()
         Me.GroupBox28.SuspendLayout()
@@ -974,7 +974,7 @@ Partial Class OrangePane
         '
         Me.TabPage2.BackColor = System.Drawing.SystemColors.ButtonFace
         Me.TabPage2.Controls.Add(Me.GroupBox26)
-        Me.TabPage2.Controls.Add(Me.ggg)
+        Me.TabPage2.Controls.Add(Me.g_amoprhus)
         Me.TabPage2.Controls.Add(Me.GroupBox23)
         Me.TabPage2.Controls.Add(Me.GroupBox27)
         Me.TabPage2.Controls.Add(Me.GroupBox28)
@@ -1085,23 +1085,23 @@ Partial Class OrangePane
         Me.Label90.TabIndex = 7
         Me.Label90.Text = "Normal Range Min  :"
         '
-        'ggg
+        'g_amoprhus
         '
-        Me.ggg.Controls.Add(Me.txt_n_max_amoprhus)
-        Me.ggg.Controls.Add(Me.txt_n_min_amoprhus)
-        Me.ggg.Controls.Add(Me.Label316)
-        Me.ggg.Controls.Add(Me.Label320)
-        Me.ggg.Controls.Add(Me.Label321)
-        Me.ggg.Controls.Add(Me.Label322)
-        Me.ggg.Controls.Add(Me.Label323)
-        Me.ggg.Controls.Add(Me.txt_p_amoprhus)
-        Me.ggg.Controls.Add(Me.Label324)
-        Me.ggg.Location = New System.Drawing.Point(356, 228)
-        Me.ggg.Name = "ggg"
-        Me.ggg.Size = New System.Drawing.Size(323, 103)
-        Me.ggg.TabIndex = 5
-        Me.ggg.TabStop = False
-        Me.ggg.Text = "AMOPRHUS"
+        Me.g_amoprhus.Controls.Add(Me.txt_n_max_amoprhus)
+        Me.g_amoprhus.Controls.Add(Me.txt_n_min_amoprhus)
+        Me.g_amoprhus.Controls.Add(Me.Label316)
+        Me.g_amoprhus.Controls.Add(Me.Label320)
+        Me.g_amoprhus.Controls.Add(Me.Label321)
+        Me.g_amoprhus.Controls.Add(Me.Label322)
+        Me.g_amoprhus.Controls.Add(Me.Label323)
+        Me.g_amoprhus.Controls.Add(Me.txt_p_amoprhus)
+        Me.g_amoprhus.Controls.Add(Me.Label324)
+        Me.g_amoprhus.Location = New System.Drawing.Point(356, 228)
+        Me.g_amoprhus.Name = "g_amoprhus"
+        Me.g_amoprhus.Size = New System.Drawing.Size(323, 103)
+        Me.g_amoprhus.TabIndex = 5
+        Me.g_amoprhus.TabStop = False
+        Me.g_amoprhus.Text = "AMOPRHUS"
         '
         'txt_n_max_amoprhus
         '
@@ -2414,8 +2414,8 @@ Partial Class OrangePane
         Me.TabPage2.ResumeLayout(False)
         Me.GroupBox26.ResumeLayout(False)
         Me.GroupBox26.PerformLayout()
-        Me.ggg.ResumeLayout(False)
-        Me.ggg.PerformLayout()
+        Me.g_amoprhus.ResumeLayout(False)
+        Me.g_amoprhus.PerformLayout()
         Me.GroupBox23.ResumeLayout(False)
         Me.GroupBox23.PerformLayout()
         Me.GroupBox27.ResumeLayout(False)

@@ -77,7 +77,7 @@ Partial Class OrangePane
     Friend WithEvents Label88 As Label
     Friend WithEvents Label89 As Label
     Friend WithEvents Label90 As Label
-    Friend WithEvents ggg As GroupBox
+    Friend WithEvents g_amoprhus As GroupBox
     Friend WithEvents txt_n_max_amoprhus As TextBox
     Friend WithEvents txt_n_min_amoprhus As TextBox
     Friend WithEvents Label316 As Label
