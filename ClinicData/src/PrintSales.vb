@@ -127,9 +127,9 @@ Public Class PrintSales
         pPrint.CurrentY = 5
         pPrint.SetLeftScreen()
 
-        pPrint.CurrentX = nLeft + 2 '-DMS-890
+        pPrint.CurrentX = nLeft + 2
         pPrint.WriteSmallText("ศูนย์สุขภาพตัวอย่าง  ")
-        pPrint.CurrentX = nLeft + 2 '-DMS-890
+        pPrint.CurrentX = nLeft + 2
         pPrint.NewLine()
         pPrint.CurrentX = nLeft
         pPrint.WriteSmallText("99/9 ถนนตัวอย่าง ตำบลตัวอย่าง อำเภอตัวอย่าง จังหวัดตัวอย่าง  10000")
@@ -170,7 +170,7 @@ Public Class PrintSales
 
         ' The alignment and width are those left by the last item or by the header: right-aligned
         ' in a box nX + 400 wide.
-        pPrint.WriteLine("- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -") '-DMS-620-2011/04/07,'-DMS-940-2011/04/13
+        pPrint.WriteLine("- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -")
         PrintReceiptTotal(pPrint, pPrint.CurrentY)
 
         pPrint.NewLine()
@@ -193,7 +193,7 @@ Public Class PrintSales
         Dim nX As Integer = pPrint.CurrentX
         ' Every box starts at x, so with nX = 0 this box ends at 500, while the price column ends
         ' at 400.
-        pPrint.PAPER_WIDTH = nX + 500 '-DMS-620-2011/04/07,'-DMS-940-2011/04/13
+        pPrint.PAPER_WIDTH = nX + 500
         pPrint.CurrentX = nX
         pPrint.WriteLine("- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -")
 
@@ -202,7 +202,7 @@ Public Class PrintSales
 
         'write รายการ
         pPrint.SetLeftScreen()
-        pPrint.PAPER_WIDTH = nX + 500 '-DMS-620-2011/04/07,'-DMS-940-2011/04/13
+        pPrint.PAPER_WIDTH = nX + 500
         ' Each title resets y to yHeader so that all three share one row, even though
         ' WriteLineSmall advances.
         pPrint.CurrentY = yHeader
@@ -211,20 +211,19 @@ Public Class PrintSales
 
         'write ประเภท
         pPrint.SetLeftScreen()
-        pPrint.PAPER_WIDTH = nX + 500 '-DMS-620-2011/04/07,'-DMS-940-2011/04/13
+        pPrint.PAPER_WIDTH = nX + 500
         pPrint.CurrentY = yHeader
         pPrint.CurrentX = nX + 250
         pPrint.WriteLineSmall("ประเภท")
 
 
-        '-DMS-469, 2007/11/21
         'write ราคา
         pPrint.SetRightScreen()
         pPrint.CurrentY = yHeader
         pPrint.CurrentX = nX
         ' Right-aligned in a box nX + 400 wide starting at nX, so the title's right edge matches
         ' the item prices (400 when nX is 0).
-        pPrint.PAPER_WIDTH = nX + 400 '-DMS-620-2011/04/07,'-DMS-940-2011/04/13
+        pPrint.PAPER_WIDTH = nX + 400
         pPrint.WriteSmall("ราคา")
         pPrint.SetRightScreen()
         pPrint.CurrentY = yHeader
@@ -253,7 +252,7 @@ Public Class PrintSales
         'write price
         pPrint.SetRightScreen()
         pPrint.CurrentX = nX
-        pPrint.PAPER_WIDTH = nX + 400 ' -DMS-620-2011/04/07,'-DMS-940-2011/04/13
+        pPrint.PAPER_WIDTH = nX + 400
         ' The price is converted to String implicitly and printed unformatted; a DBNull price
         ' throws InvalidCastException.
         pPrint.WriteSmall(dr("Price"))

@@ -13,8 +13,8 @@ Public Class PrintUtil
     Private m_pBoldFont As System.Drawing.Font
     Private m_pNormalFont As System.Drawing.Font
     Private m_pSmallFont As System.Drawing.Font
-    Private m_pBigFont As System.Drawing.Font '+DMS-580-2011-03-10
-    Private m_pVeryBigFont As System.Drawing.Font '+DMS-580-2011-03-10
+    Private m_pBigFont As System.Drawing.Font
+    Private m_pVeryBigFont As System.Drawing.Font
     ' NoClip: on Mono's printer graphics the clip of the first layout box stays in force, so no later line would print.
     Private m_MiddleFormat As New System.Drawing.StringFormat(StringFormatFlags.NoClip)
     Private m_NormalFormat As New System.Drawing.StringFormat(StringFormatFlags.NoClip)
@@ -70,10 +70,9 @@ Public Class PrintUtil
         m_pNormalFont.Dispose()
         m_pSmallFont.Dispose()
 
-        m_pBigFont.Dispose() '+DMS-580-2011-03-10
-        m_pVeryBigFont.Dispose() '+DMS-580-2011-03-10
+        m_pBigFont.Dispose()
+        m_pVeryBigFont.Dispose()
     End Sub
-    '-DMS-469, 2007/11/16
     Public Property Graphics() As System.Drawing.Graphics
         Get
             Return m_pGraphics
@@ -104,8 +103,7 @@ Public Class PrintUtil
             m_pNormalFont = value
         End Set
     End Property
-    '-DMS-469, 2007/11/16
-    Public Sub DrawImage(ByVal img As Drawing.Image, ByVal nX As Integer, ByVal nY As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer) '-DMS-1000,'-DMS-620-2011/04/07
+    Public Sub DrawImage(ByVal img As Drawing.Image, ByVal nX As Integer, ByVal nY As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer)
         Me.Graphics.DrawImage(img, nX, nY, nWidth, nHeight)
     End Sub
 
@@ -125,11 +123,10 @@ Public Class PrintUtil
         m_pNormalFont = New System.Drawing.Font("Tahoma", 9, FontStyle.Regular, GraphicsUnit.Point)
         m_pSmallFont = New System.Drawing.Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
 
-        m_pBigFont = New System.Drawing.Font("Tahoma", 13, FontStyle.Bold, GraphicsUnit.Point) '+DMS-580-2011-03-10
-        m_pVeryBigFont = New System.Drawing.Font("Tahoma", 20, FontStyle.Bold, GraphicsUnit.Point) '+DMS-580-2011-03-10
+        m_pBigFont = New System.Drawing.Font("Tahoma", 13, FontStyle.Bold, GraphicsUnit.Point)
+        m_pVeryBigFont = New System.Drawing.Font("Tahoma", 20, FontStyle.Bold, GraphicsUnit.Point)
     End Sub
 
-    '-DMS-447, 2007-11-09
     Public Sub Write(ByVal input As String)
         ' The box is one LINE_HEIGHT tall, so text that wraps within PAPER_WIDTH may be cut off. y
         ' is not advanced.
@@ -141,7 +138,6 @@ Public Class PrintUtil
         ' advanced.
         Me.Graphics.DrawString(input, m_pBoldFont, m_pForeBrush, New RectangleF(x, y, Me.PAPER_WIDTH, Me.LINE_HEIGHT + 5), m_CurrentFormat)
     End Sub
-    '+DMS-580-2011-03-10
     Public Sub WriteBig(ByVal input As String)
         Me.Graphics.DrawString(input, m_pBigFont, m_pForeBrush, New RectangleF(x, y, Me.PAPER_WIDTH, Me.LINE_HEIGHT + 5), m_CurrentFormat)
     End Sub
@@ -177,7 +173,6 @@ Public Class PrintUtil
         Me.Graphics.DrawString(input, m_pBoldFont, m_pForeBrush, New RectangleF(x, y, Me.PAPER_WIDTH, h + 5), m_CurrentFormat)
         y += h
     End Sub
-    '+DMS-580-2011-03-10
     Public Sub WriteLineBig(ByVal input As String)
         Dim h As Integer = CInt(Me.Graphics.MeasureString(input, m_pBigFont, Me.PAPER_WIDTH).Height)
         If h < Me.LINE_HEIGHT Then
@@ -197,7 +192,7 @@ Public Class PrintUtil
     End Sub
 
     Public Sub WriteLineSmall(ByVal input As String)
-        Dim h As Integer = CInt(Me.Graphics.MeasureString(input, m_pBoldFont, Me.PAPER_WIDTH).Height) '-DMS-580-2011-03-10
+        Dim h As Integer = CInt(Me.Graphics.MeasureString(input, m_pBoldFont, Me.PAPER_WIDTH).Height)
         ' A short line advances LINE_HEIGHT - 3 (17 by default), the same step as NewLineSmall.
         ' Heights at or above LINE_HEIGHT are used as measured.
         If h < Me.LINE_HEIGHT Then
@@ -206,7 +201,6 @@ Public Class PrintUtil
         Me.Graphics.DrawString(input, m_pSmallFont, m_pForeBrush, New RectangleF(x, y, Me.PAPER_WIDTH, h + 5), m_CurrentFormat)
         y += h
     End Sub
-    '-DMS-447, 2007-11/09
     Public Sub NewLine()
         ' Moves y only; x keeps its value, so callers reset CurrentX for the next row.
         y += Me.LINE_HEIGHT
@@ -215,7 +209,6 @@ Public Class PrintUtil
     Public Sub NewLineSmall()
         y += (Me.LINE_HEIGHT - 3)
     End Sub
-    '+DMS-202/234, 2007-11/09
     Public Sub SetCenterScreen()
         ' The alignment persists for all following draws, including those made by other routines
         ' that share this instance.
@@ -271,11 +264,9 @@ Public Class PrintUtil
             Me.Graphics.DrawString(input, Me.m_pNormalFont, Me.m_pForeBrush, New RectangleF(posX, posY, inputWidth, h), m_CurrentFormat)
         End If
     End Sub
-    '-DMS-1000 2011-08-30
     Public Sub WriteAtPositionXY(ByVal posX As Integer, ByVal posY As Integer, ByVal inputWidth As Integer, ByVal input As String, ByVal wordWrap As Boolean)
         Me.WriteAtPositionXY(posX, posY, inputWidth, input, wordWrap, Nothing)
     End Sub
-    '+DMS-1000 2011-08-30
     ''' <summary>
     ''' เขียนข้อความด้วย font ตัวเอียง ที่ตำแหน่ง posX, posY
     ''' </summary>
@@ -297,7 +288,6 @@ Public Class PrintUtil
         font.Dispose()
     End Sub
 
-    '+DMS-447, 2007-11-09
     Public Sub WriteLineSmallText(ByVal input As String)
         ' A 7-point regular font of the same family, built and disposed on each call.
         Dim newFont As Drawing.Font = New Drawing.Font(Me.m_pNormalFont.FontFamily, 7) 'ขนาดตัวอักษร
@@ -320,7 +310,6 @@ Public Class PrintUtil
         newFont.Dispose()
         y += h
     End Sub
-    '+DMS-447, 2007-11-09
     Public Sub WriteSmallText(ByVal input As String)
         ' Same as WriteLineSmallText, but y is left unchanged so a value can follow on the same
         ' row.
