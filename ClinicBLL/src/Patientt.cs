@@ -105,21 +105,19 @@ namespace Clinic.BLL
 
         public Patientt(DataRow dr)
         {
-            // The int is turned into text and parsed again, so the value is unchanged; DBNull
-            // still throws at the first conversion.
-            m_nPatientId = Conversions.ToInteger(Convert.ToInt32(dr["PatientId"]).ToString());
+            m_nPatientId = Convert.ToInt32(dr["PatientId"]);
             // Convert.ToString returns an empty string for DBNull, so text columns never come back
             // null from a row.
-            m_sIdCard = Convert.ToString(dr["IdCard"]).ToString();
+            m_sIdCard = Convert.ToString(dr["IdCard"]);
             m_nPrefixId = Convert.ToInt32(dr["PrefixId"]).ToString();
-            m_sFirstName = Convert.ToString(dr["FirstName"]).ToString();
-            m_sLastName = Convert.ToString(dr["LastName"]).ToString();
+            m_sFirstName = Convert.ToString(dr["FirstName"]);
+            m_sLastName = Convert.ToString(dr["LastName"]);
             // Sex is a bool; a DBNull column throws here.
-            m_bSex = Conversions.ToBoolean(Convert.ToBoolean(dr["Sex"]).ToString());
-            m_sAddress = Convert.ToString(dr["Address"]).ToString();
-            m_sPhone = Convert.ToString(dr["Phone"]).ToString();
-            m_sDisease = Convert.ToString(dr["Disease"]).ToString();
-            m_sBlood = Convert.ToString(dr["Blood"]).ToString();
+            m_bSex = Convert.ToBoolean(dr["Sex"]);
+            m_sAddress = Convert.ToString(dr["Address"]);
+            m_sPhone = Convert.ToString(dr["Phone"]);
+            m_sDisease = Convert.ToString(dr["Disease"]);
+            m_sBlood = Convert.ToString(dr["Blood"]);
             // The date goes through a string and back, so parsing follows the current culture and
             // sub-second precision is lost.
             m_tBirthday =  Conversions.ToDate(Convert.ToDateTime(dr["Birthday"]).ToString());

@@ -144,8 +144,7 @@ Public Class PrintUtil
 
     Public Sub WriteVeryBig(ByVal input As String)
         ' Brushes.Gray is a shared system brush, so it is neither created nor disposed here.
-        Dim brush As Brush = Brushes.Gray
-        Me.Graphics.DrawString(input, m_pVeryBigFont, brush, New RectangleF(x, y, Me.PAPER_WIDTH, Me.LINE_HEIGHT + 5), m_CurrentFormat)
+        Me.Graphics.DrawString(input, m_pVeryBigFont, Brushes.Gray, New RectangleF(x, y, Me.PAPER_WIDTH, Me.LINE_HEIGHT + 5), m_CurrentFormat)
     End Sub
 
     Public Sub WriteSmall(ByVal input As String)
@@ -183,11 +182,11 @@ Public Class PrintUtil
     End Sub
 
     Public Sub WriteLineVeryBig(ByVal input As String)
-        Dim h As Integer = CInt(Me.Graphics.MeasureString(input, m_pVeryBigFont, Me.PAPER_WIDTH).Height) : Dim brush As Brush = Brushes.Gray
+        Dim h As Integer = CInt(Me.Graphics.MeasureString(input, m_pVeryBigFont, Me.PAPER_WIDTH).Height)
         If h < Me.LINE_HEIGHT Then
             h = Me.LINE_HEIGHT
         End If
-        Me.Graphics.DrawString(input, m_pVeryBigFont, brush, New RectangleF(x, y, Me.PAPER_WIDTH, h + 5), m_CurrentFormat)
+        Me.Graphics.DrawString(input, m_pVeryBigFont, Brushes.Gray, New RectangleF(x, y, Me.PAPER_WIDTH, h + 5), m_CurrentFormat)
         y += h
     End Sub
 

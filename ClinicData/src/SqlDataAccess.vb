@@ -451,8 +451,7 @@ Public Class SqlDataAccess
         Dim _sql As String = "SELECT TOP 1 IdCard FROM Patient ORDER BY IdCard DESC"
         Dim nId As Integer = DataManager.ConvertToInteger(SqlHelper.ExecuteScalar(Me.m_sConnectionString, CommandType.Text, _sql), 0)
         nId += 1
-        Dim sCode As String = String.Format("{0:0000000000}", nId)
-        Return sCode
+        Return String.Format("{0:0000000000}", nId)
     End Function
     Public Function IsExistAddPatientIdCard(ByVal nIdCard As String) As Boolean
         Dim _sql As String = "SELECT COUNT(IdCard) FROM Patient WHERE IdCard=@IdCard"

@@ -169,8 +169,7 @@ Public Class FrmSelectOptions
     Private Sub tvwOption_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvwOption.AfterSelect
         ' LoadOption reads the node's Tag, so it must not get Nothing.
         If IsNothing(tvwOption.SelectedNode) = False Then
-            Dim m_Node As TreeNode = tvwOption.SelectedNode
-            LoadOption(m_Node)
+            LoadOption(tvwOption.SelectedNode)
         End If
     End Sub
 End Class
