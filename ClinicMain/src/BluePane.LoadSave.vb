@@ -150,190 +150,190 @@ Partial Public Class BluePane
     ''' </summary>
     Public Sub UpdateData()
         ' Save Glucose.
-        Dim M As New TreatmentList
+        Dim glucose As New TreatmentList
         ' Each test is saved in its own call, with the box text as it stands, whether or not the
         ' user edited it. If one call throws, the tests before it are already written and the ones
         ' after it are not.
-        M.TreatmentListPrice = txt_p_glucose.Text
+        glucose.TreatmentListPrice = txt_p_glucose.Text
         ' This slug is the value LoadData matches on. It has to stay identical to the database
         ' Slug_name for that test.
-        M.TreatmentListSlug = "txt_p_glucose"
-        M.MinValueM = txt_n_min_glucose.Text
-        M.MaxValueM = txt_n_max_glucose.Text
-        DataAccess.UpdateTreatmentList(M)
+        glucose.TreatmentListSlug = "txt_p_glucose"
+        glucose.MinValueM = txt_n_min_glucose.Text
+        glucose.MaxValueM = txt_n_max_glucose.Text
+        DataAccess.UpdateTreatmentList(glucose)
 
         ' Save Hba1c.
-        Dim M2 As New TreatmentList
-        M2.TreatmentListPrice = txt_p_hba1c.Text
-        M2.TreatmentListSlug = "txt_p_hba1c"
-        M2.MinValueM = txt_n_min_hba1c.Text
-        M2.MaxValueM = txt_n_max_hba1c.Text
-        DataAccess.UpdateTreatmentList(M2)
+        Dim hba1c As New TreatmentList
+        hba1c.TreatmentListPrice = txt_p_hba1c.Text
+        hba1c.TreatmentListSlug = "txt_p_hba1c"
+        hba1c.MinValueM = txt_n_min_hba1c.Text
+        hba1c.MaxValueM = txt_n_max_hba1c.Text
+        DataAccess.UpdateTreatmentList(hba1c)
 
         'cholesterol.
-        Dim M3 As New TreatmentList
-        M3.TreatmentListPrice = txt_p_cholesterol.Text
-        M3.TreatmentListSlug = "txt_p_cholesterol"
-        M3.MinValueM = txt_n_min_cholesterol.Text
-        M3.MaxValueM = txt_n_max_cholesterol.Text
-        DataAccess.UpdateTreatmentList(M3)
+        Dim cholesterol As New TreatmentList
+        cholesterol.TreatmentListPrice = txt_p_cholesterol.Text
+        cholesterol.TreatmentListSlug = "txt_p_cholesterol"
+        cholesterol.MinValueM = txt_n_min_cholesterol.Text
+        cholesterol.MaxValueM = txt_n_max_cholesterol.Text
+        DataAccess.UpdateTreatmentList(cholesterol)
 
         'Triglyceride.
-        Dim M4 As New TreatmentList
-        M4.TreatmentListPrice = txt_p_triglyceride.Text
-        M4.TreatmentListSlug = "txt_p_triglyceride"
-        M4.MinValueM = txt_n_min_triglyceride.Text
-        M4.MaxValueM = txt_n_max_triglyceride.Text
-        DataAccess.UpdateTreatmentList(M4)
+        Dim triglyceride As New TreatmentList
+        triglyceride.TreatmentListPrice = txt_p_triglyceride.Text
+        triglyceride.TreatmentListSlug = "txt_p_triglyceride"
+        triglyceride.MinValueM = txt_n_min_triglyceride.Text
+        triglyceride.MaxValueM = txt_n_max_triglyceride.Text
+        DataAccess.UpdateTreatmentList(triglyceride)
 
         'HDL.
-        Dim M5 As New TreatmentList
-        M5.TreatmentListPrice = txt_p_hdl.Text
-        M5.TreatmentListSlug = "txt_p_hdl"
-        M5.MinValueM = txt_n_min_hdl.Text
-        M5.MaxValueM = txt_n_max_hdl.Text
-        DataAccess.UpdateTreatmentList(M5)
+        Dim hdl As New TreatmentList
+        hdl.TreatmentListPrice = txt_p_hdl.Text
+        hdl.TreatmentListSlug = "txt_p_hdl"
+        hdl.MinValueM = txt_n_min_hdl.Text
+        hdl.MaxValueM = txt_n_max_hdl.Text
+        DataAccess.UpdateTreatmentList(hdl)
 
         ' LDL.
-        Dim M6 As New TreatmentList
-        M6.TreatmentListPrice = txt_p_ldl.Text
-        M6.TreatmentListSlug = "txt_p_ldl"
-        M6.MinValueM = txt_n_min_ldl.Text
-        M6.MaxValueM = txt_n_max_ldl.Text
-        DataAccess.UpdateTreatmentList(M6)
+        Dim ldl As New TreatmentList
+        ldl.TreatmentListPrice = txt_p_ldl.Text
+        ldl.TreatmentListSlug = "txt_p_ldl"
+        ldl.MinValueM = txt_n_min_ldl.Text
+        ldl.MaxValueM = txt_n_max_ldl.Text
+        DataAccess.UpdateTreatmentList(ldl)
 
         ' BUN.
-        Dim M7 As New TreatmentList
-        M7.TreatmentListPrice = txt_p_bun.Text
-        M7.TreatmentListSlug = "txt_p_bun"
-        M7.MinValueM = txt_n_min_bun.Text
-        M7.MaxValueM = txt_n_max_bun.Text
-        DataAccess.UpdateTreatmentList(M7)
+        Dim bun As New TreatmentList
+        bun.TreatmentListPrice = txt_p_bun.Text
+        bun.TreatmentListSlug = "txt_p_bun"
+        bun.MinValueM = txt_n_min_bun.Text
+        bun.MaxValueM = txt_n_max_bun.Text
+        DataAccess.UpdateTreatmentList(bun)
 
         ' Creatimine.
-        Dim M8 As New TreatmentList
-        M8.TreatmentListPrice = txt_p_creatimine.Text
-        M8.TreatmentListSlug = "txt_p_creatimine"
-        M8.MinValueM = txt_n_min_creatimine.Text
-        M8.MaxValueM = txt_n_max_creatimine.Text
-        DataAccess.UpdateTreatmentList(M8)
+        Dim creatimine As New TreatmentList
+        creatimine.TreatmentListPrice = txt_p_creatimine.Text
+        creatimine.TreatmentListSlug = "txt_p_creatimine"
+        creatimine.MinValueM = txt_n_min_creatimine.Text
+        creatimine.MaxValueM = txt_n_max_creatimine.Text
+        DataAccess.UpdateTreatmentList(creatimine)
 
         'Uric Acid.
-        Dim M9 As New TreatmentList
-        M9.TreatmentListPrice = txt_p_uric_acid.Text
-        M9.TreatmentListSlug = "txt_p_uric_acid"
-        M9.MinValueM = txt_n_min_uric_acid.Text
-        M9.MaxValueM = txt_n_max_uric_acid.Text
-        DataAccess.UpdateTreatmentList(M9)
+        Dim uric_acid As New TreatmentList
+        uric_acid.TreatmentListPrice = txt_p_uric_acid.Text
+        uric_acid.TreatmentListSlug = "txt_p_uric_acid"
+        uric_acid.MinValueM = txt_n_min_uric_acid.Text
+        uric_acid.MaxValueM = txt_n_max_uric_acid.Text
+        DataAccess.UpdateTreatmentList(uric_acid)
 
         ' Total_Protein.
-        Dim M10 As New TreatmentList
-        M10.TreatmentListPrice = txt_p_total_protein.Text
-        M10.TreatmentListSlug = "txt_p_total_protein"
-        M10.MinValueM = txt_n_min_total_protein.Text
-        M10.MaxValueM = txt_n_max_total_protein.Text
-        DataAccess.UpdateTreatmentList(M10)
+        Dim total_protein As New TreatmentList
+        total_protein.TreatmentListPrice = txt_p_total_protein.Text
+        total_protein.TreatmentListSlug = "txt_p_total_protein"
+        total_protein.MinValueM = txt_n_min_total_protein.Text
+        total_protein.MaxValueM = txt_n_max_total_protein.Text
+        DataAccess.UpdateTreatmentList(total_protein)
 
         ' Albumin.
-        Dim M11 As New TreatmentList
-        M11.TreatmentListPrice = txt_p_albumin.Text
-        M11.TreatmentListSlug = "txt_p_albumin"
-        M11.MinValueM = txt_n_min_albumin.Text
-        M11.MaxValueM = txt_n_max_albumin.Text
-        DataAccess.UpdateTreatmentList(M11)
+        Dim albumin As New TreatmentList
+        albumin.TreatmentListPrice = txt_p_albumin.Text
+        albumin.TreatmentListSlug = "txt_p_albumin"
+        albumin.MinValueM = txt_n_min_albumin.Text
+        albumin.MaxValueM = txt_n_max_albumin.Text
+        DataAccess.UpdateTreatmentList(albumin)
 
         ' Globlin.
-        Dim M12 As New TreatmentList
-        M12.TreatmentListPrice = txt_p_globlin.Text
-        M12.TreatmentListSlug = "txt_p_globlin"
-        M12.MinValueM = txt_n_min_globlin.Text
-        M12.MaxValueM = txt_n_max_globlin.Text
-        DataAccess.UpdateTreatmentList(M12)
+        Dim globlin As New TreatmentList
+        globlin.TreatmentListPrice = txt_p_globlin.Text
+        globlin.TreatmentListSlug = "txt_p_globlin"
+        globlin.MinValueM = txt_n_min_globlin.Text
+        globlin.MaxValueM = txt_n_max_globlin.Text
+        DataAccess.UpdateTreatmentList(globlin)
 
         ' Total BillRubin.
-        Dim M13 As New TreatmentList
-        M13.TreatmentListPrice = txt_p_total_billrubin.Text
-        M13.TreatmentListSlug = "txt_p_total_billrubin"
-        M13.MinValueM = txt_n_min_total_billrubin.Text
-        M13.MaxValueM = txt_n_max_total_billrubin.Text
-        DataAccess.UpdateTreatmentList(M13)
+        Dim total_billrubin As New TreatmentList
+        total_billrubin.TreatmentListPrice = txt_p_total_billrubin.Text
+        total_billrubin.TreatmentListSlug = "txt_p_total_billrubin"
+        total_billrubin.MinValueM = txt_n_min_total_billrubin.Text
+        total_billrubin.MaxValueM = txt_n_max_total_billrubin.Text
+        DataAccess.UpdateTreatmentList(total_billrubin)
 
         ' Direct_BillRubin.
-        Dim M14 As New TreatmentList
+        Dim direct_billinubin As New TreatmentList
         ' The slug and the box names keep the "billinubin" spelling, while the total bilirubin
         ' test above uses "billrubin". Both strings must match their database rows, so do not
         ' merge them.
-        M14.TreatmentListPrice = txt_p_direct_billinubin.Text
-        M14.TreatmentListSlug = "txt_p_direct_billinubin"
-        M14.MinValueM = txt_n_min_direct_billinubin.Text
-        M14.MaxValueM = txt_n_max_direct_billinubin.Text
-        DataAccess.UpdateTreatmentList(M14)
+        direct_billinubin.TreatmentListPrice = txt_p_direct_billinubin.Text
+        direct_billinubin.TreatmentListSlug = "txt_p_direct_billinubin"
+        direct_billinubin.MinValueM = txt_n_min_direct_billinubin.Text
+        direct_billinubin.MaxValueM = txt_n_max_direct_billinubin.Text
+        DataAccess.UpdateTreatmentList(direct_billinubin)
 
         ' SGOT.
-        Dim M15 As New TreatmentList
-        M15.TreatmentListPrice = txt_p_sgot.Text
-        M15.TreatmentListSlug = "txt_p_sgot"
-        M15.MinValueM = txt_n_min_sgot.Text
-        M15.MaxValueM = txt_n_max_sgot.Text
-        DataAccess.UpdateTreatmentList(M15)
+        Dim sgot As New TreatmentList
+        sgot.TreatmentListPrice = txt_p_sgot.Text
+        sgot.TreatmentListSlug = "txt_p_sgot"
+        sgot.MinValueM = txt_n_min_sgot.Text
+        sgot.MaxValueM = txt_n_max_sgot.Text
+        DataAccess.UpdateTreatmentList(sgot)
 
         ' SGPT.
-        Dim M16 As New TreatmentList
-        M16.TreatmentListPrice = txt_p_sgpt.Text
-        M16.TreatmentListSlug = "txt_p_sgpt"
-        M16.MinValueM = txt_n_min_sgpt.Text
-        M16.MaxValueM = txt_n_max_sgpt.Text
-        DataAccess.UpdateTreatmentList(M16)
+        Dim sgpt As New TreatmentList
+        sgpt.TreatmentListPrice = txt_p_sgpt.Text
+        sgpt.TreatmentListSlug = "txt_p_sgpt"
+        sgpt.MinValueM = txt_n_min_sgpt.Text
+        sgpt.MaxValueM = txt_n_max_sgpt.Text
+        DataAccess.UpdateTreatmentList(sgpt)
 
         ' Alkaline_Phos.
-        Dim M17 As New TreatmentList
-        M17.TreatmentListPrice = txt_p_alkaline_phos.Text
-        M17.TreatmentListSlug = "txt_p_alkaline_phos"
-        M17.MinValueM = txt_n_min_alkaline_phos.Text
-        M17.MaxValueM = txt_n_max_alkaline_phos.Text
-        DataAccess.UpdateTreatmentList(M17)
+        Dim alkaline_phos As New TreatmentList
+        alkaline_phos.TreatmentListPrice = txt_p_alkaline_phos.Text
+        alkaline_phos.TreatmentListSlug = "txt_p_alkaline_phos"
+        alkaline_phos.MinValueM = txt_n_min_alkaline_phos.Text
+        alkaline_phos.MaxValueM = txt_n_max_alkaline_phos.Text
+        DataAccess.UpdateTreatmentList(alkaline_phos)
 
         ' Sodium.
-        Dim M18 As New TreatmentList
-        M18.TreatmentListPrice = txt_p_sodium.Text
-        M18.TreatmentListSlug = "txt_p_sodium"
+        Dim sodium As New TreatmentList
+        sodium.TreatmentListPrice = txt_p_sodium.Text
+        sodium.TreatmentListSlug = "txt_p_sodium"
         ' From sodium on, the range text comes from the txt_n_m_ boxes, matching the boxes
         ' LoadData fills.
-        M18.MinValueM = txt_n_m_min_sodium.Text
-        M18.MaxValueM = txt_n_m_max_sodium.Text
-        DataAccess.UpdateTreatmentList(M18)
+        sodium.MinValueM = txt_n_m_min_sodium.Text
+        sodium.MaxValueM = txt_n_m_max_sodium.Text
+        DataAccess.UpdateTreatmentList(sodium)
 
         ' Potassium.
-        Dim M19 As New TreatmentList
-        M19.TreatmentListPrice = txt_p_potassium.Text
-        M19.TreatmentListSlug = "txt_p_potassium"
-        M19.MinValueM = txt_n_m_min_potassium.Text
-        M19.MaxValueM = txt_n_m_max_potassium.Text
-        DataAccess.UpdateTreatmentList(M19)
+        Dim potassium As New TreatmentList
+        potassium.TreatmentListPrice = txt_p_potassium.Text
+        potassium.TreatmentListSlug = "txt_p_potassium"
+        potassium.MinValueM = txt_n_m_min_potassium.Text
+        potassium.MaxValueM = txt_n_m_max_potassium.Text
+        DataAccess.UpdateTreatmentList(potassium)
 
         ' Chloride
-        Dim M20 As New TreatmentList
-        M20.TreatmentListPrice = txt_p_chloride.Text
-        M20.TreatmentListSlug = "txt_p_chloride"
-        M20.MinValueM = txt_n_m_min_chloride.Text
-        M20.MaxValueM = txt_n_m_max_chloride.Text
-        DataAccess.UpdateTreatmentList(M20)
+        Dim chloride As New TreatmentList
+        chloride.TreatmentListPrice = txt_p_chloride.Text
+        chloride.TreatmentListSlug = "txt_p_chloride"
+        chloride.MinValueM = txt_n_m_min_chloride.Text
+        chloride.MaxValueM = txt_n_m_max_chloride.Text
+        DataAccess.UpdateTreatmentList(chloride)
 
         ' Tco2.
-        Dim M21 As New TreatmentList
-        M21.TreatmentListPrice = txt_p_tco2.Text
-        M21.TreatmentListSlug = "txt_p_tco2"
-        M21.MinValueM = txt_n_m_min_tco2.Text
-        M21.MaxValueM = txt_n_m_max_tco2.Text
-        DataAccess.UpdateTreatmentList(M21)
+        Dim tco2 As New TreatmentList
+        tco2.TreatmentListPrice = txt_p_tco2.Text
+        tco2.TreatmentListSlug = "txt_p_tco2"
+        tco2.MinValueM = txt_n_m_min_tco2.Text
+        tco2.MaxValueM = txt_n_m_max_tco2.Text
+        DataAccess.UpdateTreatmentList(tco2)
 
         ' CPK.
-        Dim M22 As New TreatmentList
-        M22.TreatmentListPrice = txt_p_cpk.Text
-        M22.TreatmentListSlug = "txt_p_cpk"
-        M22.MinValueM = txt_n_m_min_cpk.Text
-        M22.MaxValueM = txt_n_m_max_cpk.Text
-        DataAccess.UpdateTreatmentList(M22)
+        Dim cpk As New TreatmentList
+        cpk.TreatmentListPrice = txt_p_cpk.Text
+        cpk.TreatmentListSlug = "txt_p_cpk"
+        cpk.MinValueM = txt_n_m_min_cpk.Text
+        cpk.MaxValueM = txt_n_m_max_cpk.Text
+        DataAccess.UpdateTreatmentList(cpk)
 
         ' This message appears only if all 22 update calls return without an exception. The return
         ' values of the calls are never checked.

@@ -197,11 +197,11 @@ Public Class FrmAppointment
     End Sub
 
     Public Sub ShowHisTreatmentOnControl(ByVal nTreatmentId As Integer)
-        Dim nds As DataSet = DataAccess.GetAppByTreatmentId(nTreatmentId)
+        Dim dsApp As DataSet = DataAccess.GetAppByTreatmentId(nTreatmentId)
         ' Expects at least one row for the treatment; only the first row fills the controls.
-        Dim dr As DataRow = nds.Tables(0).Rows(0)
+        Dim dr As DataRow = dsApp.Tables(0).Rows(0)
 
-        If Not IsNothing(nds) Then
+        If Not IsNothing(dsApp) Then
             dptAppointmentDate.Value = DataManager.ConvertToDateTime(dr("DateTime").ToString)
             txtAppointmentRemark.Text = DataManager.ConvertToString(dr("Remark"), "")
         End If

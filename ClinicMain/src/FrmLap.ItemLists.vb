@@ -5,8 +5,8 @@ Partial Public Class FrmLap
 
     Public Sub ShowHisTreatmentStatusOnControl(ByVal nTreatmentId As Integer, ByVal nPatientId As Integer)
 
-        Dim drw2 As DataRow
-        Dim ds2 As DataSet
+        Dim drUnpaid As DataRow
+        Dim dsUnpaid As DataSet
         Dim bHasAppointment As Boolean
         Dim nStatus As Integer
 
@@ -24,16 +24,16 @@ Partial Public Class FrmLap
             ShowItemStatusInListItem(ds.Tables(0).Rows(nr))
         Next
 
-        ds2 = DataAccess.GetTreatsWithoutPaidByTreatmentId(nTreatmentId)
+        dsUnpaid = DataAccess.GetTreatsWithoutPaidByTreatmentId(nTreatmentId)
 
-        drw2 = ds2.Tables(0).Rows(0)
-        If Not IsNothing(ds2) Then
+        drUnpaid = dsUnpaid.Tables(0).Rows(0)
+        If Not IsNothing(dsUnpaid) Then
             ' The unpaid total is shown with thousands separators and two decimals, for example
             ' 1234.5 becomes "1,234.50".
-            txtSubTotal.Text = DataManager.ConvertToDecimal(drw2("TotalPrice")).ToString("#,##0.00")
-            bHasAppointment = DataManager.ConvertToBoolean(drw2("HasAppointment"), False)
+            txtSubTotal.Text = DataManager.ConvertToDecimal(drUnpaid("TotalPrice")).ToString("#,##0.00")
+            bHasAppointment = DataManager.ConvertToBoolean(drUnpaid("HasAppointment"), False)
 
-            nStatus = DataManager.ConvertToInteger(drw2("TreatmentStatus"), 0)
+            nStatus = DataManager.ConvertToInteger(drUnpaid("TreatmentStatus"), 0)
             ' Status 2 is the only status that enables payment and checkout on its own.
             If nStatus = 2 Then
                 chkIsPayment.Enabled = True

@@ -6,32 +6,30 @@ Partial Public Class FrmLap
     ''' results filled in. On OK, adds one list row per ticked test and then recomputes the total.
     ''' </summary>
     Private Sub btnOrange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOrange.Click
-        ' Inside this handler the local name btnOrange shadows the button field of the same name,
-        ' so every btnOrange below refers to the new dialog, not the clicked button.
-        Dim btnOrange As New DlgShowDiseaseOrange
+        Dim dlg As New DlgShowDiseaseOrange
         ' All 21 result boxes start disabled, and this handler never enables them. Any editing of
         ' a result therefore depends on the dialog itself.
-        btnOrange.txt_color_result.Enabled = False
-        btnOrange.txt_appearance_result.Enabled = False
-        btnOrange.txt_specific_gravity_result.Enabled = False
-        btnOrange.txt_ph_result.Enabled = False
-        btnOrange.txt_protein_result.Enabled = False
-        btnOrange.txt_sugar_result.Enabled = False
-        btnOrange.txt_wbc_hpf_result.Enabled = False
-        btnOrange.txt_rbc_hpf_result.Enabled = False
-        btnOrange.txt_squarmous_result.Enabled = False
-        btnOrange.txt_renal_epithelial_result.Enabled = False
-        btnOrange.txt_bladder_epithelial_result.Enabled = False
-        btnOrange.txt_mucous_result.Enabled = False
-        btnOrange.txt_amoprhus_result.Enabled = False
-        btnOrange.txt_cast_lpf_result.Enabled = False
-        btnOrange.txt_crystal_hpf_result.Enabled = False
-        btnOrange.txt_bacteria_result.Enabled = False
-        btnOrange.txt_fugus_yeast_result.Enabled = False
-        btnOrange.txt_pregnancy_test_result.Enabled = False
-        btnOrange.txt_metamphetamine_result.Enabled = False
-        btnOrange.txt_thc_result.Enabled = False
-        btnOrange.txt_morphine_result.Enabled = False
+        dlg.txt_color_result.Enabled = False
+        dlg.txt_appearance_result.Enabled = False
+        dlg.txt_specific_gravity_result.Enabled = False
+        dlg.txt_ph_result.Enabled = False
+        dlg.txt_protein_result.Enabled = False
+        dlg.txt_sugar_result.Enabled = False
+        dlg.txt_wbc_hpf_result.Enabled = False
+        dlg.txt_rbc_hpf_result.Enabled = False
+        dlg.txt_squarmous_result.Enabled = False
+        dlg.txt_renal_epithelial_result.Enabled = False
+        dlg.txt_bladder_epithelial_result.Enabled = False
+        dlg.txt_mucous_result.Enabled = False
+        dlg.txt_amoprhus_result.Enabled = False
+        dlg.txt_cast_lpf_result.Enabled = False
+        dlg.txt_crystal_hpf_result.Enabled = False
+        dlg.txt_bacteria_result.Enabled = False
+        dlg.txt_fugus_yeast_result.Enabled = False
+        dlg.txt_pregnancy_test_result.Enabled = False
+        dlg.txt_metamphetamine_result.Enabled = False
+        dlg.txt_thc_result.Enabled = False
+        dlg.txt_morphine_result.Enabled = False
 
         ' Loads the saved tests for the current visit. The code expects at least one table in the
         ' returned set, since Tables(0) is read without a check.
@@ -49,101 +47,101 @@ Partial Public Class FrmLap
                 ' character for character, spelling included. A slug with no matching checkbox is
                 ' ignored. If two rows share a slug, the later row's result wins.
                 If Slugname = "txt_p_color" Then
-                    btnOrange.txt_p_color.Checked = True
-                    btnOrange.txt_color_result.Text = results
+                    dlg.txt_p_color.Checked = True
+                    dlg.txt_color_result.Text = results
                 End If
                 If Slugname = "txt_p_appearance" Then
-                    btnOrange.txt_p_appearance.Checked = True
-                    btnOrange.txt_appearance_result.Text = results
+                    dlg.txt_p_appearance.Checked = True
+                    dlg.txt_appearance_result.Text = results
                 End If
                 If Slugname = "txt_p_specific_gravity" Then
-                    btnOrange.txt_p_specific_gravity.Checked = True
-                    btnOrange.txt_specific_gravity_result.Text = results
+                    dlg.txt_p_specific_gravity.Checked = True
+                    dlg.txt_specific_gravity_result.Text = results
                 End If
                 If Slugname = "txt_p_ph" Then
-                    btnOrange.txt_p_ph.Checked = True
-                    btnOrange.txt_ph_result.Text = results
+                    dlg.txt_p_ph.Checked = True
+                    dlg.txt_ph_result.Text = results
                 End If
                 If Slugname = "txt_p_protein" Then
-                    btnOrange.txt_p_protein.Checked = True
-                    btnOrange.txt_protein_result.Text = results
+                    dlg.txt_p_protein.Checked = True
+                    dlg.txt_protein_result.Text = results
                 End If
                 If Slugname = "txt_p_sugar" Then
-                    btnOrange.txt_p_sugar.Checked = True
-                    btnOrange.txt_sugar_result.Text = results
+                    dlg.txt_p_sugar.Checked = True
+                    dlg.txt_sugar_result.Text = results
                 End If
                 If Slugname = "txt_p_wbc_hpf" Then
-                    btnOrange.txt_p_wbc_hpf.Checked = True
-                    btnOrange.txt_wbc_hpf_result.Text = results
+                    dlg.txt_p_wbc_hpf.Checked = True
+                    dlg.txt_wbc_hpf_result.Text = results
                 End If
                 If Slugname = "txt_p_rbc_hpf" Then
-                    btnOrange.txt_p_rbc_hpf.Checked = True
-                    btnOrange.txt_rbc_hpf_result.Text = results
+                    dlg.txt_p_rbc_hpf.Checked = True
+                    dlg.txt_rbc_hpf_result.Text = results
                 End If
                 If Slugname = "txt_p_squarmous" Then
-                    btnOrange.txt_p_squarmous.Checked = True
-                    btnOrange.txt_squarmous_result.Text = results
+                    dlg.txt_p_squarmous.Checked = True
+                    dlg.txt_squarmous_result.Text = results
                 End If
                 If Slugname = "txt_p_renal_epithelial" Then
-                    btnOrange.txt_p_renal_epithelial.Checked = True
-                    btnOrange.txt_renal_epithelial_result.Text = results
+                    dlg.txt_p_renal_epithelial.Checked = True
+                    dlg.txt_renal_epithelial_result.Text = results
                 End If
                 If Slugname = "txt_p_bladder_epithelial" Then
-                    btnOrange.txt_p_bladder_epithelial.Checked = True
-                    btnOrange.txt_bladder_epithelial_result.Text = results
+                    dlg.txt_p_bladder_epithelial.Checked = True
+                    dlg.txt_bladder_epithelial_result.Text = results
                 End If
                 If Slugname = "txt_p_mucous" Then
-                    btnOrange.txt_p_mucous.Checked = True
-                    btnOrange.txt_mucous_result.Text = results
+                    dlg.txt_p_mucous.Checked = True
+                    dlg.txt_mucous_result.Text = results
                 End If
                 If Slugname = "txt_p_amoprhus" Then
-                    btnOrange.txt_p_amoprhus.Checked = True
-                    btnOrange.txt_amoprhus_result.Text = results
+                    dlg.txt_p_amoprhus.Checked = True
+                    dlg.txt_amoprhus_result.Text = results
                 End If
                 If Slugname = "txt_p_cast_lpf" Then
-                    btnOrange.txt_p_cast_lpf.Checked = True
-                    btnOrange.txt_cast_lpf_result.Text = results
+                    dlg.txt_p_cast_lpf.Checked = True
+                    dlg.txt_cast_lpf_result.Text = results
                 End If
                 If Slugname = "txt_p_crystal_hpf" Then
-                    btnOrange.txt_p_crystal_hpf.Checked = True
-                    btnOrange.txt_crystal_hpf_result.Text = results
+                    dlg.txt_p_crystal_hpf.Checked = True
+                    dlg.txt_crystal_hpf_result.Text = results
                 End If
                 If Slugname = "txt_p_bacteria" Then
-                    btnOrange.txt_p_bacteria.Checked = True
-                    btnOrange.txt_bacteria_result.Text = results
+                    dlg.txt_p_bacteria.Checked = True
+                    dlg.txt_bacteria_result.Text = results
                 End If
                 If Slugname = "txt_p_fugus_yeast" Then
-                    btnOrange.txt_p_fugus_yeast.Checked = True
-                    btnOrange.txt_fugus_yeast_result.Text = results
+                    dlg.txt_p_fugus_yeast.Checked = True
+                    dlg.txt_fugus_yeast_result.Text = results
                 End If
                 If Slugname = "txt_p_pregnancy_test" Then
-                    btnOrange.txt_p_pregnancy_test.Checked = True
-                    btnOrange.txt_pregnancy_test_result.Text = results
+                    dlg.txt_p_pregnancy_test.Checked = True
+                    dlg.txt_pregnancy_test_result.Text = results
                 End If
                 If Slugname = "txt_p_metamphetamine" Then
-                    btnOrange.txt_p_metamphetamine.Checked = True
-                    btnOrange.txt_metamphetamine_result.Text = results
+                    dlg.txt_p_metamphetamine.Checked = True
+                    dlg.txt_metamphetamine_result.Text = results
                 End If
                 If Slugname = "txt_p_thc" Then
-                    btnOrange.txt_p_thc.Checked = True
-                    btnOrange.txt_thc_result.Text = results
+                    dlg.txt_p_thc.Checked = True
+                    dlg.txt_thc_result.Text = results
                 End If
                 If Slugname = "txt_p_morphine" Then
-                    btnOrange.txt_p_morphine.Checked = True
-                    btnOrange.txt_morphine_result.Text = results
+                    dlg.txt_p_morphine.Checked = True
+                    dlg.txt_morphine_result.Text = results
                 End If
             Next
         End If
         ' Only OK adds rows and recomputes the total. Cancel or close leaves the visit's list
         ' untouched. Tests that came back checked from saved results are passed to AddListItem
         ' again on OK, even if nothing was changed.
-        If btnOrange.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
             ' The checkbox's Name is the lookup key into the treatment list, so renaming a
             ' checkbox in the dialog breaks the lookup for that test.
-            If btnOrange.txt_p_color.Checked Then
+            If dlg.txt_p_color.Checked Then
                 Dim eLap As Clinic.BLL.TreatmentListWithType
-                eLap = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_color.Name)
+                eLap = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_color.Name)
 
                 ' Column order is name, type, price, result, id. Every block below repeats it, and
                 ' any change must be made in all 21 blocks together.
@@ -155,7 +153,7 @@ Partial Public Class FrmLap
                 item.SubItems.Add(eLap.TreatmentListPrice.ToString("#,##0.00"))
                 ' The result is read after the dialog has closed. A form shown with ShowDialog is
                 ' hidden rather than disposed on close, so its controls can still be read here.
-                item.SubItems.Add(btnOrange.txt_color_result.Text)
+                item.SubItems.Add(dlg.txt_color_result.Text)
                 item.SubItems.Add(eLap.TreatmentListId)
                 ' The id is kept both as the last column and in Tag, so either one can identify
                 ' the treatment row.
@@ -164,246 +162,246 @@ Partial Public Class FrmLap
             End If
             ' Each block below repeats the colour block for one test. Rows are added in this fixed
             ' order, not in the order the boxes were ticked.
-            If btnOrange.txt_p_appearance.Checked Then
+            If dlg.txt_p_appearance.Checked Then
                 Dim eLap2 As Clinic.BLL.TreatmentListWithType
-                eLap2 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_appearance.Name)
+                eLap2 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_appearance.Name)
 
                 Dim item2 As New ListViewItem(eLap2.TreatmentListName)
                 item2.SubItems.Add(eLap2.TreatmentTypeName)
                 item2.SubItems.Add(eLap2.TreatmentListPrice.ToString("#,##0.00"))
-                item2.SubItems.Add(btnOrange.txt_appearance_result.Text)
+                item2.SubItems.Add(dlg.txt_appearance_result.Text)
                 item2.SubItems.Add(eLap2.TreatmentListId)
                 item2.Tag = eLap2.TreatmentListId
                 Me.AddListItem(item2)
             End If
             ' Same pattern as above: look up by checkbox name, then add name, type, price, result
             ' and id.
-            If btnOrange.txt_p_specific_gravity.Checked Then
+            If dlg.txt_p_specific_gravity.Checked Then
                 Dim eLap3 As Clinic.BLL.TreatmentListWithType
-                eLap3 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_specific_gravity.Name)
+                eLap3 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_specific_gravity.Name)
 
                 Dim item3 As New ListViewItem(eLap3.TreatmentListName)
                 item3.SubItems.Add(eLap3.TreatmentTypeName)
                 item3.SubItems.Add(eLap3.TreatmentListPrice.ToString("#,##0.00"))
-                item3.SubItems.Add(btnOrange.txt_specific_gravity_result.Text)
+                item3.SubItems.Add(dlg.txt_specific_gravity_result.Text)
                 item3.SubItems.Add(eLap3.TreatmentListId)
                 item3.Tag = eLap3.TreatmentListId
                 Me.AddListItem(item3)
             End If
-            If btnOrange.txt_p_ph.Checked Then
+            If dlg.txt_p_ph.Checked Then
                 Dim eLap4 As Clinic.BLL.TreatmentListWithType
-                eLap4 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_ph.Name)
+                eLap4 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_ph.Name)
 
                 Dim item4 As New ListViewItem(eLap4.TreatmentListName)
                 item4.SubItems.Add(eLap4.TreatmentTypeName)
                 item4.SubItems.Add(eLap4.TreatmentListPrice.ToString("#,##0.00"))
-                item4.SubItems.Add(btnOrange.txt_ph_result.Text)
+                item4.SubItems.Add(dlg.txt_ph_result.Text)
                 item4.SubItems.Add(eLap4.TreatmentListId)
                 item4.Tag = eLap4.TreatmentListId
                 Me.AddListItem(item4)
             End If
-            If btnOrange.txt_p_protein.Checked Then
+            If dlg.txt_p_protein.Checked Then
                 Dim eLap5 As Clinic.BLL.TreatmentListWithType
-                eLap5 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_protein.Name)
+                eLap5 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_protein.Name)
 
                 Dim item5 As New ListViewItem(eLap5.TreatmentListName)
                 item5.SubItems.Add(eLap5.TreatmentTypeName)
                 item5.SubItems.Add(eLap5.TreatmentListPrice.ToString("#,##0.00"))
-                item5.SubItems.Add(btnOrange.txt_protein_result.Text)
+                item5.SubItems.Add(dlg.txt_protein_result.Text)
                 item5.SubItems.Add(eLap5.TreatmentListId)
                 item5.Tag = eLap5.TreatmentListId
                 Me.AddListItem(item5)
             End If
-            If btnOrange.txt_p_sugar.Checked Then
+            If dlg.txt_p_sugar.Checked Then
                 Dim eLap6 As Clinic.BLL.TreatmentListWithType
-                eLap6 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_sugar.Name)
+                eLap6 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_sugar.Name)
 
                 Dim item6 As New ListViewItem(eLap6.TreatmentListName)
                 item6.SubItems.Add(eLap6.TreatmentTypeName)
                 item6.SubItems.Add(eLap6.TreatmentListPrice.ToString("#,##0.00"))
-                item6.SubItems.Add(btnOrange.txt_sugar_result.Text)
+                item6.SubItems.Add(dlg.txt_sugar_result.Text)
                 item6.SubItems.Add(eLap6.TreatmentListId)
                 item6.Tag = eLap6.TreatmentListId
                 Me.AddListItem(item6)
             End If
-            If btnOrange.txt_p_wbc_hpf.Checked Then
+            If dlg.txt_p_wbc_hpf.Checked Then
                 Dim eLap7 As Clinic.BLL.TreatmentListWithType
-                eLap7 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_wbc_hpf.Name)
+                eLap7 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_wbc_hpf.Name)
 
                 Dim item7 As New ListViewItem(eLap7.TreatmentListName)
                 item7.SubItems.Add(eLap7.TreatmentTypeName)
                 item7.SubItems.Add(eLap7.TreatmentListPrice.ToString("#,##0.00"))
-                item7.SubItems.Add(btnOrange.txt_wbc_hpf_result.Text)
+                item7.SubItems.Add(dlg.txt_wbc_hpf_result.Text)
                 item7.SubItems.Add(eLap7.TreatmentListId)
                 item7.Tag = eLap7.TreatmentListId
                 Me.AddListItem(item7)
             End If
-            If btnOrange.txt_p_rbc_hpf.Checked Then
+            If dlg.txt_p_rbc_hpf.Checked Then
                 Dim eLap8 As Clinic.BLL.TreatmentListWithType
-                eLap8 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_rbc_hpf.Name)
+                eLap8 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_rbc_hpf.Name)
 
                 Dim item8 As New ListViewItem(eLap8.TreatmentListName)
                 item8.SubItems.Add(eLap8.TreatmentTypeName)
                 item8.SubItems.Add(eLap8.TreatmentListPrice.ToString("#,##0.00"))
-                item8.SubItems.Add(btnOrange.txt_rbc_hpf_result.Text)
+                item8.SubItems.Add(dlg.txt_rbc_hpf_result.Text)
                 item8.SubItems.Add(eLap8.TreatmentListId)
                 item8.Tag = eLap8.TreatmentListId
                 Me.AddListItem(item8)
             End If
-            If btnOrange.txt_p_squarmous.Checked Then
+            If dlg.txt_p_squarmous.Checked Then
                 Dim eLap9 As Clinic.BLL.TreatmentListWithType
-                eLap9 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_squarmous.Name)
+                eLap9 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_squarmous.Name)
 
                 Dim item9 As New ListViewItem(eLap9.TreatmentListName)
                 item9.SubItems.Add(eLap9.TreatmentTypeName)
                 item9.SubItems.Add(eLap9.TreatmentListPrice.ToString("#,##0.00"))
-                item9.SubItems.Add(btnOrange.txt_squarmous_result.Text)
+                item9.SubItems.Add(dlg.txt_squarmous_result.Text)
                 item9.SubItems.Add(eLap9.TreatmentListId)
                 item9.Tag = eLap9.TreatmentListId
                 Me.AddListItem(item9)
             End If
-            If btnOrange.txt_p_renal_epithelial.Checked Then
+            If dlg.txt_p_renal_epithelial.Checked Then
                 Dim eLap10 As Clinic.BLL.TreatmentListWithType
-                eLap10 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_renal_epithelial.Name)
+                eLap10 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_renal_epithelial.Name)
 
                 Dim item10 As New ListViewItem(eLap10.TreatmentListName)
                 item10.SubItems.Add(eLap10.TreatmentTypeName)
                 item10.SubItems.Add(eLap10.TreatmentListPrice.ToString("#,##0.00"))
-                item10.SubItems.Add(btnOrange.txt_renal_epithelial_result.Text)
+                item10.SubItems.Add(dlg.txt_renal_epithelial_result.Text)
                 item10.SubItems.Add(eLap10.TreatmentListId)
                 item10.Tag = eLap10.TreatmentListId
                 Me.AddListItem(item10)
             End If
-            If btnOrange.txt_p_bladder_epithelial.Checked Then
+            If dlg.txt_p_bladder_epithelial.Checked Then
                 Dim eLap11 As Clinic.BLL.TreatmentListWithType
-                eLap11 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_bladder_epithelial.Name)
+                eLap11 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_bladder_epithelial.Name)
 
                 Dim item11 As New ListViewItem(eLap11.TreatmentListName)
                 item11.SubItems.Add(eLap11.TreatmentTypeName)
                 item11.SubItems.Add(eLap11.TreatmentListPrice.ToString("#,##0.00"))
-                item11.SubItems.Add(btnOrange.txt_bladder_epithelial_result.Text)
+                item11.SubItems.Add(dlg.txt_bladder_epithelial_result.Text)
                 item11.SubItems.Add(eLap11.TreatmentListId)
                 item11.Tag = eLap11.TreatmentListId
                 Me.AddListItem(item11)
             End If
-            If btnOrange.txt_p_mucous.Checked Then
+            If dlg.txt_p_mucous.Checked Then
                 Dim eLap12 As Clinic.BLL.TreatmentListWithType
-                eLap12 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_mucous.Name)
+                eLap12 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_mucous.Name)
 
                 Dim item12 As New ListViewItem(eLap12.TreatmentListName)
                 item12.SubItems.Add(eLap12.TreatmentTypeName)
                 item12.SubItems.Add(eLap12.TreatmentListPrice.ToString("#,##0.00"))
-                item12.SubItems.Add(btnOrange.txt_mucous_result.Text)
+                item12.SubItems.Add(dlg.txt_mucous_result.Text)
                 item12.SubItems.Add(eLap12.TreatmentListId)
                 item12.Tag = eLap12.TreatmentListId
                 Me.AddListItem(item12)
             End If
-            If btnOrange.txt_p_amoprhus.Checked Then
+            If dlg.txt_p_amoprhus.Checked Then
                 Dim eLap13 As Clinic.BLL.TreatmentListWithType
-                eLap13 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_amoprhus.Name)
+                eLap13 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_amoprhus.Name)
 
                 Dim item13 As New ListViewItem(eLap13.TreatmentListName)
                 item13.SubItems.Add(eLap13.TreatmentTypeName)
                 item13.SubItems.Add(eLap13.TreatmentListPrice.ToString("#,##0.00"))
-                item13.SubItems.Add(btnOrange.txt_amoprhus_result.Text)
+                item13.SubItems.Add(dlg.txt_amoprhus_result.Text)
                 item13.SubItems.Add(eLap13.TreatmentListId)
                 item13.Tag = eLap13.TreatmentListId
                 Me.AddListItem(item13)
             End If
-            If btnOrange.txt_p_cast_lpf.Checked Then
+            If dlg.txt_p_cast_lpf.Checked Then
                 Dim eLap14 As Clinic.BLL.TreatmentListWithType
-                eLap14 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_cast_lpf.Name)
+                eLap14 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_cast_lpf.Name)
 
                 Dim item14 As New ListViewItem(eLap14.TreatmentListName)
                 item14.SubItems.Add(eLap14.TreatmentTypeName)
                 item14.SubItems.Add(eLap14.TreatmentListPrice.ToString("#,##0.00"))
-                item14.SubItems.Add(btnOrange.txt_cast_lpf_result.Text)
+                item14.SubItems.Add(dlg.txt_cast_lpf_result.Text)
                 item14.SubItems.Add(eLap14.TreatmentListId)
                 item14.Tag = eLap14.TreatmentListId
                 Me.AddListItem(item14)
             End If
-            If btnOrange.txt_p_crystal_hpf.Checked Then
+            If dlg.txt_p_crystal_hpf.Checked Then
                 Dim eLap15 As Clinic.BLL.TreatmentListWithType
-                eLap15 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_crystal_hpf.Name)
+                eLap15 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_crystal_hpf.Name)
 
                 Dim item15 As New ListViewItem(eLap15.TreatmentListName)
                 item15.SubItems.Add(eLap15.TreatmentTypeName)
                 item15.SubItems.Add(eLap15.TreatmentListPrice.ToString("#,##0.00"))
-                item15.SubItems.Add(btnOrange.txt_crystal_hpf_result.Text)
+                item15.SubItems.Add(dlg.txt_crystal_hpf_result.Text)
                 item15.SubItems.Add(eLap15.TreatmentListId)
                 item15.Tag = eLap15.TreatmentListId
                 Me.AddListItem(item15)
             End If
-            If btnOrange.txt_p_bacteria.Checked Then
+            If dlg.txt_p_bacteria.Checked Then
                 Dim eLap16 As Clinic.BLL.TreatmentListWithType
-                eLap16 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_bacteria.Name)
+                eLap16 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_bacteria.Name)
 
                 Dim item16 As New ListViewItem(eLap16.TreatmentListName)
                 item16.SubItems.Add(eLap16.TreatmentTypeName)
                 item16.SubItems.Add(eLap16.TreatmentListPrice.ToString("#,##0.00"))
-                item16.SubItems.Add(btnOrange.txt_bacteria_result.Text)
+                item16.SubItems.Add(dlg.txt_bacteria_result.Text)
                 item16.SubItems.Add(eLap16.TreatmentListId)
                 item16.Tag = eLap16.TreatmentListId
                 Me.AddListItem(item16)
             End If
-            If btnOrange.txt_p_fugus_yeast.Checked Then
+            If dlg.txt_p_fugus_yeast.Checked Then
                 Dim eLap17 As Clinic.BLL.TreatmentListWithType
-                eLap17 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_fugus_yeast.Name)
+                eLap17 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_fugus_yeast.Name)
 
                 Dim item17 As New ListViewItem(eLap17.TreatmentListName)
                 item17.SubItems.Add(eLap17.TreatmentTypeName)
                 item17.SubItems.Add(eLap17.TreatmentListPrice.ToString("#,##0.00"))
-                item17.SubItems.Add(btnOrange.txt_fugus_yeast_result.Text)
+                item17.SubItems.Add(dlg.txt_fugus_yeast_result.Text)
                 item17.SubItems.Add(eLap17.TreatmentListId)
                 item17.Tag = eLap17.TreatmentListId
                 Me.AddListItem(item17)
             End If
-            If btnOrange.txt_p_pregnancy_test.Checked Then
+            If dlg.txt_p_pregnancy_test.Checked Then
                 Dim eLap18 As Clinic.BLL.TreatmentListWithType
-                eLap18 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_pregnancy_test.Name)
+                eLap18 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_pregnancy_test.Name)
 
                 Dim item18 As New ListViewItem(eLap18.TreatmentListName)
                 item18.SubItems.Add(eLap18.TreatmentTypeName)
                 item18.SubItems.Add(eLap18.TreatmentListPrice.ToString("#,##0.00"))
-                item18.SubItems.Add(btnOrange.txt_pregnancy_test_result.Text)
+                item18.SubItems.Add(dlg.txt_pregnancy_test_result.Text)
                 item18.SubItems.Add(eLap18.TreatmentListId)
                 item18.Tag = eLap18.TreatmentListId
                 Me.AddListItem(item18)
             End If
             ' The drug tests follow the same pattern. Their result boxes are read the same way as
             ' the urine tests.
-            If btnOrange.txt_p_metamphetamine.Checked Then
+            If dlg.txt_p_metamphetamine.Checked Then
                 Dim eLap19 As Clinic.BLL.TreatmentListWithType
-                eLap19 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_metamphetamine.Name)
+                eLap19 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_metamphetamine.Name)
 
                 Dim item19 As New ListViewItem(eLap19.TreatmentListName)
                 item19.SubItems.Add(eLap19.TreatmentTypeName)
                 item19.SubItems.Add(eLap19.TreatmentListPrice.ToString("#,##0.00"))
-                item19.SubItems.Add(btnOrange.txt_metamphetamine_result.Text)
+                item19.SubItems.Add(dlg.txt_metamphetamine_result.Text)
                 item19.SubItems.Add(eLap19.TreatmentListId)
                 item19.Tag = eLap19.TreatmentListId
                 Me.AddListItem(item19)
             End If
-            If btnOrange.txt_p_thc.Checked Then
+            If dlg.txt_p_thc.Checked Then
                 Dim eLap20 As Clinic.BLL.TreatmentListWithType
-                eLap20 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_thc.Name)
+                eLap20 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_thc.Name)
 
                 Dim item20 As New ListViewItem(eLap20.TreatmentListName)
                 item20.SubItems.Add(eLap20.TreatmentTypeName)
                 item20.SubItems.Add(eLap20.TreatmentListPrice.ToString("#,##0.00"))
-                item20.SubItems.Add(btnOrange.txt_thc_result.Text)
+                item20.SubItems.Add(dlg.txt_thc_result.Text)
                 item20.SubItems.Add(eLap20.TreatmentListId)
                 item20.Tag = eLap20.TreatmentListId
                 Me.AddListItem(item20)
             End If
-            If btnOrange.txt_p_morphine.Checked Then
+            If dlg.txt_p_morphine.Checked Then
                 Dim eLap21 As Clinic.BLL.TreatmentListWithType
-                eLap21 = DataAccess.GetTreatmentListWithSlug(btnOrange.txt_p_morphine.Name)
+                eLap21 = DataAccess.GetTreatmentListWithSlug(dlg.txt_p_morphine.Name)
 
                 Dim item21 As New ListViewItem(eLap21.TreatmentListName)
                 item21.SubItems.Add(eLap21.TreatmentTypeName)
                 item21.SubItems.Add(eLap21.TreatmentListPrice.ToString("#,##0.00"))
-                item21.SubItems.Add(btnOrange.txt_morphine_result.Text)
+                item21.SubItems.Add(dlg.txt_morphine_result.Text)
                 item21.SubItems.Add(eLap21.TreatmentListId)
                 item21.Tag = eLap21.TreatmentListId
                 Me.AddListItem(item21)

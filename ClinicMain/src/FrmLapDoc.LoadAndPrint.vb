@@ -90,10 +90,10 @@ Partial Public Class FrmLapDoc
     Private Sub InitComboBox()
         Dim UserDs As DataSet = DataAccess.GetUserDs()
 
-        Dim r As DataRow = UserDs.Tables(0).NewRow()
-        r.Item(0) = 0
-        r.Item(1) = 0
-        UserDs.Tables(0).Rows.InsertAt(r, 0)
+        Dim drBlank As DataRow = UserDs.Tables(0).NewRow()
+        drBlank.Item(0) = 0
+        drBlank.Item(1) = 0
+        UserDs.Tables(0).Rows.InsertAt(drBlank, 0)
     End Sub
 
     Private Sub btnCancel_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

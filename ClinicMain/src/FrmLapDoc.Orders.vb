@@ -266,11 +266,11 @@ Partial Public Class FrmLapDoc
                     Dim ResultTotal As String = String.Empty
                     For Each item As ListViewItem In LstItem.Items
                         Dim ResultStatus As String = item.SubItems(3).Text
-                        Dim ResultDesc As String = item.SubItems(4).Text
+                        Dim treatmentListId As String = item.SubItems(4).Text
                         ' Column 4 holds the TreatmentListId as text. CType throws
                         ' InvalidCastException if it is empty or not numeric, after the delete
                         ' above has already run.
-                        objTreatmentNew.TreatmentListId = CType(ResultDesc, Integer)
+                        objTreatmentNew.TreatmentListId = CType(treatmentListId, Integer)
                         objTreatmentNew.TreatmentId = m_nCurrentTreatmentId
                         objTreatmentNew.Result = ResultStatus
                         strID = DataAccess.AddTreatmentDetail(objTreatmentNew)
@@ -315,8 +315,8 @@ Partial Public Class FrmLapDoc
                     Dim ResultTotal As String = String.Empty
                     For Each item As ListViewItem In LstItem.Items
                         Dim ResultStatus As String = item.SubItems(3).Text
-                        Dim ResultDesc As String = item.SubItems(4).Text
-                        objTreatmentNew.TreatmentListId = CType(ResultDesc, Integer)
+                        Dim treatmentListId As String = item.SubItems(4).Text
+                        objTreatmentNew.TreatmentListId = CType(treatmentListId, Integer)
                         objTreatmentNew.TreatmentId = m_nCurrentTreatmentId
                         objTreatmentNew.Result = ResultStatus
                         strID = DataAccess.AddTreatmentDetail(objTreatmentNew)
@@ -351,8 +351,8 @@ Partial Public Class FrmLapDoc
                 Dim ResultTotal As String = String.Empty
                 For Each item As ListViewItem In LstItem.Items
                     Dim ResultStatus As String = item.SubItems(3).Text
-                    Dim ResultDesc As String = item.SubItems(4).Text
-                    objTreatmentNew.TreatmentListId = CType(ResultDesc, Integer)
+                    Dim treatmentListId As String = item.SubItems(4).Text
+                    objTreatmentNew.TreatmentListId = CType(treatmentListId, Integer)
                     objTreatmentNew.TreatmentId = m_nCurrentTreatmentId
                     objTreatmentNew.Result = ResultStatus
                     strID = DataAccess.AddTreatmentDetail(objTreatmentNew)
@@ -401,8 +401,8 @@ Partial Public Class FrmLapDoc
             Dim objTreatmentNew As TreatmentDetail = New TreatmentDetail()
             For Each item As ListViewItem In ListViewStatusAppItem.Items
                 Dim ResultStatus As String = item.SubItems(3).Text
-                Dim ResultDesc As String = item.SubItems(4).Text
-                objTreatmentNew.TreatmentListId = CType(ResultDesc, Integer)
+                Dim treatmentListId As String = item.SubItems(4).Text
+                objTreatmentNew.TreatmentListId = CType(treatmentListId, Integer)
                 objTreatmentNew.TreatmentId = m_nCurrentTreatmentIdWithApp
                 objTreatmentNew.Result = ResultStatus
                 DataAccess.AddTreatmentDetail(objTreatmentNew)
@@ -441,8 +441,8 @@ Partial Public Class FrmLapDoc
         ' Each new detail id is appended with a trailing comma, e.g. ids 12 and 13 give "12,13,".
         For Each item As ListViewItem In LstItem.Items
             Dim ResultStatus As String = item.SubItems(3).Text
-            Dim ResultDesc As String = item.SubItems(4).Text
-            objTreatmentDetail.TreatmentListId = CType(ResultDesc, Integer)
+            Dim treatmentListId As String = item.SubItems(4).Text
+            objTreatmentDetail.TreatmentListId = CType(treatmentListId, Integer)
             objTreatmentDetail.TreatmentId = m_nCurrentTreatmentId
             objTreatmentDetail.Result = ResultStatus
             Dim strID As String = DataAccess.AddTreatmentDetail(objTreatmentDetail)

@@ -362,10 +362,10 @@ Public Class FrmPatient
             ShowItemInListItem(ds.Tables(0).Rows(i))
         Next
 
-        Dim ds1 As DataSet = DataAccess.GetTreatsByTreatmentId(nTreatmentId)
+        Dim dsTreatment As DataSet = DataAccess.GetTreatsByTreatmentId(nTreatmentId)
         Dim dr As DataRow
-        dr = ds1.Tables(0).Rows(0)
-        If Not IsNothing(ds1) Then
+        dr = dsTreatment.Tables(0).Rows(0)
+        If Not IsNothing(dsTreatment) Then
 
         Else
             ClearData()

@@ -61,11 +61,11 @@ Public Class FrmResult
     Private Sub AddDataToListView(ByVal dr As DataRow)
         Dim FirstName As String = DataManager.ConvertToString(dr("FirstName"), "")
         Dim LastName As String = DataManager.ConvertToString(dr("LastName").ToString, "")
-        Dim txt As String = FirstName & " " & LastName
+        Dim sFullName As String = FirstName & " " & LastName
         ' The row number is 1-based and counts the rows already in the list, so the first row is
         ' 1, the second 2, and so on.
         Dim ltvItem As New ListViewItem((LstPatient.Items.Count + 1).ToString)
-        ltvItem.SubItems.Add(txt)
+        ltvItem.SubItems.Add(sFullName)
         ' The Tag holds PatientId. LstPatient_SelectedIndexChanged reads it back as an Integer, so
         ' the column must hold a whole number.
         ltvItem.Tag = dr("PatientId")
@@ -273,19 +273,19 @@ Public Class FrmResult
 
         End If
 
-        Dim str As String
-        Dim str_rs As String
+        Dim sSlug As String
+        Dim sResult As String
         ' One pass per result row. An empty table skips the loop.
         For i As Integer = 0 To dsb.Tables(0).Rows.Count - 1
 
             ' Slug_name must equal a text object name prefix on rptResultBlue. The tick field is
             ' that name plus "_chk" and the result field is that name plus "_rs". Adding a test
             ' needs a new branch here and both objects on the report.
-            str = dsb.Tables(0).Rows(i)("Slug_name").ToString
-            str_rs = dsb.Tables(0).Rows(i)("Results").ToString
+            sSlug = dsb.Tables(0).Rows(i)("Slug_name").ToString
+            sResult = dsb.Tables(0).Rows(i)("Results").ToString
             ' The comparison is an exact string match. A slug not listed here is skipped without
             ' error. If two rows carry the same slug, the later row's result is the one shown.
-            If str = "txt_p_glucose" Then
+            If sSlug = "txt_p_glucose" Then
                 Dim txt_p_glucose_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_glucose_chk = rpt.Section2.ReportObjects("txt_p_glucose_chk")
                 ' "/" is the tick mark on the printed sheet.
@@ -293,183 +293,183 @@ Public Class FrmResult
 
                 Dim txt_p_glucose_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_glucose_rs = rpt.Section2.ReportObjects("txt_p_glucose_rs")
-                txt_p_glucose_rs.Text = str_rs
-            ElseIf str = "txt_p_hba1c" Then
+                txt_p_glucose_rs.Text = sResult
+            ElseIf sSlug = "txt_p_hba1c" Then
                 Dim txt_p_hba1c_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hba1c_chk = rpt.Section2.ReportObjects("txt_p_hba1c_chk")
                 txt_p_hba1c_chk.Text = "/"
 
                 Dim txt_p_hba1c_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hba1c_rs = rpt.Section2.ReportObjects("txt_p_hba1c_rs")
-                txt_p_hba1c_rs.Text = str_rs
-            ElseIf str = "txt_p_cholesterol" Then
+                txt_p_hba1c_rs.Text = sResult
+            ElseIf sSlug = "txt_p_cholesterol" Then
                 Dim txt_p_cholesterol_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_cholesterol_chk = rpt.Section2.ReportObjects("txt_p_cholesterol_chk")
                 txt_p_cholesterol_chk.Text = "/"
 
                 Dim txt_p_cholesterol_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_cholesterol_rs = rpt.Section2.ReportObjects("txt_p_cholesterol_rs")
-                txt_p_cholesterol_rs.Text = str_rs
-            ElseIf str = "txt_p_triglyceride" Then
+                txt_p_cholesterol_rs.Text = sResult
+            ElseIf sSlug = "txt_p_triglyceride" Then
                 Dim txt_p_triglyceride_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_triglyceride_chk = rpt.Section2.ReportObjects("txt_p_triglyceride_chk")
                 txt_p_triglyceride_chk.Text = "/"
 
                 Dim txt_p_triglyceride_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_triglyceride_rs = rpt.Section2.ReportObjects("txt_p_triglyceride_rs")
-                txt_p_triglyceride_rs.Text = str_rs
-            ElseIf str = "txt_p_hdl" Then
+                txt_p_triglyceride_rs.Text = sResult
+            ElseIf sSlug = "txt_p_hdl" Then
                 Dim txt_p_hdl_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hdl_chk = rpt.Section2.ReportObjects("txt_p_hdl_chk")
                 txt_p_hdl_chk.Text = "/"
 
                 Dim txt_p_hdl_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hdl_rs = rpt.Section2.ReportObjects("txt_p_hdl_rs")
-                txt_p_hdl_rs.Text = str_rs
-            ElseIf str = "txt_p_ldl" Then
+                txt_p_hdl_rs.Text = sResult
+            ElseIf sSlug = "txt_p_ldl" Then
                 Dim txt_p_ldl_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ldl_chk = rpt.Section2.ReportObjects("txt_p_ldl_chk")
                 txt_p_ldl_chk.Text = "/"
 
                 Dim txt_p_ldl_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ldl_rs = rpt.Section2.ReportObjects("txt_p_ldl_rs")
-                txt_p_ldl_rs.Text = str_rs
-            ElseIf str = "txt_p_bun" Then
+                txt_p_ldl_rs.Text = sResult
+            ElseIf sSlug = "txt_p_bun" Then
                 Dim txt_p_bun_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_bun_chk = rpt.Section2.ReportObjects("txt_p_bun_chk")
                 txt_p_bun_chk.Text = "/"
 
                 Dim txt_p_bun_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_bun_rs = rpt.Section2.ReportObjects("txt_p_bun_rs")
-                txt_p_bun_rs.Text = str_rs
-            ElseIf str = "txt_p_creatimine" Then
+                txt_p_bun_rs.Text = sResult
+            ElseIf sSlug = "txt_p_creatimine" Then
                 Dim txt_p_creatimine_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_creatimine_chk = rpt.Section2.ReportObjects("txt_p_creatimine_chk")
                 txt_p_creatimine_chk.Text = "/"
 
                 Dim txt_p_creatimine_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_creatimine_rs = rpt.Section2.ReportObjects("txt_p_creatimine_rs")
-                txt_p_creatimine_rs.Text = str_rs
-            ElseIf str = "txt_p_uric_acid" Then
+                txt_p_creatimine_rs.Text = sResult
+            ElseIf sSlug = "txt_p_uric_acid" Then
                 Dim txt_p_uric_acid_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_uric_acid_chk = rpt.Section2.ReportObjects("txt_p_uric_acid_chk")
                 txt_p_uric_acid_chk.Text = "/"
 
                 Dim txt_p_uric_acid_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_uric_acid_rs = rpt.Section2.ReportObjects("txt_p_uric_acid_rs")
-                txt_p_uric_acid_rs.Text = str_rs
-            ElseIf str = "txt_p_bp" Then
+                txt_p_uric_acid_rs.Text = sResult
+            ElseIf sSlug = "txt_p_bp" Then
                 Dim txt_p_bp_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_bp_chk = rpt.Section2.ReportObjects("txt_p_bp_chk")
                 txt_p_bp_chk.Text = "/"
 
                 Dim txt_p_bp_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_bp_rs = rpt.Section2.ReportObjects("txt_p_bp_rs")
-                txt_p_bp_rs.Text = str_rs
-            ElseIf str = "txt_p_total_protein" Then
+                txt_p_bp_rs.Text = sResult
+            ElseIf sSlug = "txt_p_total_protein" Then
                 Dim txt_p_total_protein_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_total_protein_chk = rpt.Section2.ReportObjects("txt_p_total_protein_chk")
                 txt_p_total_protein_chk.Text = "/"
 
                 Dim txt_p_total_protein_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_total_protein_rs = rpt.Section2.ReportObjects("txt_p_total_protein_rs")
-                txt_p_total_protein_rs.Text = str_rs
-            ElseIf str = "txt_p_albumin" Then
+                txt_p_total_protein_rs.Text = sResult
+            ElseIf sSlug = "txt_p_albumin" Then
                 Dim txt_p_albumin_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_albumin_chk = rpt.Section2.ReportObjects("txt_p_albumin_chk")
                 txt_p_albumin_chk.Text = "/"
 
                 Dim txt_p_albumin_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_albumin_rs = rpt.Section2.ReportObjects("txt_p_albumin_rs")
-                txt_p_albumin_rs.Text = str_rs
-            ElseIf str = "txt_p_globlin" Then
+                txt_p_albumin_rs.Text = sResult
+            ElseIf sSlug = "txt_p_globlin" Then
                 Dim txt_p_globlin_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_globlin_chk = rpt.Section2.ReportObjects("txt_p_globlin_chk")
                 txt_p_globlin_chk.Text = "/"
 
                 Dim txt_p_globlin_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_globlin_rs = rpt.Section2.ReportObjects("txt_p_globlin_rs")
-                txt_p_globlin_rs.Text = str_rs
-            ElseIf str = "txt_p_total_billrubin" Then
+                txt_p_globlin_rs.Text = sResult
+            ElseIf sSlug = "txt_p_total_billrubin" Then
                 Dim txt_p_total_billrubin_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_total_billrubin_chk = rpt.Section2.ReportObjects("txt_p_total_billrubin_chk")
                 txt_p_total_billrubin_chk.Text = "/"
 
                 Dim txt_p_total_billrubin_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_total_billrubin_rs = rpt.Section2.ReportObjects("txt_p_total_billrubin_rs")
-                txt_p_total_billrubin_rs.Text = str_rs
-            ElseIf str = "txt_p_direct_billinubin" Then
+                txt_p_total_billrubin_rs.Text = sResult
+            ElseIf sSlug = "txt_p_direct_billinubin" Then
                 Dim txt_p_direct_billinubin_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_direct_billinubin_chk = rpt.Section2.ReportObjects("txt_p_direct_billinubin_chk")
                 txt_p_direct_billinubin_chk.Text = "/"
 
                 Dim txt_p_direct_billinubin_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_direct_billinubin_rs = rpt.Section2.ReportObjects("txt_p_direct_billinubin_rs")
-                txt_p_direct_billinubin_rs.Text = str_rs
-            ElseIf str = "txt_p_sgot" Then
+                txt_p_direct_billinubin_rs.Text = sResult
+            ElseIf sSlug = "txt_p_sgot" Then
                 Dim txt_p_sgot_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_sgot_chk = rpt.Section2.ReportObjects("txt_p_sgot_chk")
                 txt_p_sgot_chk.Text = "/"
 
                 Dim txt_p_sgot_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_sgot_rs = rpt.Section2.ReportObjects("txt_p_sgot_rs")
-                txt_p_sgot_rs.Text = str_rs
-            ElseIf str = "txt_p_sgpt" Then
+                txt_p_sgot_rs.Text = sResult
+            ElseIf sSlug = "txt_p_sgpt" Then
                 Dim txt_p_sgpt_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_sgpt_chk = rpt.Section2.ReportObjects("txt_p_sgpt_chk")
                 txt_p_sgpt_chk.Text = "/"
 
                 Dim txt_p_sgpt_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_sgpt_rs = rpt.Section2.ReportObjects("txt_p_sgpt_rs")
-                txt_p_sgpt_rs.Text = str_rs
-            ElseIf str = "txt_p_alkaline_phos" Then
+                txt_p_sgpt_rs.Text = sResult
+            ElseIf sSlug = "txt_p_alkaline_phos" Then
                 Dim txt_p_alkaline_phos_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_alkaline_phos_chk = rpt.Section2.ReportObjects("txt_p_alkaline_phos_chk")
                 txt_p_alkaline_phos_chk.Text = "/"
 
                 Dim txt_p_alkaline_phos_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_alkaline_phos_rs = rpt.Section2.ReportObjects("txt_p_alkaline_phos_rs")
-                txt_p_alkaline_phos_rs.Text = str_rs
-            ElseIf str = "txt_p_sodium" Then
+                txt_p_alkaline_phos_rs.Text = sResult
+            ElseIf sSlug = "txt_p_sodium" Then
                 Dim txt_p_sodium_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_sodium_chk = rpt.Section2.ReportObjects("txt_p_sodium_chk")
                 txt_p_sodium_chk.Text = "/"
 
                 Dim txt_p_sodium_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_sodium_rs = rpt.Section2.ReportObjects("txt_p_sodium_rs")
-                txt_p_sodium_rs.Text = str_rs
-            ElseIf str = "txt_p_potassium" Then
+                txt_p_sodium_rs.Text = sResult
+            ElseIf sSlug = "txt_p_potassium" Then
                 Dim txt_p_potassium_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_potassium_chk = rpt.Section2.ReportObjects("txt_p_potassium_chk")
                 txt_p_potassium_chk.Text = "/"
 
                 Dim txt_p_potassium_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_potassium_rs = rpt.Section2.ReportObjects("txt_p_potassium_rs")
-                txt_p_potassium_rs.Text = str_rs
-            ElseIf str = "txt_p_chloride" Then
+                txt_p_potassium_rs.Text = sResult
+            ElseIf sSlug = "txt_p_chloride" Then
                 Dim txt_p_chloride_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_chloride_chk = rpt.Section2.ReportObjects("txt_p_chloride_chk")
                 txt_p_chloride_chk.Text = "/"
 
                 Dim txt_p_chloride_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_chloride_rs = rpt.Section2.ReportObjects("txt_p_chloride_rs")
-                txt_p_chloride_rs.Text = str_rs
-            ElseIf str = "txt_p_tco2" Then
+                txt_p_chloride_rs.Text = sResult
+            ElseIf sSlug = "txt_p_tco2" Then
                 Dim txt_p_tco2_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_tco2_chk = rpt.Section2.ReportObjects("txt_p_tco2_chk")
                 txt_p_tco2_chk.Text = "/"
 
                 Dim txt_p_tco2_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_tco2_rs = rpt.Section2.ReportObjects("txt_p_tco2_rs")
-                txt_p_tco2_rs.Text = str_rs
-            ElseIf str = "txt_p_cpk" Then
+                txt_p_tco2_rs.Text = sResult
+            ElseIf sSlug = "txt_p_cpk" Then
                 Dim txt_p_cpk_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_cpk_chk = rpt.Section2.ReportObjects("txt_p_cpk_chk")
                 txt_p_cpk_chk.Text = "/"
 
                 Dim txt_p_cpk_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_cpk_rs = rpt.Section2.ReportObjects("txt_p_cpk_rs")
-                txt_p_cpk_rs.Text = str_rs
+                txt_p_cpk_rs.Text = sResult
             End If
 
         Next
@@ -515,18 +515,18 @@ Public Class FrmResult
 
         End If
 
-        Dim str As String
-        Dim str_rs As String
+        Dim sSlug As String
+        Dim sResult As String
 
         ' One pass per result row. An empty table skips the loop.
         For i As Integer = 0 To dsg.Tables(0).Rows.Count - 1
 
-            str = dsg.Tables(0).Rows(i)("Slug_name").ToString
-            str_rs = dsg.Tables(0).Rows(i)("Results").ToString
+            sSlug = dsg.Tables(0).Rows(i)("Slug_name").ToString
+            sResult = dsg.Tables(0).Rows(i)("Results").ToString
 
             ' These are separate Ifs rather than ElseIf. Each slug can equal only one name, so at
             ' most one branch runs per row. A repeated slug lets the later row win.
-            If str = "txt_p_vdrl_rpr" Then
+            If sSlug = "txt_p_vdrl_rpr" Then
                 Dim txt_p_vdrl_rpr_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_vdrl_rpr_chk = rpt.Section2.ReportObjects("txt_p_vdrl_rpr_chk")
                 ' "/" is the tick mark. The "_rs" object beside it takes the result text.
@@ -534,188 +534,188 @@ Public Class FrmResult
 
                 Dim txt_p_vdrl_rpr_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_vdrl_rpr_rs = rpt.Section2.ReportObjects("txt_p_vdrl_rpr_rs")
-                txt_p_vdrl_rpr_rs.Text = str_rs
+                txt_p_vdrl_rpr_rs.Text = sResult
             End If
 
-            If str = "txt_p_syphilis" Then
+            If sSlug = "txt_p_syphilis" Then
                 Dim txt_p_syphilis_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_syphilis_chk = rpt.Section2.ReportObjects("txt_p_syphilis_chk")
                 txt_p_syphilis_chk.Text = "/"
 
                 Dim txt_p_syphilis_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_syphilis_rs = rpt.Section2.ReportObjects("txt_p_syphilis_rs")
-                txt_p_syphilis_rs.Text = str_rs
+                txt_p_syphilis_rs.Text = sResult
             End If
-            If str = "txt_p_anti_hiv" Then
+            If sSlug = "txt_p_anti_hiv" Then
                 Dim txt_p_anti_hiv_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_anti_hiv_chk = rpt.Section2.ReportObjects("txt_p_anti_hiv_chk")
                 txt_p_anti_hiv_chk.Text = "/"
 
                 Dim txt_p_anti_hiv_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_anti_hiv_rs = rpt.Section2.ReportObjects("txt_p_anti_hiv_rs")
-                txt_p_anti_hiv_rs.Text = str_rs
+                txt_p_anti_hiv_rs.Text = sResult
             End If
-            If str = "txt_p_hbs_ag" Then
+            If sSlug = "txt_p_hbs_ag" Then
                 Dim txt_p_hbs_ag_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hbs_ag_chk = rpt.Section2.ReportObjects("txt_p_hbs_ag_chk")
                 txt_p_hbs_ag_chk.Text = "/"
 
                 Dim txt_p_hbs_ag_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hbs_ag_rs = rpt.Section2.ReportObjects("txt_p_hbs_ag_rs")
-                txt_p_hbs_ag_rs.Text = str_rs
+                txt_p_hbs_ag_rs.Text = sResult
             End If
-            If str = "txt_p_hbs_ab" Then
+            If sSlug = "txt_p_hbs_ab" Then
                 Dim txt_p_hbs_ab_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hbs_ab_chk = rpt.Section2.ReportObjects("txt_p_hbs_ab_chk")
                 txt_p_hbs_ab_chk.Text = "/"
 
                 Dim txt_p_hbs_ab_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hbs_ab_rs = rpt.Section2.ReportObjects("txt_p_hbs_ab_rs")
-                txt_p_hbs_ab_rs.Text = str_rs
+                txt_p_hbs_ab_rs.Text = sResult
             End If
-            If str = "txt_p_hbc_ab" Then
+            If sSlug = "txt_p_hbc_ab" Then
                 Dim txt_p_hbc_ab_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hbc_ab_chk = rpt.Section2.ReportObjects("txt_p_hbc_ab_chk")
                 txt_p_hbc_ab_chk.Text = "/"
 
                 Dim txt_p_hbc_ab_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hbc_ab_rs = rpt.Section2.ReportObjects("txt_p_hbc_ab_rs")
-                txt_p_hbc_ab_rs.Text = str_rs
+                txt_p_hbc_ab_rs.Text = sResult
             End If
-            If str = "txt_p_hbe_ag" Then
+            If sSlug = "txt_p_hbe_ag" Then
                 Dim txt_p_hbe_ag_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hbe_ag_chk = rpt.Section2.ReportObjects("txt_p_hbe_ag_chk")
                 txt_p_hbe_ag_chk.Text = "/"
 
                 Dim txt_p_hbe_ag_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hbe_ag_rs = rpt.Section2.ReportObjects("txt_p_hbe_ag_rs")
-                txt_p_hbe_ag_rs.Text = str_rs
+                txt_p_hbe_ag_rs.Text = sResult
             End If
-            If str = "txt_p_hbe_ab" Then
+            If sSlug = "txt_p_hbe_ab" Then
                 Dim txt_p_hbe_ab_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hbe_ab_chk = rpt.Section2.ReportObjects("txt_p_hbe_ab_chk")
                 txt_p_hbe_ab_chk.Text = "/"
 
                 Dim txt_p_hbe_ab_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hbe_ab_rs = rpt.Section2.ReportObjects("txt_p_hbe_ab_rs")
-                txt_p_hbe_ab_rs.Text = str_rs
+                txt_p_hbe_ab_rs.Text = sResult
             End If
-            If str = "txt_p_hav_ab" Then
+            If sSlug = "txt_p_hav_ab" Then
                 Dim txt_p_hav_ab_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hav_ab_chk = rpt.Section2.ReportObjects("txt_p_hav_ab_chk")
                 txt_p_hav_ab_chk.Text = "/"
 
                 Dim txt_p_hav_ab_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hav_ab_rs = rpt.Section2.ReportObjects("txt_p_hav_ab_rs")
-                txt_p_hav_ab_rs.Text = str_rs
+                txt_p_hav_ab_rs.Text = sResult
             End If
-            If str = "txt_p_hcv_ab" Then
+            If sSlug = "txt_p_hcv_ab" Then
                 Dim txt_p_hcv_ab_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hcv_ab_chk = rpt.Section2.ReportObjects("txt_p_hcv_ab_chk")
                 txt_p_hcv_ab_chk.Text = "/"
 
                 Dim txt_p_hcv_ab_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hcv_ab_rs = rpt.Section2.ReportObjects("txt_p_hcv_ab_rs")
-                txt_p_hcv_ab_rs.Text = str_rs
+                txt_p_hcv_ab_rs.Text = sResult
             End If
-            If str = "txt_p_rhumatoid_factor" Then
+            If sSlug = "txt_p_rhumatoid_factor" Then
                 Dim txt_p_rhumatoid_factor_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rhumatoid_factor_chk = rpt.Section2.ReportObjects("txt_p_rhumatoid_factor_chk")
                 txt_p_rhumatoid_factor_chk.Text = "/"
 
                 Dim txt_p_rhumatoid_factor_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rhumatoid_factor_rs = rpt.Section2.ReportObjects("txt_p_rhumatoid_factor_rs")
-                txt_p_rhumatoid_factor_rs.Text = str_rs
+                txt_p_rhumatoid_factor_rs.Text = sResult
             End If
-            If str = "txt_p_ca_125" Then
+            If sSlug = "txt_p_ca_125" Then
                 Dim txt_p_ca_125_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ca_125_chk = rpt.Section2.ReportObjects("txt_p_ca_125_chk")
                 txt_p_ca_125_chk.Text = "/"
 
                 Dim txt_p_ca_125_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ca_125_rs = rpt.Section2.ReportObjects("txt_p_ca_125_rs")
-                txt_p_ca_125_rs.Text = str_rs
+                txt_p_ca_125_rs.Text = sResult
             End If
-            If str = "txt_p_t3" Then
+            If sSlug = "txt_p_t3" Then
                 Dim txt_p_t3_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_t3_chk = rpt.Section2.ReportObjects("txt_p_t3_chk")
                 txt_p_t3_chk.Text = "/"
 
                 Dim txt_p_t3_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_t3_rs = rpt.Section2.ReportObjects("txt_p_t3_rs")
-                txt_p_t3_rs.Text = str_rs
+                txt_p_t3_rs.Text = sResult
             End If
-            If str = "txt_p_t4" Then
+            If sSlug = "txt_p_t4" Then
                 Dim txt_p_t4_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_t4_chk = rpt.Section2.ReportObjects("txt_p_t4_chk")
                 txt_p_t4_chk.Text = "/"
 
                 Dim txt_p_t4_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_t4_rs = rpt.Section2.ReportObjects("txt_p_t4_rs")
-                txt_p_t4_rs.Text = str_rs
+                txt_p_t4_rs.Text = sResult
             End If
-            If str = "txt_p_ft3" Then
+            If sSlug = "txt_p_ft3" Then
                 Dim txt_p_ft3_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ft3_chk = rpt.Section2.ReportObjects("txt_p_ft3_chk")
                 txt_p_ft3_chk.Text = "/"
 
                 Dim txt_p_ft3_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ft3_rs = rpt.Section2.ReportObjects("txt_p_ft3_rs")
-                txt_p_ft3_rs.Text = str_rs
+                txt_p_ft3_rs.Text = sResult
             End If
-            If str = "txt_p_ft4" Then
+            If sSlug = "txt_p_ft4" Then
                 Dim txt_p_ft4_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ft4_chk = rpt.Section2.ReportObjects("txt_p_ft4_chk")
                 txt_p_ft4_chk.Text = "/"
 
                 Dim txt_p_ft4_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ft4_rs = rpt.Section2.ReportObjects("txt_p_ft4_rs")
-                txt_p_ft4_rs.Text = str_rs
+                txt_p_ft4_rs.Text = sResult
             End If
-            If str = "txt_p_tsh" Then
+            If sSlug = "txt_p_tsh" Then
                 Dim txt_p_tsh_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_tsh_chk = rpt.Section2.ReportObjects("txt_p_tsh_chk")
                 txt_p_tsh_chk.Text = "/"
 
                 Dim txt_p_tsh_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_tsh_rs = rpt.Section2.ReportObjects("txt_p_tsh_rs")
-                txt_p_tsh_rs.Text = str_rs
+                txt_p_tsh_rs.Text = sResult
             End If
-            If str = "txt_p_afp" Then
+            If sSlug = "txt_p_afp" Then
                 Dim txt_p_afp_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_afp_chk = rpt.Section2.ReportObjects("txt_p_afp_chk")
                 txt_p_afp_chk.Text = "/"
 
                 Dim txt_p_afp_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_afp_rs = rpt.Section2.ReportObjects("txt_p_afp_rs")
-                txt_p_afp_rs.Text = str_rs
+                txt_p_afp_rs.Text = sResult
             End If
-            If str = "txt_p_cea" Then
+            If sSlug = "txt_p_cea" Then
                 Dim txt_p_cea_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_cea_chk = rpt.Section2.ReportObjects("txt_p_cea_chk")
                 txt_p_cea_chk.Text = "/"
 
                 Dim txt_p_cea_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_cea_rs = rpt.Section2.ReportObjects("txt_p_cea_rs")
-                txt_p_cea_rs.Text = str_rs
+                txt_p_cea_rs.Text = sResult
             End If
-            If str = "txt_p_psa" Then
+            If sSlug = "txt_p_psa" Then
                 Dim txt_p_psa_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_psa_chk = rpt.Section2.ReportObjects("txt_p_psa_chk")
                 txt_p_psa_chk.Text = "/"
 
                 Dim txt_p_psa_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_psa_rs = rpt.Section2.ReportObjects("txt_p_psa_rs")
-                txt_p_psa_rs.Text = str_rs
+                txt_p_psa_rs.Text = sResult
             End If
-            If str = "txt_p_gamma_gt" Then
+            If sSlug = "txt_p_gamma_gt" Then
                 Dim txt_p_gamma_gt_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_gamma_gt_chk = rpt.Section2.ReportObjects("txt_p_gamma_gt_chk")
                 txt_p_gamma_gt_chk.Text = "/"
 
                 Dim txt_p_gamma_gt_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_gamma_gt_rs = rpt.Section2.ReportObjects("txt_p_gamma_gt_rs")
-                txt_p_gamma_gt_rs.Text = str_rs
+                txt_p_gamma_gt_rs.Text = sResult
             End If
         Next
 
@@ -759,210 +759,210 @@ Public Class FrmResult
 
         End If
 
-        Dim str As String
-        Dim str_rs As String
+        Dim sSlug As String
+        Dim sResult As String
 
         ' One pass per result row. Slugs not listed below are skipped, and a repeated slug lets
         ' the later row win.
         For i As Integer = 0 To dso.Tables(0).Rows.Count - 1
 
-            str = dso.Tables(0).Rows(i)("Slug_name").ToString
-            str_rs = dso.Tables(0).Rows(i)("Results").ToString
+            sSlug = dso.Tables(0).Rows(i)("Slug_name").ToString
+            sResult = dso.Tables(0).Rows(i)("Results").ToString
 
             ' The slug must equal the report object name prefix; "_chk" and "_rs" are appended for
             ' the two fields.
-            If str = "txt_p_color" Then
+            If sSlug = "txt_p_color" Then
                 Dim txt_p_color_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_color_chk = rpt.Section2.ReportObjects("txt_p_color_chk")
                 txt_p_color_chk.Text = "/"
 
                 Dim txt_p_color_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_color_rs = rpt.Section2.ReportObjects("txt_p_color_rs")
-                txt_p_color_rs.Text = str_rs
+                txt_p_color_rs.Text = sResult
             End If
-            If str = "txt_p_appearance" Then
+            If sSlug = "txt_p_appearance" Then
                 Dim txt_p_appearance_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_appearance_chk = rpt.Section2.ReportObjects("txt_p_appearance_chk")
                 txt_p_appearance_chk.Text = "/"
 
                 Dim txt_p_appearance_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_appearance_rs = rpt.Section2.ReportObjects("txt_p_appearance_rs")
-                txt_p_appearance_rs.Text = str_rs
+                txt_p_appearance_rs.Text = sResult
             End If
-            If str = "txt_p_specific_gravity" Then
+            If sSlug = "txt_p_specific_gravity" Then
                 Dim txt_p_specific_gravity_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_specific_gravity_chk = rpt.Section2.ReportObjects("txt_p_specific_gravity_chk")
                 txt_p_specific_gravity_chk.Text = "/"
 
                 Dim txt_p_specific_gravity_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_specific_gravity_rs = rpt.Section2.ReportObjects("txt_p_specific_gravity_rs")
-                txt_p_specific_gravity_rs.Text = str_rs
+                txt_p_specific_gravity_rs.Text = sResult
             End If
-            If str = "txt_p_ph" Then
+            If sSlug = "txt_p_ph" Then
                 Dim txt_p_ph_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ph_chk = rpt.Section2.ReportObjects("txt_p_ph_chk")
                 txt_p_ph_chk.Text = "/"
 
                 Dim txt_p_ph_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ph_rs = rpt.Section2.ReportObjects("txt_p_ph_rs")
-                txt_p_ph_rs.Text = str_rs
+                txt_p_ph_rs.Text = sResult
             End If
 
-            If str = "txt_p_protein" Then
+            If sSlug = "txt_p_protein" Then
                 Dim txt_p_protein_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_protein_chk = rpt.Section2.ReportObjects("txt_p_protein_chk")
                 txt_p_protein_chk.Text = "/"
 
                 Dim txt_p_protein_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_protein_rs = rpt.Section2.ReportObjects("txt_p_protein_rs")
-                txt_p_protein_rs.Text = str_rs
+                txt_p_protein_rs.Text = sResult
             End If
-            If str = "txt_p_sugar" Then
+            If sSlug = "txt_p_sugar" Then
                 Dim txt_p_sugar_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_sugar_chk = rpt.Section2.ReportObjects("txt_p_sugar_chk")
                 txt_p_sugar_chk.Text = "/"
 
                 Dim txt_p_sugar_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_sugar_rs = rpt.Section2.ReportObjects("txt_p_sugar_rs")
-                txt_p_sugar_rs.Text = str_rs
+                txt_p_sugar_rs.Text = sResult
             End If
-            If str = "txt_p_wbc_hpf" Then
+            If sSlug = "txt_p_wbc_hpf" Then
                 Dim txt_p_wbc_hpf_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_wbc_hpf_chk = rpt.Section2.ReportObjects("txt_p_wbc_hpf_chk")
                 txt_p_wbc_hpf_chk.Text = "/"
 
                 Dim txt_p_wbc_hpf_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_wbc_hpf_rs = rpt.Section2.ReportObjects("txt_p_wbc_hpf_rs")
-                txt_p_wbc_hpf_rs.Text = str_rs
+                txt_p_wbc_hpf_rs.Text = sResult
             End If
-            If str = "txt_p_rbc_hpf" Then
+            If sSlug = "txt_p_rbc_hpf" Then
                 Dim txt_p_rbc_hpf_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rbc_hpf_chk = rpt.Section2.ReportObjects("txt_p_rbc_hpf_chk")
                 txt_p_rbc_hpf_chk.Text = "/"
 
                 Dim txt_p_rbc_hpf_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rbc_hpf_rs = rpt.Section2.ReportObjects("txt_p_rbc_hpf_rs")
-                txt_p_rbc_hpf_rs.Text = str_rs
+                txt_p_rbc_hpf_rs.Text = sResult
             End If
 
-            If str = "txt_p_squarmous" Then
+            If sSlug = "txt_p_squarmous" Then
                 Dim txt_p_squarmous_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_squarmous_chk = rpt.Section2.ReportObjects("txt_p_squarmous_chk")
                 txt_p_squarmous_chk.Text = "/"
 
                 Dim txt_p_squarmous_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_squarmous_rs = rpt.Section2.ReportObjects("txt_p_squarmous_rs")
-                txt_p_squarmous_rs.Text = str_rs
+                txt_p_squarmous_rs.Text = sResult
             End If
 
-            If str = "txt_p_renal_epithelial" Then
+            If sSlug = "txt_p_renal_epithelial" Then
                 Dim txt_p_renal_epithelial_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_renal_epithelial_chk = rpt.Section2.ReportObjects("txt_p_renal_epithelial_chk")
                 txt_p_renal_epithelial_chk.Text = "/"
 
                 Dim txt_p_renal_epithelial_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_renal_epithelial_rs = rpt.Section2.ReportObjects("txt_p_renal_epithelial_rs")
-                txt_p_renal_epithelial_rs.Text = str_rs
+                txt_p_renal_epithelial_rs.Text = sResult
             End If
-            If str = "txt_p_bladder_epithelial" Then
+            If sSlug = "txt_p_bladder_epithelial" Then
                 Dim txt_p_bladder_epithelial_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_bladder_epithelial_chk = rpt.Section2.ReportObjects("txt_p_bladder_epithelial_chk")
                 txt_p_bladder_epithelial_chk.Text = "/"
 
                 Dim txt_p_bladder_epithelial_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_bladder_epithelial_rs = rpt.Section2.ReportObjects("txt_p_bladder_epithelial_rs")
-                txt_p_bladder_epithelial_rs.Text = str_rs
+                txt_p_bladder_epithelial_rs.Text = sResult
             End If
-            If str = "txt_p_mucous" Then
+            If sSlug = "txt_p_mucous" Then
                 Dim txt_p_mucous_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_mucous_chk = rpt.Section2.ReportObjects("txt_p_mucous_chk")
                 txt_p_mucous_chk.Text = "/"
 
                 Dim txt_p_mucous_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_mucous_rs = rpt.Section2.ReportObjects("txt_p_mucous_rs")
-                txt_p_mucous_rs.Text = str_rs
+                txt_p_mucous_rs.Text = sResult
             End If
-            If str = "txt_p_amoprhus" Then
+            If sSlug = "txt_p_amoprhus" Then
                 Dim txt_p_amoprhus_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_amoprhus_chk = rpt.Section2.ReportObjects("txt_p_amoprhus_chk")
                 txt_p_amoprhus_chk.Text = "/"
 
                 Dim txt_p_amoprhus_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_amoprhus_rs = rpt.Section2.ReportObjects("txt_p_amoprhus_rs")
-                txt_p_amoprhus_rs.Text = str_rs
+                txt_p_amoprhus_rs.Text = sResult
             End If
 
-            If str = "txt_p_cast_lpf" Then
+            If sSlug = "txt_p_cast_lpf" Then
                 Dim txt_p_cast_lpf_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_cast_lpf_chk = rpt.Section2.ReportObjects("txt_p_cast_lpf_chk")
                 txt_p_cast_lpf_chk.Text = "/"
 
                 Dim txt_p_cast_lpf_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_cast_lpf_rs = rpt.Section2.ReportObjects("txt_p_cast_lpf_rs")
-                txt_p_cast_lpf_rs.Text = str_rs
+                txt_p_cast_lpf_rs.Text = sResult
             End If
-            If str = "txt_p_crystal_hpf" Then
+            If sSlug = "txt_p_crystal_hpf" Then
                 Dim txt_p_crystal_hpf_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_crystal_hpf_chk = rpt.Section2.ReportObjects("txt_p_crystal_hpf_chk")
                 txt_p_crystal_hpf_chk.Text = "/"
 
                 Dim txt_p_crystal_hpf_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_crystal_hpf_rs = rpt.Section2.ReportObjects("txt_p_crystal_hpf_rs")
-                txt_p_crystal_hpf_rs.Text = str_rs
+                txt_p_crystal_hpf_rs.Text = sResult
             End If
-            If str = "txt_p_bacteria" Then
+            If sSlug = "txt_p_bacteria" Then
                 Dim txt_p_bacteria_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_bacteria_chk = rpt.Section2.ReportObjects("txt_p_bacteria_chk")
                 txt_p_bacteria_chk.Text = "/"
 
                 Dim txt_p_bacteria_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_bacteria_rs = rpt.Section2.ReportObjects("txt_p_bacteria_rs")
-                txt_p_bacteria_rs.Text = str_rs
+                txt_p_bacteria_rs.Text = sResult
             End If
-            If str = "txt_p_fugus_yeast" Then
+            If sSlug = "txt_p_fugus_yeast" Then
                 Dim txt_p_fugus_yeast_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_fugus_yeast_chk = rpt.Section2.ReportObjects("txt_p_fugus_yeast_chk")
                 txt_p_fugus_yeast_chk.Text = "/"
 
                 Dim txt_p_fugus_yeast_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_fugus_yeast_rs = rpt.Section2.ReportObjects("txt_p_fugus_yeast_rs")
-                txt_p_fugus_yeast_rs.Text = str_rs
+                txt_p_fugus_yeast_rs.Text = sResult
             End If
-            If str = "txt_p_pregnancy_test" Then
+            If sSlug = "txt_p_pregnancy_test" Then
                 Dim txt_p_pregnancy_test_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_pregnancy_test_chk = rpt.Section2.ReportObjects("txt_p_pregnancy_test_chk")
                 txt_p_pregnancy_test_chk.Text = "/"
 
                 Dim txt_p_pregnancy_test_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_pregnancy_test_rs = rpt.Section2.ReportObjects("txt_p_pregnancy_test_rs")
-                txt_p_pregnancy_test_rs.Text = str_rs
+                txt_p_pregnancy_test_rs.Text = sResult
             End If
-            If str = "txt_p_metamphetamine" Then
+            If sSlug = "txt_p_metamphetamine" Then
                 Dim txt_p_metamphetamine_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_metamphetamine_chk = rpt.Section2.ReportObjects("txt_p_metamphetamine_chk")
                 txt_p_metamphetamine_chk.Text = "/"
 
                 Dim txt_p_metamphetamine_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_metamphetamine_rs = rpt.Section2.ReportObjects("txt_p_metamphetamine_rs")
-                txt_p_metamphetamine_rs.Text = str_rs
+                txt_p_metamphetamine_rs.Text = sResult
             End If
-            If str = "txt_p_thc" Then
+            If sSlug = "txt_p_thc" Then
                 Dim txt_p_thc_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_thc_chk = rpt.Section2.ReportObjects("txt_p_thc_chk")
                 txt_p_thc_chk.Text = "/"
 
                 Dim txt_p_thc_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_thc_rs = rpt.Section2.ReportObjects("txt_p_thc_rs")
-                txt_p_thc_rs.Text = str_rs
+                txt_p_thc_rs.Text = sResult
             End If
-            If str = "txt_p_morphine" Then
+            If sSlug = "txt_p_morphine" Then
                 Dim txt_p_morphine_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_morphine_chk = rpt.Section2.ReportObjects("txt_p_morphine_chk")
                 txt_p_morphine_chk.Text = "/"
 
                 Dim txt_p_morphine_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_morphine_rs = rpt.Section2.ReportObjects("txt_p_morphine_rs")
-                txt_p_morphine_rs.Text = str_rs
+                txt_p_morphine_rs.Text = sResult
             End If
         Next
 
@@ -977,8 +977,8 @@ Public Class FrmResult
     ''' btnBlue_Click, with this sheet's slugs.
     ''' </summary>
     Private Sub btnPink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPink.Click
-        ' Type code 2 selects the rows whose slugs match rptResultPink's objects.
-        Dim dsp As DataSet = DataAccess.GetTreatmentsDescByTreatmentIdAndType(m_nCurrentTreatmentId, 2)
+        ' The HEMATOLOGY type selects the rows whose slugs match rptResultPink's objects.
+        Dim dsp As DataSet = DataAccess.GetTreatmentsDescByTreatmentIdAndType(m_nCurrentTreatmentId, Enums.TreatmentsGroupEnum.Analysis)
         Dim rpt As New rptResultPink
 
         ' Header fields are set from row 0 only when the visit has rows of this type.
@@ -1007,215 +1007,215 @@ Public Class FrmResult
 
         End If
 
-        Dim str As String
-        Dim str_rs As String
+        Dim sSlug As String
+        Dim sResult As String
 
         ' One pass per result row. Slugs not listed below are skipped, and a repeated slug lets
         ' the later row win.
         For i As Integer = 0 To dsp.Tables(0).Rows.Count - 1
 
-            str = dsp.Tables(0).Rows(i)("Slug_name").ToString
-            str_rs = dsp.Tables(0).Rows(i)("Results").ToString
+            sSlug = dsp.Tables(0).Rows(i)("Slug_name").ToString
+            sResult = dsp.Tables(0).Rows(i)("Results").ToString
 
             ' The slug must equal the report object name prefix; "_chk" and "_rs" are appended for
             ' the two fields.
-            If str = "txt_p_hemoglobin" Then
+            If sSlug = "txt_p_hemoglobin" Then
                 Dim txt_p_hemoglobin_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hemoglobin_chk = rpt.Section2.ReportObjects("txt_p_hemoglobin_chk")
                 txt_p_hemoglobin_chk.Text = "/"
 
                 Dim txt_p_hemoglobin_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hemoglobin_rs = rpt.Section2.ReportObjects("txt_p_hemoglobin_rs")
-                txt_p_hemoglobin_rs.Text = str_rs
+                txt_p_hemoglobin_rs.Text = sResult
             End If
-            If str = "txt_p_hematocrit" Then
+            If sSlug = "txt_p_hematocrit" Then
                 Dim txt_p_hematocrit_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hematocrit_chk = rpt.Section2.ReportObjects("txt_p_hematocrit_chk")
                 txt_p_hematocrit_chk.Text = "/"
 
                 Dim txt_p_hematocrit_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_hematocrit_rs = rpt.Section2.ReportObjects("txt_p_hematocrit_rs")
-                txt_p_hematocrit_rs.Text = str_rs
+                txt_p_hematocrit_rs.Text = sResult
             End If
-            If str = "txt_p_wbc" Then
+            If sSlug = "txt_p_wbc" Then
                 Dim txt_p_wbc_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_wbc_chk = rpt.Section2.ReportObjects("txt_p_wbc_chk")
                 txt_p_wbc_chk.Text = "/"
 
                 Dim txt_p_wbc_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_wbc_rs = rpt.Section2.ReportObjects("txt_p_wbc_rs")
-                txt_p_wbc_rs.Text = str_rs
+                txt_p_wbc_rs.Text = sResult
             End If
-            If str = "txt_p_rbc" Then
+            If sSlug = "txt_p_rbc" Then
                 Dim txt_p_rbc_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rbc_chk = rpt.Section2.ReportObjects("txt_p_rbc_chk")
                 txt_p_rbc_chk.Text = "/"
 
                 Dim txt_p_rbc_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rbc_rs = rpt.Section2.ReportObjects("txt_p_rbc_rs")
-                txt_p_rbc_rs.Text = str_rs
+                txt_p_rbc_rs.Text = sResult
             End If
-            If str = "txt_p_neutrophil" Then
+            If sSlug = "txt_p_neutrophil" Then
                 Dim txt_p_neutrophil_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_neutrophil_chk = rpt.Section2.ReportObjects("txt_p_neutrophil_chk")
                 txt_p_neutrophil_chk.Text = "/"
 
                 Dim txt_p_neutrophil_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_neutrophil_rs = rpt.Section2.ReportObjects("txt_p_neutrophil_rs")
-                txt_p_neutrophil_rs.Text = str_rs
+                txt_p_neutrophil_rs.Text = sResult
             End If
-            If str = "txt_p_lymphocyte" Then
+            If sSlug = "txt_p_lymphocyte" Then
                 Dim txt_p_lymphocyte_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_lymphocyte_chk = rpt.Section2.ReportObjects("txt_p_lymphocyte_chk")
                 txt_p_lymphocyte_chk.Text = "/"
 
                 Dim txt_p_lymphocyte_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_lymphocyte_rs = rpt.Section2.ReportObjects("txt_p_lymphocyte_rs")
-                txt_p_lymphocyte_rs.Text = str_rs
+                txt_p_lymphocyte_rs.Text = sResult
             End If
-            If str = "txt_p_monocyte" Then
+            If sSlug = "txt_p_monocyte" Then
                 Dim txt_p_monocyte_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_monocyte_chk = rpt.Section2.ReportObjects("txt_p_monocyte_chk")
                 txt_p_monocyte_chk.Text = "/"
 
                 Dim txt_p_monocyte_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_monocyte_rs = rpt.Section2.ReportObjects("txt_p_monocyte_rs")
-                txt_p_monocyte_rs.Text = str_rs
+                txt_p_monocyte_rs.Text = sResult
             End If
-            If str = "txt_p_eosinophil" Then
+            If sSlug = "txt_p_eosinophil" Then
                 Dim txt_p_eosinophil_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_eosinophil_chk = rpt.Section2.ReportObjects("txt_p_eosinophil_chk")
                 txt_p_eosinophil_chk.Text = "/"
 
                 Dim txt_p_eosinophil_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_eosinophil_rs = rpt.Section2.ReportObjects("txt_p_eosinophil_rs")
-                txt_p_eosinophil_rs.Text = str_rs
+                txt_p_eosinophil_rs.Text = sResult
             End If
-            If str = "txt_p_basophil" Then
+            If sSlug = "txt_p_basophil" Then
                 Dim txt_p_basophil_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_basophil_chk = rpt.Section2.ReportObjects("txt_p_basophil_chk")
                 txt_p_basophil_chk.Text = "/"
 
                 Dim txt_p_basophil_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_basophil_rs = rpt.Section2.ReportObjects("txt_p_basophil_rs")
-                txt_p_basophil_rs.Text = str_rs
+                txt_p_basophil_rs.Text = sResult
             End If
-            If str = "txt_p_platelet_count" Then
+            If sSlug = "txt_p_platelet_count" Then
                 Dim txt_p_platelet_count_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_platelet_count_chk = rpt.Section2.ReportObjects("txt_p_platelet_count_chk")
                 txt_p_platelet_count_chk.Text = "/"
 
                 Dim txt_p_platelet_count_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_platelet_count_rs = rpt.Section2.ReportObjects("txt_p_platelet_count_rs")
-                txt_p_platelet_count_rs.Text = str_rs
+                txt_p_platelet_count_rs.Text = sResult
             End If
-            If str = "txt_p_mcv" Then
+            If sSlug = "txt_p_mcv" Then
                 Dim txt_p_mcv_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_mcv_chk = rpt.Section2.ReportObjects("txt_p_mcv_chk")
                 txt_p_mcv_chk.Text = "/"
 
                 Dim txt_p_mcv_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_mcv_rs = rpt.Section2.ReportObjects("txt_p_mcv_rs")
-                txt_p_mcv_rs.Text = str_rs
+                txt_p_mcv_rs.Text = sResult
             End If
-            If str = "txt_p_mch" Then
+            If sSlug = "txt_p_mch" Then
                 Dim txt_p_mch_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_mch_chk = rpt.Section2.ReportObjects("txt_p_mch_chk")
                 txt_p_mch_chk.Text = "/"
 
                 Dim txt_p_mch_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_mch_rs = rpt.Section2.ReportObjects("txt_p_mch_rs")
-                txt_p_mch_rs.Text = str_rs
+                txt_p_mch_rs.Text = sResult
             End If
-            If str = "txt_p_mchc" Then
+            If sSlug = "txt_p_mchc" Then
                 Dim txt_p_mchc_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_mchc_chk = rpt.Section2.ReportObjects("txt_p_mchc_chk")
                 txt_p_mchc_chk.Text = "/"
 
                 Dim txt_p_mchc_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_mchc_rs = rpt.Section2.ReportObjects("txt_p_mchc_rs")
-                txt_p_mchc_rs.Text = str_rs
+                txt_p_mchc_rs.Text = sResult
             End If
-            If str = "txt_p_rdw" Then
+            If sSlug = "txt_p_rdw" Then
                 Dim txt_p_rdw_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rdw_chk = rpt.Section2.ReportObjects("txt_p_rdw_chk")
                 txt_p_rdw_chk.Text = "/"
 
                 Dim txt_p_rdw_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rdw_rs = rpt.Section2.ReportObjects("txt_p_rdw_rs")
-                txt_p_rdw_rs.Text = str_rs
+                txt_p_rdw_rs.Text = sResult
             End If
-            If str = "txt_p_rbc_morphology" Then
+            If sSlug = "txt_p_rbc_morphology" Then
                 Dim txt_p_rbc_morphology_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rbc_morphology_chk = rpt.Section2.ReportObjects("txt_p_rbc_morphology_chk")
                 txt_p_rbc_morphology_chk.Text = "/"
 
                 Dim txt_p_rbc_morphology_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rbc_morphology_rs = rpt.Section2.ReportObjects("txt_p_rbc_morphology_rs")
-                txt_p_rbc_morphology_rs.Text = str_rs
+                txt_p_rbc_morphology_rs.Text = sResult
             End If
-            If str = "txt_p_malaria" Then
+            If sSlug = "txt_p_malaria" Then
                 Dim txt_p_malaria_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_malaria_chk = rpt.Section2.ReportObjects("txt_p_malaria_chk")
                 txt_p_malaria_chk.Text = "/"
 
                 Dim txt_p_malaria_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_malaria_rs = rpt.Section2.ReportObjects("txt_p_malaria_rs")
-                txt_p_malaria_rs.Text = str_rs
+                txt_p_malaria_rs.Text = sResult
             End If
-            If str = "txt_p_pt" Then
+            If sSlug = "txt_p_pt" Then
                 Dim txt_p_pt_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_pt_chk = rpt.Section2.ReportObjects("txt_p_pt_chk")
                 txt_p_pt_chk.Text = "/"
 
                 Dim txt_p_pt_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_pt_rs = rpt.Section2.ReportObjects("txt_p_pt_rs")
-                txt_p_pt_rs.Text = str_rs
+                txt_p_pt_rs.Text = sResult
             End If
-            If str = "txt_p_ptt" Then
+            If sSlug = "txt_p_ptt" Then
                 Dim txt_p_ptt_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ptt_chk = rpt.Section2.ReportObjects("txt_p_ptt_chk")
                 txt_p_ptt_chk.Text = "/"
 
                 Dim txt_p_ptt_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ptt_rs = rpt.Section2.ReportObjects("txt_p_ptt_rs")
-                txt_p_ptt_rs.Text = str_rs
+                txt_p_ptt_rs.Text = sResult
             End If
-            If str = "txt_p_inr" Then
+            If sSlug = "txt_p_inr" Then
                 Dim txt_p_inr_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_inr_chk = rpt.Section2.ReportObjects("txt_p_inr_chk")
                 txt_p_inr_chk.Text = "/"
 
                 Dim txt_p_inr_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_inr_rs = rpt.Section2.ReportObjects("txt_p_inr_rs")
-                txt_p_inr_rs.Text = str_rs
+                txt_p_inr_rs.Text = sResult
             End If
-            If str = "txt_p_abo" Then
+            If sSlug = "txt_p_abo" Then
                 Dim txt_p_abo_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_abo_chk = rpt.Section2.ReportObjects("txt_p_abo_chk")
                 txt_p_abo_chk.Text = "/"
 
                 Dim txt_p_abo_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_abo_rs = rpt.Section2.ReportObjects("txt_p_abo_rs")
-                txt_p_abo_rs.Text = str_rs
+                txt_p_abo_rs.Text = sResult
             End If
-            If str = "txt_p_rh" Then
+            If sSlug = "txt_p_rh" Then
                 Dim txt_p_rh_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rh_chk = rpt.Section2.ReportObjects("txt_p_rh_chk")
                 txt_p_rh_chk.Text = "/"
 
                 Dim txt_p_rh_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_rh_rs = rpt.Section2.ReportObjects("txt_p_rh_rs")
-                txt_p_rh_rs.Text = str_rs
+                txt_p_rh_rs.Text = sResult
             End If
-            If str = "txt_p_ers" Then
+            If sSlug = "txt_p_ers" Then
                 Dim txt_p_ers_chk As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ers_chk = rpt.Section2.ReportObjects("txt_p_ers_chk")
                 txt_p_ers_chk.Text = "/"
 
                 Dim txt_p_ers_rs As CrystalDecisions.CrystalReports.Engine.TextObject
                 txt_p_ers_rs = rpt.Section2.ReportObjects("txt_p_ers_rs")
-                txt_p_ers_rs.Text = str_rs
+                txt_p_ers_rs.Text = sResult
             End If
 
         Next
@@ -1268,9 +1268,9 @@ Public Class FrmResult
     Private Sub AddDataToListViewTreatmentStatus(ByVal dr As DataRow)
         Dim FirstName As String = DataManager.ConvertToString(dr("FirstName"), "")
         Dim LastName As String = DataManager.ConvertToString(dr("LastName").ToString, "")
-        Dim txt As String = FirstName & " " & LastName
+        Dim sFullName As String = FirstName & " " & LastName
         Dim ltvItem As New ListViewItem((LstPatientResult.Items.Count + 1).ToString)
-        ltvItem.SubItems.Add(txt)
+        ltvItem.SubItems.Add(sFullName)
         ' TreatmentId sits in sub-item 2, which has no column in this list.
         ' LstPatientResult_SelectedIndexChanged reads it back from there by index. A missing or
         ' non-numeric id is stored as 0.

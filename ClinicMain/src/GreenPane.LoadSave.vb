@@ -155,151 +155,151 @@ Partial Public Class GreenPane
     ''' message is not shown.
     ''' </summary>
     Public Sub UpdateData()
-        Dim _blltreatment As New TreatmentList
+        Dim _vdrl_rpr As New TreatmentList
         ' CDec and CDbl parse with the current culture. Under en-US, "1,250.50" gives 1250.5. An
         ' empty or non-numeric box throws InvalidCastException before this test's row is sent.
-        _blltreatment.TreatmentListPrice = CDec(txt_p_vdrl_rpr.Text)
+        _vdrl_rpr.TreatmentListPrice = CDec(txt_p_vdrl_rpr.Text)
         ' Must equal the Slug_name that LoadData matches for the same test, or the saved values
         ' will not come back into these boxes.
-        _blltreatment.TreatmentListSlug = "txt_p_vdrl_rpr"
+        _vdrl_rpr.TreatmentListSlug = "txt_p_vdrl_rpr"
         ' Nothing here checks that the minimum is at most the maximum. For example, a minimum of
         ' 10 and a maximum of 5 are sent unchanged.
-        _blltreatment.MinValueM = CDbl(txt_n_min_vdrl_rpr.Text)
-        _blltreatment.MaxValueM = CDbl(txt_n_max_vdrl_rpr.Text)
-        DataAccess.UpdateTreatmentList(_blltreatment)
+        _vdrl_rpr.MinValueM = CDbl(txt_n_min_vdrl_rpr.Text)
+        _vdrl_rpr.MaxValueM = CDbl(txt_n_max_vdrl_rpr.Text)
+        DataAccess.UpdateTreatmentList(_vdrl_rpr)
 
-        Dim _blltreatm As New TreatmentList
-        _blltreatm.TreatmentListPrice = CDec(txt_p_syphilis.Text)
-        _blltreatm.TreatmentListSlug = "txt_p_syphilis"
-        _blltreatm.MinValueM = CDbl(txt_n_min_syphilis.Text)
-        _blltreatm.MaxValueM = CDbl(txt_n_max_syphilis.Text)
-        DataAccess.UpdateTreatmentList(_blltreatm)
+        Dim _syphilis As New TreatmentList
+        _syphilis.TreatmentListPrice = CDec(txt_p_syphilis.Text)
+        _syphilis.TreatmentListSlug = "txt_p_syphilis"
+        _syphilis.MinValueM = CDbl(txt_n_min_syphilis.Text)
+        _syphilis.MaxValueM = CDbl(txt_n_max_syphilis.Text)
+        DataAccess.UpdateTreatmentList(_syphilis)
 
-        Dim _bllt As New TreatmentList
-        _bllt.TreatmentListPrice = CDec(txt_p_anti_hiv.Text)
-        _bllt.TreatmentListSlug = "txt_p_anti_hiv"
-        _bllt.MinValueM = CDbl(txt_n_min_anti_hiv.Text)
-        _bllt.MaxValueM = CDbl(txt_n_max_anti_hiv.Text)
-        DataAccess.UpdateTreatmentList(_bllt)
+        Dim _anti_hiv As New TreatmentList
+        _anti_hiv.TreatmentListPrice = CDec(txt_p_anti_hiv.Text)
+        _anti_hiv.TreatmentListSlug = "txt_p_anti_hiv"
+        _anti_hiv.MinValueM = CDbl(txt_n_min_anti_hiv.Text)
+        _anti_hiv.MaxValueM = CDbl(txt_n_max_anti_hiv.Text)
+        DataAccess.UpdateTreatmentList(_anti_hiv)
 
-        Dim _bll_t As New TreatmentList
-        _bll_t.TreatmentListPrice = CDec(txt_p_hbs_ag.Text)
-        _bll_t.TreatmentListSlug = "txt_p_hbs_ag"
-        _bll_t.MinValueM = CDbl(txt_n_min_hbs_ag.Text)
-        _bll_t.MaxValueM = CDbl(txt_n_max_hbs_ag.Text)
-        DataAccess.UpdateTreatmentList(_bll_t)
+        Dim _hbs_ag As New TreatmentList
+        _hbs_ag.TreatmentListPrice = CDec(txt_p_hbs_ag.Text)
+        _hbs_ag.TreatmentListSlug = "txt_p_hbs_ag"
+        _hbs_ag.MinValueM = CDbl(txt_n_min_hbs_ag.Text)
+        _hbs_ag.MaxValueM = CDbl(txt_n_max_hbs_ag.Text)
+        DataAccess.UpdateTreatmentList(_hbs_ag)
 
-        Dim _blltre As New TreatmentList
-        _blltre.TreatmentListPrice = CDec(txt_p_hbs_ab.Text)
-        _blltre.TreatmentListSlug = "txt_p_hbs_ab"
-        _blltre.MinValueM = CDbl(txt_n_min_hbs_ab.Text)
-        _blltre.MaxValueM = CDbl(txt_n_max_hbs_ab.Text)
-        DataAccess.UpdateTreatmentList(_blltre)
+        Dim _hbs_ab As New TreatmentList
+        _hbs_ab.TreatmentListPrice = CDec(txt_p_hbs_ab.Text)
+        _hbs_ab.TreatmentListSlug = "txt_p_hbs_ab"
+        _hbs_ab.MinValueM = CDbl(txt_n_min_hbs_ab.Text)
+        _hbs_ab.MaxValueM = CDbl(txt_n_max_hbs_ab.Text)
+        DataAccess.UpdateTreatmentList(_hbs_ab)
 
-        Dim _bllt_t As New TreatmentList
-        _bllt_t.TreatmentListPrice = CDec(txt_p_hbc_ab.Text)
-        _bllt_t.TreatmentListSlug = "txt_p_hbc_ab"
-        _bllt_t.MinValueM = CDbl(txt_n_min_hbc_ab.Text)
-        _bllt_t.MaxValueM = CDbl(txt_n_max_hbc_ab.Text)
-        DataAccess.UpdateTreatmentList(_bllt_t)
+        Dim _hbc_ab As New TreatmentList
+        _hbc_ab.TreatmentListPrice = CDec(txt_p_hbc_ab.Text)
+        _hbc_ab.TreatmentListSlug = "txt_p_hbc_ab"
+        _hbc_ab.MinValueM = CDbl(txt_n_min_hbc_ab.Text)
+        _hbc_ab.MaxValueM = CDbl(txt_n_max_hbc_ab.Text)
+        DataAccess.UpdateTreatmentList(_hbc_ab)
 
-        Dim _bllt_r As New TreatmentList
-        _bllt_r.TreatmentListPrice = CDec(txt_p_hbe_ag.Text)
-        _bllt_r.TreatmentListSlug = "txt_p_hbe_ag"
-        _bllt_r.MinValueM = CDbl(txt_n_min_hbe_ag.Text)
-        _bllt_r.MaxValueM = CDbl(txt_n_max_hbe_ag.Text)
-        DataAccess.UpdateTreatmentList(_bllt_r)
+        Dim _hbe_ag As New TreatmentList
+        _hbe_ag.TreatmentListPrice = CDec(txt_p_hbe_ag.Text)
+        _hbe_ag.TreatmentListSlug = "txt_p_hbe_ag"
+        _hbe_ag.MinValueM = CDbl(txt_n_min_hbe_ag.Text)
+        _hbe_ag.MaxValueM = CDbl(txt_n_max_hbe_ag.Text)
+        DataAccess.UpdateTreatmentList(_hbe_ag)
 
-        Dim _bllt_e As New TreatmentList
-        _bllt_e.TreatmentListPrice = CDec(txt_p_hbe_ab.Text)
-        _bllt_e.TreatmentListSlug = "txt_p_hbe_ab"
-        _bllt_e.MinValueM = CDbl(txt_n_min_hbe_ab.Text)
-        _bllt_e.MaxValueM = CDbl(txt_n_max_hbe_ab.Text)
-        DataAccess.UpdateTreatmentList(_bllt_e)
+        Dim _hbe_ab As New TreatmentList
+        _hbe_ab.TreatmentListPrice = CDec(txt_p_hbe_ab.Text)
+        _hbe_ab.TreatmentListSlug = "txt_p_hbe_ab"
+        _hbe_ab.MinValueM = CDbl(txt_n_min_hbe_ab.Text)
+        _hbe_ab.MaxValueM = CDbl(txt_n_max_hbe_ab.Text)
+        DataAccess.UpdateTreatmentList(_hbe_ab)
 
-        Dim _bllt_eeshiv As New TreatmentList
-        _bllt_eeshiv.TreatmentListPrice = CDec(txt_p_hav_ab.Text)
-        _bllt_eeshiv.TreatmentListSlug = "txt_p_hav_ab"
-        _bllt_eeshiv.MinValueM = CDbl(txt_n_min_hav_ab.Text)
-        _bllt_eeshiv.MaxValueM = CDbl(txt_n_max_hav_ab.Text)
-        DataAccess.UpdateTreatmentList(_bllt_eeshiv)
+        Dim _hav_ab As New TreatmentList
+        _hav_ab.TreatmentListPrice = CDec(txt_p_hav_ab.Text)
+        _hav_ab.TreatmentListSlug = "txt_p_hav_ab"
+        _hav_ab.MinValueM = CDbl(txt_n_min_hav_ab.Text)
+        _hav_ab.MaxValueM = CDbl(txt_n_max_hav_ab.Text)
+        DataAccess.UpdateTreatmentList(_hav_ab)
 
-        Dim _brtelek As New TreatmentList
-        _brtelek.TreatmentListPrice = CDec(txt_p_hcv_ab.Text)
-        _brtelek.TreatmentListSlug = "txt_p_hcv_ab"
-        _brtelek.MinValueM = CDbl(txt_n_min_hcv_ab.Text)
-        _brtelek.MaxValueM = CDbl(txt_n_max_hcv_ab.Text)
-        DataAccess.UpdateTreatmentList(_brtelek)
+        Dim _hcv_ab As New TreatmentList
+        _hcv_ab.TreatmentListPrice = CDec(txt_p_hcv_ab.Text)
+        _hcv_ab.TreatmentListSlug = "txt_p_hcv_ab"
+        _hcv_ab.MinValueM = CDbl(txt_n_min_hcv_ab.Text)
+        _hcv_ab.MaxValueM = CDbl(txt_n_max_hcv_ab.Text)
+        DataAccess.UpdateTreatmentList(_hcv_ab)
 
-        Dim _bledk As New TreatmentList
-        _bledk.TreatmentListPrice = CDec(txt_p_rhumatoid_factor.Text)
-        _bledk.TreatmentListSlug = "txt_p_rhumatoid_factor"
-        _bledk.MinValueM = CDbl(txt_n_min_rhumatoid_factor.Text)
-        _bledk.MaxValueM = CDbl(txt_n_max_rhumatoid_factor.Text)
-        DataAccess.UpdateTreatmentList(_bledk)
+        Dim _rhumatoid_factor As New TreatmentList
+        _rhumatoid_factor.TreatmentListPrice = CDec(txt_p_rhumatoid_factor.Text)
+        _rhumatoid_factor.TreatmentListSlug = "txt_p_rhumatoid_factor"
+        _rhumatoid_factor.MinValueM = CDbl(txt_n_min_rhumatoid_factor.Text)
+        _rhumatoid_factor.MaxValueM = CDbl(txt_n_max_rhumatoid_factor.Text)
+        DataAccess.UpdateTreatmentList(_rhumatoid_factor)
 
-        Dim _bller As New TreatmentList
-        _bller.TreatmentListPrice = CDec(txt_p_ca_125.Text)
-        _bller.TreatmentListSlug = "txt_p_ca_125"
-        _bller.MinValueM = CDbl(txt_n_min_ca_125.Text)
-        _bller.MaxValueM = CDbl(txt_n_max_ca_125.Text)
-        DataAccess.UpdateTreatmentList(_bller)
+        Dim _ca_125 As New TreatmentList
+        _ca_125.TreatmentListPrice = CDec(txt_p_ca_125.Text)
+        _ca_125.TreatmentListSlug = "txt_p_ca_125"
+        _ca_125.MinValueM = CDbl(txt_n_min_ca_125.Text)
+        _ca_125.MaxValueM = CDbl(txt_n_max_ca_125.Text)
+        DataAccess.UpdateTreatmentList(_ca_125)
 
-        Dim _over As New TreatmentList
-        _over.TreatmentListPrice = CDec(txt_p_t3.Text)
-        _over.TreatmentListSlug = "txt_p_t3"
-        _over.MinValueM = CDbl(txt_n_min_t3.Text)
-        _over.MaxValueM = CDbl(txt_n_max_t3.Text)
-        DataAccess.UpdateTreatmentList(_over)
+        Dim _t3 As New TreatmentList
+        _t3.TreatmentListPrice = CDec(txt_p_t3.Text)
+        _t3.TreatmentListSlug = "txt_p_t3"
+        _t3.MinValueM = CDbl(txt_n_min_t3.Text)
+        _t3.MaxValueM = CDbl(txt_n_max_t3.Text)
+        DataAccess.UpdateTreatmentList(_t3)
 
-        Dim _fast As New TreatmentList
-        _fast.TreatmentListPrice = CDec(txt_p_t4.Text)
-        _fast.TreatmentListSlug = "txt_p_t4"
-        _fast.MinValueM = CDbl(txt_n_min_t4.Text)
-        _fast.MaxValueM = CDbl(txt_n_max_t4.Text)
-        DataAccess.UpdateTreatmentList(_fast)
+        Dim _t4 As New TreatmentList
+        _t4.TreatmentListPrice = CDec(txt_p_t4.Text)
+        _t4.TreatmentListSlug = "txt_p_t4"
+        _t4.MinValueM = CDbl(txt_n_min_t4.Text)
+        _t4.MaxValueM = CDbl(txt_n_max_t4.Text)
+        DataAccess.UpdateTreatmentList(_t4)
 
-        Dim _own As New TreatmentList
-        _own.TreatmentListPrice = CDec(txt_p_ft3.Text)
-        _own.TreatmentListSlug = "txt_p_ft3"
-        _own.MinValueM = CDbl(txt_n_min_ft3.Text)
-        _own.MaxValueM = CDbl(txt_n_max_ft3.Text)
-        DataAccess.UpdateTreatmentList(_own)
+        Dim _ft3 As New TreatmentList
+        _ft3.TreatmentListPrice = CDec(txt_p_ft3.Text)
+        _ft3.TreatmentListSlug = "txt_p_ft3"
+        _ft3.MinValueM = CDbl(txt_n_min_ft3.Text)
+        _ft3.MaxValueM = CDbl(txt_n_max_ft3.Text)
+        DataAccess.UpdateTreatmentList(_ft3)
 
-        Dim _pain As New TreatmentList
-        _pain.TreatmentListPrice = CDec(txt_p_ft4.Text)
-        _pain.TreatmentListSlug = "txt_p_ft4"
-        _pain.MinValueM = CDbl(txt_n_min_ft4.Text)
-        _pain.MaxValueM = CDbl(txt_n_max_ft4.Text)
-        DataAccess.UpdateTreatmentList(_pain)
+        Dim _ft4 As New TreatmentList
+        _ft4.TreatmentListPrice = CDec(txt_p_ft4.Text)
+        _ft4.TreatmentListSlug = "txt_p_ft4"
+        _ft4.MinValueM = CDbl(txt_n_min_ft4.Text)
+        _ft4.MaxValueM = CDbl(txt_n_max_ft4.Text)
+        DataAccess.UpdateTreatmentList(_ft4)
 
-        Dim _something As New TreatmentList
-        _something.TreatmentListPrice = CDec(txt_p_tsh.Text)
-        _something.TreatmentListSlug = "txt_p_tsh"
-        _something.MinValueM = CDbl(txt_n_min_tsh.Text)
-        _something.MaxValueM = CDbl(txt_n_max_tsh.Text)
-        DataAccess.UpdateTreatmentList(_something)
+        Dim _tsh As New TreatmentList
+        _tsh.TreatmentListPrice = CDec(txt_p_tsh.Text)
+        _tsh.TreatmentListSlug = "txt_p_tsh"
+        _tsh.MinValueM = CDbl(txt_n_min_tsh.Text)
+        _tsh.MaxValueM = CDbl(txt_n_max_tsh.Text)
+        DataAccess.UpdateTreatmentList(_tsh)
 
-        Dim _no As New TreatmentList
-        _no.TreatmentListPrice = CDec(txt_p_afp.Text)
-        _no.TreatmentListSlug = "txt_p_afp"
-        _no.MinValueM = CDbl(txt_n_min_afp.Text)
-        _no.MaxValueM = CDbl(txt_n_max_afp.Text)
-        DataAccess.UpdateTreatmentList(_no)
+        Dim _afp As New TreatmentList
+        _afp.TreatmentListPrice = CDec(txt_p_afp.Text)
+        _afp.TreatmentListSlug = "txt_p_afp"
+        _afp.MinValueM = CDbl(txt_n_min_afp.Text)
+        _afp.MaxValueM = CDbl(txt_n_max_afp.Text)
+        DataAccess.UpdateTreatmentList(_afp)
 
-        Dim _sd As New TreatmentList
-        _sd.TreatmentListPrice = CDec(txt_p_cea.Text)
-        _sd.TreatmentListSlug = "txt_p_cea"
-        _sd.MinValueM = CDbl(txt_n_min_cea.Text)
-        _sd.MaxValueM = CDbl(txt_n_max_cea.Text)
-        DataAccess.UpdateTreatmentList(_sd)
+        Dim _cea As New TreatmentList
+        _cea.TreatmentListPrice = CDec(txt_p_cea.Text)
+        _cea.TreatmentListSlug = "txt_p_cea"
+        _cea.MinValueM = CDbl(txt_n_min_cea.Text)
+        _cea.MaxValueM = CDbl(txt_n_max_cea.Text)
+        DataAccess.UpdateTreatmentList(_cea)
 
-        Dim _k As New TreatmentList
-        _k.TreatmentListPrice = CDec(txt_p_psa.Text)
-        _k.TreatmentListSlug = "txt_p_psa"
-        _k.MinValueM = CDbl(txt_n_min_psa.Text)
-        _k.MaxValueM = CDbl(txt_n_max_psa.Text)
-        DataAccess.UpdateTreatmentList(_k)
+        Dim _psa As New TreatmentList
+        _psa.TreatmentListPrice = CDec(txt_p_psa.Text)
+        _psa.TreatmentListSlug = "txt_p_psa"
+        _psa.MinValueM = CDbl(txt_n_min_psa.Text)
+        _psa.MaxValueM = CDbl(txt_n_max_psa.Text)
+        DataAccess.UpdateTreatmentList(_psa)
 
         Dim _gamma_gt As New TreatmentList
         _gamma_gt.TreatmentListPrice = CDec(txt_p_gamma_gt.Text)

@@ -125,18 +125,18 @@ Public Class UserPane
         If Not ExistIdCard() Then
             Return
         End If
-        Dim cdata As User = New User
-        cdata.PrefixId = CInt(cbxPrefix.SelectedValue)
-        cdata.UserTypeId = CInt(cbxUserType.SelectedValue)
-        cdata.FirstName = txtFirtName.Text
-        cdata.LastName = txtLastName.Text
-        cdata.UserName = txtUserName.Text
-        cdata.Password = txtPassword.Text
-        cdata.Address = txtAddress.Text
-        cdata.License = txtLicence.Text
-        cdata.IdCard = txtIdCard.Text
+        Dim pUser As User = New User
+        pUser.PrefixId = CInt(cbxPrefix.SelectedValue)
+        pUser.UserTypeId = CInt(cbxUserType.SelectedValue)
+        pUser.FirstName = txtFirtName.Text
+        pUser.LastName = txtLastName.Text
+        pUser.UserName = txtUserName.Text
+        pUser.Password = txtPassword.Text
+        pUser.Address = txtAddress.Text
+        pUser.License = txtLicence.Text
+        pUser.IdCard = txtIdCard.Text
 
-        DataAccess.AddUser(cdata)
+        DataAccess.AddUser(pUser)
         MessageBox.Show("บันทึกข้อมูลเรียบร้อย", "แจ้งเตือน", _
                         MessageBoxButtons.OK, MessageBoxIcon.Information)
         LoadUserData()
@@ -171,18 +171,18 @@ Public Class UserPane
             txtIdCard.Select()
             Exit Sub
         End If
-        Dim cdata As User = New User
-        cdata.UserId = m_nCurrentUserId
-        cdata.PrefixId = CInt(cbxPrefix.SelectedValue)
-        cdata.UserTypeId = CInt(cbxUserType.SelectedValue)
-        cdata.FirstName = txtFirtName.Text
-        cdata.LastName = txtLastName.Text
-        cdata.UserName = txtUserName.Text
-        cdata.Password = txtPassword.Text
-        cdata.Address = txtAddress.Text
-        cdata.License = txtLicence.Text
-        cdata.IdCard = txtIdCard.Text
-        DataAccess.UpdateUser(cdata)
+        Dim pUser As User = New User
+        pUser.UserId = m_nCurrentUserId
+        pUser.PrefixId = CInt(cbxPrefix.SelectedValue)
+        pUser.UserTypeId = CInt(cbxUserType.SelectedValue)
+        pUser.FirstName = txtFirtName.Text
+        pUser.LastName = txtLastName.Text
+        pUser.UserName = txtUserName.Text
+        pUser.Password = txtPassword.Text
+        pUser.Address = txtAddress.Text
+        pUser.License = txtLicence.Text
+        pUser.IdCard = txtIdCard.Text
+        DataAccess.UpdateUser(pUser)
         MessageBox.Show("แก้ไขข้อมูลเรียบร้อยแล้ว", "แจ้งเตือน", _
                         MessageBoxButtons.OK, MessageBoxIcon.Information)
         LoadUserData()
