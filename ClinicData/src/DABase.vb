@@ -25,9 +25,8 @@ Public MustInherit Class DABase
         If objValue Is Nothing Then Return Nothing
         Select Case GetType(T).Name.ToLower
             Case "int16", "int32", "int64", "uint16", "uint32", "uint64"
-                ' Every integer type goes through Integer.Parse, so text outside the Int32
-                ' range throws OverflowException even when T is Int64.
-                Return CType(CObj(Integer.Parse(objValue.ToString)), T)
+                ' Each integer type is parsed as T itself, so the full range of T can be read.
+                Return CType(Convert.ChangeType(objValue.ToString, GetType(T)), T)
             Case "double"
                 Return CType(CObj(Double.Parse(objValue.ToString)), T)
             Case "single"
