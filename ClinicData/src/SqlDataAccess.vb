@@ -826,12 +826,12 @@ Public Class SqlDataAccess
     Public Function SearchPatientWaitingResult(ByVal sFilter As String) As DataSet
         Dim _sql As String = "SELECT * FROM Treatments JOIN Patient ON Patient.PatientId = Treatments.PatientId WHERE IsPaid = 0 AND TreatmentStatus = 1"
         If sFilter <> "" Then
-            _sql = "SELECT * FROM Treatments JOIN Patient ON Patient.PatientId = Treatments.PatientId WHERE IsPaid = 0 AND TreatmentStatus = 0" & sFilter
+            _sql = "SELECT * FROM Treatments JOIN Patient ON Patient.PatientId = Treatments.PatientId WHERE IsPaid = 0 AND TreatmentStatus = 1" & sFilter
         End If
         Return SqlHelper.ExecuteDataset(Me.ConnectionString, CommandType.Text, _sql)
     End Function
     Public Function SearchPatientWaitingResultWithApp() As DataSet
-        Dim nToday As DateTime = CDate(DateTime.Today.ToString("M/dd/yyyy HH:mm:ss"))
+        Dim nToday As DateTime = DateTime.Today
         Dim nTomorrow As DateTime = (System.DateTime.Today.AddDays(1).AddSeconds(-1))
 
         Dim _sql As String = "SELECT * FROM Treatments " & _
@@ -937,8 +937,9 @@ Public Class SqlDataAccess
     End Function
     Public Function GetTreatmentDetailDsById(ByVal nTreatmentId As Integer) As DataSet
         Dim _sql As String = "SELECT * FROM Treatments" & _
+                                " INNER JOIN PreScriptionDesc ON PreScriptionDesc.TreatmentId = Treatments.TreatmentId" & _
                                 " INNER JOIN Items ON Items.ItemId = PreScriptionDesc.ItemId" & _
-                                " WHERE TreatmentId = @TreatmentId"
+                                " WHERE Treatments.TreatmentId = @TreatmentId"
         Dim params(0) As SqlParameter
         params(0) = New SqlParameter("TreatmentId", nTreatmentId)
         Return SqlHelper.ExecuteDataset(Me.ConnectionString, CommandType.Text, _sql, params)
@@ -1078,11 +1079,11 @@ Public Class SqlDataAccess
         Return SqlHelper.ExecuteDataset(Me.ConnectionString, CommandType.Text, _sql)
     End Function
     Public Function GetReportTreatmentsByPatientId(ByVal nPatientId As Integer) As DataSet
-        Dim _sql As String = "SELECT Treatments.TreatmentId, TreatmentDate, DiseaseName, TotalPrice, InitialSymptoms, User.UserName , Items.ItemDesc" & _
+        Dim _sql As String = "SELECT Treatments.TreatmentId, TreatmentDate, DiseaseName, TotalPrice, InitialSymptoms, Users.UserName , Items.ItemDesc" & _
         " FROM Treatments" & _
         " INNER JOIN TreatmentDetail ON Treatments.TreatmentId = TreatmentDetail.TreatmentId" & _
         " INNER JOIN Diseases ON TreatmentDetail.DiseaseId = Diseases.DiseaseId" & _
-        " INNER JOIN User ON User.UserId = Treatments.UserId" & _
+        " INNER JOIN Users ON Users.UserId = Treatments.UserId" & _
         " INNER JOIN PreScriptionDesc ON PreScriptionDesc.TreatmentId = Treatments.TreatmentId" & _
         " INNER JOIN Items ON Items.ItemId = PreScriptionDesc.ItemId" & _
         " WHERE PatientId = @PatientId" & _
