@@ -768,7 +768,7 @@ Partial Class BluePane
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(136, 17)
         Me.Label11.TabIndex = 7
-        Me.Label11.Text = "Normal Range Max :"
+        Me.Label11.Text = "Normal Range Min :"
         '
         'Label77
         '
@@ -786,7 +786,7 @@ Partial Class BluePane
         Me.Label82.Name = "Label82"
         Me.Label82.Size = New System.Drawing.Size(133, 17)
         Me.Label82.TabIndex = 8
-        Me.Label82.Text = "Normal Range Min :"
+        Me.Label82.Text = "Normal Range Max :"
         '
         'Label78
         '
