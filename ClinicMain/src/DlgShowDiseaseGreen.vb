@@ -221,7 +221,7 @@ Public Class DlgShowDiseaseGreen
                 ' A result is never marked low here, because the inner test for below 0 follows
                 ' the test for 0 or more. For example 35 shows normal and 36 shows high, matching
                 ' the "0 - 35 U/ml" label.
-                If ca_125_result >= 0 Then
+                If txt_ca_125_result.Text.Trim() <> "" AndAlso ca_125_result >= 0 Then
                     If ca_125_result < 0 Then
                         rs_ca_125.Text = "ต่ำกว่ามารตฐาน"
                         rs_ca_125.ForeColor = Color.Red
