@@ -45,9 +45,7 @@ Public Class DlgShowTitle
             Return m_sPrefixName
         End Get
         Set(ByVal value As String)
-            If Not (IsNothing(m_sPrefixName)) Then
-                m_sPrefixName = value
-            End If
+            m_sPrefixName = value
         End Set
     End Property
 
