@@ -45,9 +45,7 @@ Public Class DlgShowUserType
             Return m_sUserTypeName
         End Get
         Set(ByVal value As String)
-            If Not (IsNothing(m_sUserTypeName)) Then
-                m_sUserTypeName = value
-            End If
+            m_sUserTypeName = value
         End Set
     End Property
 
@@ -102,6 +100,7 @@ Public Class DlgShowUserType
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCencel.Click
         ClearData()
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
     End Sub
 
     Private Sub LstUserType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstUserType.SelectedIndexChanged
