@@ -140,7 +140,7 @@ Partial Public Class FrmLap
         Dim dsSearch As DataSet
         Dim sSqlWhere As String = ""
         If txtSearch.Text.Trim <> "" Then
-            sSqlWhere = String.Format(" WHERE FirstName LIKE N'%{0}%' OR LastName LIKE '%{0}%' ", txtSearch.Text.Trim.Replace("'", "''"))
+            sSqlWhere = String.Format(" WHERE FirstName LIKE N'%{0}%' OR LastName LIKE N'%{0}%' ", txtSearch.Text.Trim.Replace("'", "''"))
         End If
         dsSearch = DataAccess.SearchPatientName(sSqlWhere)
         LstPatient.Items.Clear()
@@ -325,7 +325,7 @@ Partial Public Class FrmLap
 
     Private Function AddToListTreatmentDate(ByVal dr As DataRow) As Object
         Dim lvItem As New ListViewItem(CStr(LstTreatmentDate.Items.Count + 1))
-        lvItem.SubItems.Add(DataManager.ConvertToDateTime(dr("TreatmentDate").ToString).ToString("dd/MM/yy hh:mm:ss"))
+        lvItem.SubItems.Add(DataManager.ConvertToDateTime(dr("TreatmentDate").ToString).ToString("dd/MM/yy HH:mm:ss"))
         ' The TreatmentId in Tag is what selecting a history row reads.
         lvItem.Tag = dr("TreatmentId")
         LstTreatmentDate.Items.Add(lvItem)
