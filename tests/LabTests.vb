@@ -189,7 +189,7 @@ Public Class LabTests
             pLap.chkIsPayment.Checked = True
             pLap.txtTendered.Text = "100"
             KeyUp(pLap.txtTendered, Keys.D0)
-            Assert.Equal("-40.00", pLap.txtChange.Text)
+            Assert.Equal("0.00", pLap.txtChange.Text)
             pLap.btnCheckout.PerformClick()
             Assert.Equal("ยอดชำระเงินน้อยกว่าจำนวนที่คุณซื้อ กรุณาตรวจสอบการชำระเงินอีกครั้ง", pDriver.Messages.Single())
             Assert.False(CBool(Treatment(nPlainId)("IsPaid")))

@@ -456,10 +456,10 @@ Partial Public Class FrmLap
         Else
             sumChange = Tendered - SubTotal
         End If
-        txtChange.Text = DataManager.ConvertToString(sumChange.ToString("#,##0.00"), "")
         If sumChange < 0 Then
             sumChange = 0
         End If
+        txtChange.Text = DataManager.ConvertToString(sumChange.ToString("#,##0.00"), "")
     End Sub
 
 
