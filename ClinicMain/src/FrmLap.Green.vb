@@ -484,6 +484,7 @@ Partial Public Class FrmLap
             'Caculate total price
             Me.TotalPrice()
         End If
+        frmShow.Dispose()
     End Sub
 
 
