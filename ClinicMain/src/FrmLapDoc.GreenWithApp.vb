@@ -19,7 +19,7 @@ Partial Public Class FrmLapDoc
     ''' test to the treatment list. Any other close adds nothing.
     ''' </summary>
     Private Sub btnGreenWithApp_Click(sender As System.Object, e As System.EventArgs) Handles btnGreenWithApp.Click
-        Dim objDlgShowDiseaseGreen As New DlgShowDiseaseGreen
+        Using objDlgShowDiseaseGreen As New DlgShowDiseaseGreen
         ' The select-all box stays off so the set of ticked tests cannot be changed in bulk from
         ' here.
         objDlgShowDiseaseGreen.chkAll.Enabled = False
@@ -531,6 +531,7 @@ Partial Public Class FrmLapDoc
                 AddListItemWithApp(objListViewItem)
             End If
         End If
+        End Using
     End Sub
 #End Region
 End Class
