@@ -21,7 +21,7 @@ Partial Public Class FrmLapDoc
     ''' price, result and id.
     ''' </summary>
     Private Sub btnPinkWithApp_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles btnPinkWithApp.Click
-		Dim dlg As New DlgShowDiseasePink
+		Using dlg As New DlgShowDiseasePink
 		' chkAll and every result box start disabled. Only the result boxes of stored tests are
 		' re-enabled below, so only those results can be edited.
 		dlg.chkAll.Enabled = False
@@ -494,6 +494,7 @@ Partial Public Class FrmLapDoc
 				AddListItemWithApp(item)
 			End If
 		End If
+		End Using
 	End Sub
 
 	''' <summary>
