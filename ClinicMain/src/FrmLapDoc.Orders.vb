@@ -534,7 +534,7 @@ Partial Public Class FrmLapDoc
 
     End Sub
     Private Function AddToListTreatmentDate(ByVal dr As DataRow)
-        Dim item As New ListViewItem(DataManager.ConvertToDateTime(dr("TreatmentDate").ToString).ToString("dd/MM/yy hh:mm:ss"))
+        Dim item As New ListViewItem(DataManager.ConvertToDateTime(dr("TreatmentDate").ToString).ToString("dd/MM/yy HH:mm:ss"))
         ' Tag carries TreatmentId so that a picked date can load that visit's items.
         item.Tag = dr("TreatmentId")
         LstTreatmentDate.Items.Add(item)
