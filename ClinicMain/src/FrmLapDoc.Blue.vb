@@ -444,6 +444,8 @@ Partial Public Class FrmLapDoc
             End If
         End If
 
+        frm.Dispose()
+
         ' Runs after both OK and Cancel, so the total is refreshed even when no rows were added.
         TotalPrice()
 
