@@ -14,7 +14,7 @@ Partial Public Class FrmLapDoc
   Private Sub btnOrange_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnOrange.Click
     ' A new dialog is created on each click, so no ticks or text carry over from an earlier
     ' opening. Only what the recorded rows supply is shown.
-    Dim frmDlgShowOrange As New DlgShowDiseaseOrange
+    Using frmDlgShowOrange As New DlgShowDiseaseOrange
     ' Every control starts disabled, so a result box only becomes editable when a recorded row for
     ' its test switches it back on below. This method never re-enables the select-all box or the
     ' per-test check boxes.
@@ -419,6 +419,7 @@ Partial Public Class FrmLapDoc
       ' is not called on Cancel.
       TotalPrice()
     End If
+    End Using
   End Sub
 #End Region
 
