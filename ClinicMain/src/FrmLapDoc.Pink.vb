@@ -69,10 +69,10 @@ Partial Public Class FrmLapDoc
 
         If (data.Tables(0).Rows.Count > 0) Then
             For i As Integer = 0 To data.Tables(0).Rows.Count - 1
-                ' Slug_name and Results are assigned straight to String, so a DBNull in either
-                ' column raises an InvalidCastException and the dialog is never shown.
-                Dim slug_name As String = data.Tables(0).Rows(i)("Slug_name")
-                Dim results As String = data.Tables(0).Rows(i)("Results")
+                ' Slug_name and Results are converted to String, so a DBNull in either
+                ' column is read as an empty string.
+                Dim slug_name As String = Convert.ToString(data.Tables(0).Rows(i)("Slug_name"))
+                Dim results As String = Convert.ToString(data.Tables(0).Rows(i)("Results"))
 
                 ' Only an exact match to one of the 22 names below has any effect; a row with any
                 ' other slug is skipped. If two rows share a slug, the later row's result
