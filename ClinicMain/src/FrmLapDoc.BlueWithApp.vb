@@ -75,8 +75,9 @@ Partial Public Class FrmLapDoc
                 ' replaces the earlier one.
                 Dim strSlug As String = CType(ds.Tables(0).Rows(i)("Slug_name"), String)
                 ' CType to String throws InvalidCastException on DBNull, so a stored row with a
-                ' null Results or Slug_name stops the whole load before the dialog is shown.
-                Dim strResult As String = CType(ds.Tables(0).Rows(i)("Results"), String)
+                ' null Slug_name stops the whole load before the dialog is shown. A null Results
+                ' loads as an empty string.
+                Dim strResult As String = Convert.ToString(ds.Tables(0).Rows(i)("Results"))
                 ' Each slug check is a separate If rather than ElseIf. A row matches at most one
                 ' name, so every remaining comparison for that row simply fails.
                 If strSlug = "txt_p_glucose" Then
@@ -445,6 +446,7 @@ Partial Public Class FrmLapDoc
                 AddListItemWithApp(lvitem)
             End If
         End If
+        frm.Dispose()
     End Sub
 
 End Class
