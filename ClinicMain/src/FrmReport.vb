@@ -98,6 +98,17 @@ Public Class FrmReport
         LoadReportToList(GlobalData.bUserTypeId <> 0)
     End Sub
 
+    Private Sub FrmReport_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        For Each pPanel As Control In New Control() {m_pReportAppointments, m_pPatient, m_pSaleAll, m_pSaleAllGrap, m_pSaleByDay}
+            If Not IsNothing(pPanel) Then pPanel.Dispose()
+        Next
+        m_pReportAppointments = Nothing
+        m_pPatient = Nothing
+        m_pSaleAll = Nothing
+        m_pSaleAllGrap = Nothing
+        m_pSaleByDay = Nothing
+    End Sub
+
     Private Sub LoadReportToList(ByVal bUserTypeId As Boolean)
         Dim dsAll As DataSet = DataAccess.GetReportName()
         Dim dsUser As DataSet = DataAccess.GetReportNameForUser()
