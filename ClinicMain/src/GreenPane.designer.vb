@@ -475,7 +475,7 @@ Partial Class GreenPane
         '
         'txt_n_m_min_glucose
         '
-        Me.txt_n_m_min_glucose.Location = New System.Drawing.Point(150, 89)
+        Me.txt_n_m_min_glucose.Location = New System.Drawing.Point(150, 63)
         Me.txt_n_m_min_glucose.Name = "txt_n_m_min_glucose"
         Me.txt_n_m_min_glucose.Size = New System.Drawing.Size(107, 20)
         Me.txt_n_m_min_glucose.TabIndex = 1
@@ -492,7 +492,7 @@ Partial Class GreenPane
         '
         'txt_n_m_max_glucose
         '
-        Me.txt_n_m_max_glucose.Location = New System.Drawing.Point(150, 63)
+        Me.txt_n_m_max_glucose.Location = New System.Drawing.Point(150, 89)
         Me.txt_n_m_max_glucose.Name = "txt_n_m_max_glucose"
         Me.txt_n_m_max_glucose.Size = New System.Drawing.Size(107, 20)
         Me.txt_n_m_max_glucose.TabIndex = 1
@@ -1740,7 +1740,7 @@ Partial Class GreenPane
         'Label328
         '
         Me.Label328.AutoSize = True
-        Me.Label328.Location = New System.Drawing.Point(-2, 52)
+        Me.Label328.Location = New System.Drawing.Point(-2, 78)
         Me.Label328.Name = "Label328"
         Me.Label328.Size = New System.Drawing.Size(136, 17)
         Me.Label328.TabIndex = 7
@@ -1758,7 +1758,7 @@ Partial Class GreenPane
         'Label330
         '
         Me.Label330.AutoSize = True
-        Me.Label330.Location = New System.Drawing.Point(1, 78)
+        Me.Label330.Location = New System.Drawing.Point(1, 52)
         Me.Label330.Name = "Label330"
         Me.Label330.Size = New System.Drawing.Size(133, 17)
         Me.Label330.TabIndex = 8
@@ -1835,7 +1835,7 @@ Partial Class GreenPane
         'Label67
         '
         Me.Label67.AutoSize = True
-        Me.Label67.Location = New System.Drawing.Point(0, 49)
+        Me.Label67.Location = New System.Drawing.Point(0, 75)
         Me.Label67.Name = "Label67"
         Me.Label67.Size = New System.Drawing.Size(136, 17)
         Me.Label67.TabIndex = 7
@@ -1853,7 +1853,7 @@ Partial Class GreenPane
         'Label82
         '
         Me.Label82.AutoSize = True
-        Me.Label82.Location = New System.Drawing.Point(3, 75)
+        Me.Label82.Location = New System.Drawing.Point(3, 49)
         Me.Label82.Name = "Label82"
         Me.Label82.Size = New System.Drawing.Size(133, 17)
         Me.Label82.TabIndex = 8
