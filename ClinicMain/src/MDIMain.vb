@@ -185,6 +185,7 @@ Public Class MdiMain
     ''' triggered the call.
     ''' </summary>
     Private Sub TsbLap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TsbLap.Click
+        SetCheckedBarItem(TsbLap)
         If Not GlobalData.bUserTypeId >= 3 Then
             Me.LapDoc.Show()
             LapDoc.BringToFront()
