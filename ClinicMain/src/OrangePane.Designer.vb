@@ -1448,7 +1448,7 @@ Partial Class OrangePane
         Me.Label328.Name = "Label328"
         Me.Label328.Size = New System.Drawing.Size(136, 17)
         Me.Label328.TabIndex = 7
-        Me.Label328.Text = "Normal Range Max :"
+        Me.Label328.Text = "Normal Range Min :"
         '
         'Label329
         '
@@ -1466,7 +1466,7 @@ Partial Class OrangePane
         Me.Label330.Name = "Label330"
         Me.Label330.Size = New System.Drawing.Size(133, 17)
         Me.Label330.TabIndex = 8
-        Me.Label330.Text = "Normal Range Min :"
+        Me.Label330.Text = "Normal Range Max :"
         '
         'Label331
         '
@@ -1546,7 +1546,7 @@ Partial Class OrangePane
         Me.Label67.Name = "Label67"
         Me.Label67.Size = New System.Drawing.Size(136, 17)
         Me.Label67.TabIndex = 7
-        Me.Label67.Text = "Normal Range Max :"
+        Me.Label67.Text = "Normal Range Min :"
         '
         'Label77
         '
@@ -1564,7 +1564,7 @@ Partial Class OrangePane
         Me.Label82.Name = "Label82"
         Me.Label82.Size = New System.Drawing.Size(133, 17)
         Me.Label82.TabIndex = 8
-        Me.Label82.Text = "Normal Range Min :"
+        Me.Label82.Text = "Normal Range Max :"
         '
         'Label78
         '
