@@ -51,7 +51,7 @@ Partial Public Class PinkPane
         txt_p_rbc.TreatmentListPrice = CDec(Me.txt_p_rbc.Text)
         txt_p_rbc.TreatmentListSlug = "txt_p_rbc"
         txt_p_rbc.MinValueM() = CDbl(Me.txt_n_m_min_rbc.Text)
-        txt_p_rbc.MaxValueM() = CDbl(Me.txt_n_m_max_rbc_morphology.Text)
+        txt_p_rbc.MaxValueM() = CDbl(Me.txt_n_m_max_rbc.Text)
         DataAccess.UpdateTreatmentList(txt_p_rbc)
 
         Dim txt_p_neutrophil As New BLL.TreatmentList
@@ -156,7 +156,7 @@ Partial Public Class PinkPane
         txt_p_inr.TreatmentListPrice = CDec(Me.txt_p_inr.Text)
         txt_p_inr.TreatmentListSlug = "txt_p_inr"
         txt_p_inr.MinValueM() = CDbl(Me.txt_n_m_min_inr.Text)
-        txt_p_inr.MaxValueM() = CDbl(Me.txt_n_m_min_inr.Text)
+        txt_p_inr.MaxValueM() = CDbl(Me.txt_n_m_max_inr.Text)
         DataAccess.UpdateTreatmentList(txt_p_inr)
 
         Dim txt_p_abo As New BLL.TreatmentList
