@@ -10,6 +10,7 @@ Imports System.Drawing.Printing
 Public Class ReportAppointments
 
     Private m_pDataAccess As SqlDataAccess
+    Private m_pReportDocument As ReportDocument
 
     Private ReadOnly Property DataAccess() As SqlDataAccess
         Get
@@ -29,6 +30,8 @@ Public Class ReportAppointments
         If dataSet.Tables(0).Rows.Count = 0 Then
 
             MessageBox.Show("ไม่มีข้อมูลในช่วงเวลาที่ค้นหา กรุณาทำการค้นหาใหม่", "แจ้งเตือน", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            rptDocument.Close()
+            rptDocument.Dispose()
             Return
         End If
         rptDocument.SetDataSource(dataSet.Tables(0))
@@ -39,12 +42,26 @@ Public Class ReportAppointments
         Dim txtToDate As TextObject = CType(rptDocument.Section1.ReportObjects("txtToDate"), TextObject)
         txtToDate.Text = dtpToDate.Value.ToString("dd/MM/yy")
 
+        Dim previousDocument As ReportDocument = m_pReportDocument
         Me.reportViewer.ReportSource = rptDocument
+        m_pReportDocument = rptDocument
+        If previousDocument IsNot Nothing Then
+            previousDocument.Close()
+            previousDocument.Dispose()
+        End If
     End Sub
 
     Private Sub ReportAppointments_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The default range runs from today to tomorrow.
         dtpFromDate.Value = DateTime.Now
         dtpToDate.Value = DateTime.Now.AddDays(1)
+    End Sub
+
+    Private Sub ReportAppointments_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If m_pReportDocument IsNot Nothing Then
+            m_pReportDocument.Close()
+            m_pReportDocument.Dispose()
+            m_pReportDocument = Nothing
+        End If
     End Sub
 End Class

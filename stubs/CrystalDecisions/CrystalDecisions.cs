@@ -70,7 +70,7 @@ namespace CrystalDecisions.CrystalReports.Engine
         public Sections Sections { get { return sections; } }
     }
 
-    public class ReportDocument
+    public class ReportDocument : System.ComponentModel.Component
     {
         private readonly ReportDefinition reportDefinition = new ReportDefinition();
 
@@ -86,6 +86,9 @@ namespace CrystalDecisions.CrystalReports.Engine
         public DataTable DataSource { get; private set; }
 
         public void SetDataSource(DataTable dataTable) { DataSource = dataTable; }
+
+        /// <summary>Lets the report go: it holds no rows afterwards.</summary>
+        public void Close() { DataSource = null; }
     }
 
     public class ReportClass : ReportDocument
