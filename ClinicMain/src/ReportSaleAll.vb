@@ -26,6 +26,7 @@ Public Class ReportSaleAll
         ' before.
         If oDataSet.Tables(0).Rows.Count = 0 Then
             MessageBox.Show("ไม่มีข้อมูลในช่วงเวลาที่ค้นหา กรุณาทำการค้นหาใหม่", "แจ้งเตือน", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            oSaleForUsers.Dispose()
             Exit Sub
         End If
         oSaleForUsers.SetDataSource(oDataSet.Tables(0))
@@ -35,7 +36,9 @@ Public Class ReportSaleAll
         txtFromDate.Text = dtpFromDate.Value.ToString("dd/MM/yy")
         Dim txtToDate As TextObject = oSaleForUsers.Section1.ReportObjects.Item("txtToDate")
         txtToDate.Text = dtpToDate.Value.ToString("dd/MM/yy")
+        Dim oOldReport As ReportDocument = TryCast(reportViewer.ReportSource, ReportDocument)
         reportViewer.ReportSource = oSaleForUsers
+        If oOldReport IsNot Nothing Then oOldReport.Dispose()
     End Sub
 
 End Class
