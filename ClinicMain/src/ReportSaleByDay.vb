@@ -21,6 +21,7 @@ Public Class ReportSaleByDay
         ' With no rows, warn and return before binding, so the viewer keeps its previous report.
         If oDataSet.Tables(0).Rows.Count = 0 Then
             MessageBox.Show("ไม่มีข้อมูลในช่วงเวลาที่ค้นหา กรุณาทำการค้นหาใหม่", "แจ้งเตือน", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            oSaleForUsers.Dispose()
             Exit Sub
         End If
         oSaleForUsers.SetDataSource(oDataSet.Tables(0))
@@ -30,7 +31,15 @@ Public Class ReportSaleByDay
         txtFromDate.Text = dtpFormDate.Value.ToString("dd/MM/yy")
         Dim txtToDate As TextObject = oSaleForUsers.Section1.ReportObjects.Item("txtToDate")
         txtToDate.Text = dtpFormDate.Value.ToString("dd/MM/yy")
+        Dim oOldReport As ReportDocument = TryCast(reportViewer.ReportSource, ReportDocument)
         reportViewer.ReportSource = oSaleForUsers
+        If oOldReport IsNot Nothing Then oOldReport.Dispose()
+    End Sub
+
+    Private Sub ReportSaleByDay_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Dim oReport As ReportDocument = TryCast(reportViewer.ReportSource, ReportDocument)
+        reportViewer.ReportSource = Nothing
+        If oReport IsNot Nothing Then oReport.Dispose()
     End Sub
 
 End Class
