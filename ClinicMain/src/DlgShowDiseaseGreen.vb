@@ -333,7 +333,7 @@ Public Class DlgShowDiseaseGreen
                 t3_result = DataManager.ConvertToInteger(txt_t3_result.Text, 0)
                 ' T3 with a whole-number result: 0 is low, 1 or 2 is normal, and 3 or more is
                 ' high.
-                If t3_result >= 0 Then
+                If txt_t3_result.Text.Trim() <> "" AndAlso t3_result >= 0 Then
                     If t3_result < 1 Then
                         rs_t3.Text = "ต่ำกว่ามารตฐาน"
                         rs_t3.ForeColor = Color.Red
@@ -390,7 +390,7 @@ Public Class DlgShowDiseaseGreen
 
                 t4_result = DataManager.ConvertToInteger(txt_t4_result.Text, 0)
                 ' T4 with a whole-number result: 3 is low, 4 to 12 is normal, and 13 is high.
-                If t4_result >= 0 Then
+                If txt_t4_result.Text.Trim() <> "" AndAlso t4_result >= 0 Then
                     If t4_result < 4 Then
                         rs_t4.Text = "ต่ำกว่ามารตฐาน"
                         rs_t4.ForeColor = Color.Red
@@ -507,7 +507,7 @@ Public Class DlgShowDiseaseGreen
                 ft4_result = DataManager.ConvertToInteger(txt_ft4_result.Text, 0)
                 ' FT4 is never marked low. 0 or 1 is normal and 2 or more is high, against the "0
                 ' - 1 ng/dL" label.
-                If ft4_result >= 0 Then
+                If txt_ft4_result.Text.Trim() <> "" AndAlso ft4_result >= 0 Then
                     If ft4_result < 0 Then
                         rs_ft4.Text = "ต่ำกว่ามารตฐาน"
                         rs_ft4.ForeColor = Color.Red
@@ -564,7 +564,7 @@ Public Class DlgShowDiseaseGreen
 
                 tsh_result = DataManager.ConvertToInteger(txt_tsh_result.Text, 0)
                 ' TSH is never marked low. 0 to 4 is normal and 5 is high.
-                If tsh_result >= 0 Then
+                If txt_tsh_result.Text.Trim() <> "" AndAlso tsh_result >= 0 Then
                     If tsh_result < 0 Then
                         rs_tsh.Text = "ต่ำกว่ามารตฐาน"
                         rs_tsh.ForeColor = Color.Red
@@ -621,7 +621,7 @@ Public Class DlgShowDiseaseGreen
 
                 afp_result = DataManager.ConvertToInteger(txt_afp_result.Text, 0)
                 ' AFP is never marked low. 0 to 10 is normal and 11 is high.
-                If afp_result >= 0 Then
+                If txt_afp_result.Text.Trim() <> "" AndAlso afp_result >= 0 Then
                     If afp_result < 0 Then
                         rs_afp.Text = "ต่ำกว่ามารตฐาน"
                         rs_afp.ForeColor = Color.Red
