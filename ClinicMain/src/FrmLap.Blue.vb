@@ -390,7 +390,7 @@ Partial Public Class FrmLap
         ' Runs whether or not the dialog returned OK, so the subtotal is rebuilt from the list
         ' even when nothing was added.
         TotalPrice()
-
+        objDlgShowDiseaseBlue.Dispose()
     End Sub
 
     ''' <summary>

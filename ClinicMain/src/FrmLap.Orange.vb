@@ -411,5 +411,6 @@ Partial Public Class FrmLap
             ' test added in this pass.
             Me.TotalPrice()
         End If
+        dlg.Dispose()
     End Sub
 End Class

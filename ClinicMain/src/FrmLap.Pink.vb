@@ -521,7 +521,7 @@ Partial Public Class FrmLap
             ' The total is recalculated once, after every ticked test has been added.
             TotalPrice()
         End If
-
+        dlg.Dispose()
     End Sub
 
 

@@ -473,7 +473,7 @@ Partial Public Class FrmLapDoc
             ' path.
             TotalPrice()
         End If
-
+        dlg.Dispose()
     End Sub
 
 #End Region

@@ -432,6 +432,7 @@ Partial Public Class FrmLapDoc
                 AddListItemWithApp(listItem_p_morphine)
             End If
         End If
+        dlg.Dispose()
     End Sub
 
 End Class

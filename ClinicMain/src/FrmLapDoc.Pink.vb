@@ -449,7 +449,7 @@ Partial Public Class FrmLapDoc
             ' The total is recomputed once, after every row for this dialog has been added.
             TotalPrice()
         End If
-
+        dlgResultPink.Dispose()
     End Sub
 
     ''' <summary>
