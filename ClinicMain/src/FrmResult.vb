@@ -477,7 +477,9 @@ Public Class FrmResult
         ' The report is handed to the viewer only after every text object is set, so the sheet
         ' appears complete. The data source is the whole result table for this type.
         rpt.SetDataSource(dsb.Tables(0))
+        Dim oOldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(reportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
         reportViewer.ReportSource = rpt
+        If oOldReport IsNot Nothing Then oOldReport.Dispose()
 
 
     End Sub
@@ -721,7 +723,9 @@ Public Class FrmResult
 
         ' Handed to the viewer last, after all fields are set.
         rpt.SetDataSource(dsg.Tables(0))
+        Dim oOldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(reportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
         reportViewer.ReportSource = rpt
+        If oOldReport IsNot Nothing Then oOldReport.Dispose()
 
     End Sub
 
@@ -968,7 +972,9 @@ Public Class FrmResult
 
         ' Handed to the viewer last, after all fields are set.
         rpt.SetDataSource(dso.Tables(0))
+        Dim oOldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(reportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
         reportViewer.ReportSource = rpt
+        If oOldReport IsNot Nothing Then oOldReport.Dispose()
 
     End Sub
 
@@ -1222,7 +1228,9 @@ Public Class FrmResult
 
         ' Handed to the viewer last, after all fields are set.
         rpt.SetDataSource(dsp.Tables(0))
+        Dim oOldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(reportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
         reportViewer.ReportSource = rpt
+        If oOldReport IsNot Nothing Then oOldReport.Dispose()
 
     End Sub
     ''' <summary>
