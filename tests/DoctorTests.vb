@@ -14,7 +14,7 @@ Public Class DoctorTests
         .FirstName = "สมชาย", .LastName = "ใจดี", .BirthDay = New Date(1980, 5, 6), .Address = "", .Phone = "0812345678", .Blood = "B", .Disease = ""})
 
     ' TreatmentListId of the seeded tests used here, one per colour group.
-    Private Const GLUCOSE As Integer = 1, ANTI_HIV As Integer = 25, PH As Integer = 47, HEMOGLOBIN As Integer = 65
+    Private Const GLUCOSE As Integer = 1, ANTI_HIV As Integer = 25, CA_125 As Integer = 34, PH As Integer = 47, HEMOGLOBIN As Integer = 65
 
     Private Function AddOrder(ByVal nStatus As Integer, ByVal bPaid As Boolean, ByVal bHasApp As Boolean, ByVal sResult As String, ParamArray nListIds() As Integer) As Integer
         Dim nId As Integer = m_pDataAccess.AddTreatments(New Treatments With {.PatientId = m_nPatientId, .UserId = 2, .TreatmentDate = Date.Now,
@@ -79,7 +79,7 @@ Public Class DoctorTests
 
     <Fact>
     Public Sub EachColourDialog_TicksTheOrderedTests_AndTypedResultsComeBackIntoTheList()
-        AddWaitingOrder(GLUCOSE, ANTI_HIV, PH, HEMOGLOBIN)
+        AddWaitingOrder(GLUCOSE, ANTI_HIV, CA_125, PH, HEMOGLOBIN)
         Using pMain As New MdiMain, pDriver As New ModalDriver
             Dim frm As FrmLapDoc = OpenDoctorScreen(pMain, pDriver)
             frm.LstPatient.Items(0).Selected = True
@@ -93,6 +93,10 @@ Public Class DoctorTests
             pDriver.WhenShown(Of DlgShowDiseaseGreen)(Sub(dlg)
                                                           Assert.True(dlg.txt_p_anti_hiv.Checked And dlg.txt_anti_hiv_result.Enabled)
                                                           dlg.txt_anti_hiv_result.Text = "Negative"
+                                                          dlg.txt_ca_125_result.Text = "40" : KeyUp(dlg.txt_ca_125_result, Keys.D0)
+                                                          Assert.Equal("สูงกว่ามารตฐาน", dlg.rs_ca_125.Text)
+                                                          dlg.txt_ca_125_result.Text = "" : KeyUp(dlg.txt_ca_125_result, Keys.Back)
+                                                          Assert.Equal("", dlg.rs_ca_125.Text)
                                                           dlg.btnSubmit.PerformClick()
                                                       End Sub)
             frm.btnGreen.PerformClick()
@@ -110,7 +114,7 @@ Public Class DoctorTests
             frm.btnPink.PerformClick()
 
             Dim pRows = frm.LstItem.Items.Cast(Of ListViewItem)().ToDictionary(Function(i) i.Text, Function(i) i.SubItems(3).Text)
-            Assert.Equal(4, pRows.Count)
+            Assert.Equal(5, pRows.Count)
             Assert.Equal("95", pRows("Glucose(FBS)"))
             Assert.Equal("Negative", pRows("ANTI-HIV"))
             Assert.Equal("6.5", pRows("pH"))
@@ -192,7 +196,14 @@ Public Class DoctorTests
         Using pMain As New MdiMain, pDriver As New ModalDriver
             Dim frm As FrmLapDoc = OpenDoctorScreen(pMain, pDriver)
             frm.TabControl1.SelectedTab = frm.TabPage3
-            frm.btnSearchTreatmentStatusApp.PerformClick()
+            ' Under a day/month culture the list still holds today's appointment.
+            Dim pCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+            Try
+                frm.btnSearchTreatmentStatusApp.PerformClick()
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = pCulture
+            End Try
             Assert.Equal(1, frm.ListViewStatusApp.Items.Count)
             frm.ListViewStatusApp.Items(0).Selected = True
             Assert.Equal("Glucose(FBS)", frm.ListViewStatusAppItem.Items(0).Text)
