@@ -41,7 +41,7 @@ Public Class FrmResult
         If txtSearch.Text.Trim <> "" Then
             ' Single quotes are doubled so a name such as O'Neil stays inside one SQL literal as
             ' O''Neil. The % on both sides matches the text anywhere in the name.
-            strWhere = String.Format(" WHERE FirstName LIKE N'%{0}%' OR LastName LIKE '%{0}%' ", txtSearch.Text.Trim.Replace("'", "''"))
+            strWhere = String.Format(" WHERE FirstName LIKE N'%{0}%' OR LastName LIKE N'%{0}%' ", txtSearch.Text.Trim.Replace("'", "''"))
         End If
         ds = DataAccess.SearchPatientName(strWhere)
         ' The list must be cleared before rows are added, because each row number is taken from
