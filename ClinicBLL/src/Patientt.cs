@@ -1,6 +1,5 @@
 using System;
 using System.Data;
-using Microsoft.VisualBasic.CompilerServices;
 
 
 namespace Clinic.BLL
@@ -12,11 +11,7 @@ namespace Clinic.BLL
     {
         private int m_nPatientId;
         private string m_sIdCard;
-        /// <summary>
-        /// PrefixId is kept as a string and parsed back on every get; a value set through the
-        /// property always parses, but the getter throws on anything non-numeric.
-        /// </summary>
-        private string m_nPrefixId;
+        private int m_nPrefixId;
         private string m_sFirstName;
         private string m_sLastName;
         private bool m_bSex;
@@ -41,8 +36,8 @@ namespace Clinic.BLL
 
         public int PrefixId
         {
-            get { return Conversions.ToInteger(m_nPrefixId); }
-            set { m_nPrefixId = Convert.ToString(value); }
+            get { return m_nPrefixId; }
+            set { m_nPrefixId = value; }
         }
 
         public string FirstName
@@ -109,7 +104,7 @@ namespace Clinic.BLL
             // Convert.ToString returns an empty string for DBNull, so text columns never come back
             // null from a row.
             m_sIdCard = Convert.ToString(dr["IdCard"]);
-            m_nPrefixId = Convert.ToInt32(dr["PrefixId"]).ToString();
+            m_nPrefixId = Convert.ToInt32(dr["PrefixId"]);
             m_sFirstName = Convert.ToString(dr["FirstName"]);
             m_sLastName = Convert.ToString(dr["LastName"]);
             // Sex is a bool; a DBNull column throws here.
@@ -118,9 +113,7 @@ namespace Clinic.BLL
             m_sPhone = Convert.ToString(dr["Phone"]);
             m_sDisease = Convert.ToString(dr["Disease"]);
             m_sBlood = Convert.ToString(dr["Blood"]);
-            // The date goes through a string and back, so parsing follows the current culture and
-            // sub-second precision is lost.
-            m_tBirthday =  Conversions.ToDate(Convert.ToDateTime(dr["Birthday"]).ToString());
+            m_tBirthday = Convert.ToDateTime(dr["Birthday"]);
          
 
         }

@@ -1,6 +1,5 @@
 using System;
 using System.Data;
-using Microsoft.VisualBasic.CompilerServices;
 
 namespace Clinic.BLL
 {
@@ -94,8 +93,8 @@ namespace Clinic.BLL
             m_sTreatmentListSlug = Convert.ToString(dr["Slug_name"]);
             m_nTreatmentListPrice = Convert.ToDecimal(dr["Price"]);
             m_sTreatmentListRemark = Convert.ToString(dr["Remark"]);
-            m_dMinValue_M = Conversions.ToDouble(Convert.ToString(dr["MinValue"]));
-            m_dMaxValue_M = Conversions.ToDouble(Convert.ToString(dr["MaxValue"]));
+            m_dMinValue_M = Convert.ToDouble(dr["MinValue"]);
+            m_dMaxValue_M = Convert.ToDouble(dr["MaxValue"]);
 
             
 

@@ -1,6 +1,5 @@
 using System;
 using System.Data;
-using Microsoft.VisualBasic.CompilerServices;
 
 
 namespace Clinic.BLL
@@ -100,8 +99,8 @@ namespace Clinic.BLL
             m_sTreatmentListName = Convert.ToString(dr["TreatmentListName"]);
             m_sTreatmentListSlug = Convert.ToString(dr["Slug_name"]);
             m_nTreatmentListPrice = Convert.ToDecimal(dr["Price"]);
-            m_dMinValue_M = Conversions.ToDouble(Convert.ToString(dr["MinValue"]));
-            m_dMaxValue_M = Conversions.ToDouble(Convert.ToString(dr["MaxValue"]));
+            m_dMinValue_M = Convert.ToDouble(dr["MinValue"]);
+            m_dMaxValue_M = Convert.ToDouble(dr["MaxValue"]);
             m_sTreatmentTypeName = Convert.ToString(dr["TreatmentTypeName"]);
 
         }
