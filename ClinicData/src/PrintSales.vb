@@ -241,13 +241,13 @@ Public Class PrintSales
         'write รายการ
         pPrint.SetLeftScreen()
         pPrint.CurrentX = nX + 20
-        ' DBNull.ToString gives "", so a null name prints blank.
-        pPrint.WriteSmall(Clinic.BLL.DataManager.ConvertToString(dr("TreatmentListName").ToString, ""))
+        ' A DBNull name converts to "", so it prints blank.
+        pPrint.WriteSmall(Clinic.BLL.DataManager.ConvertToString(dr("TreatmentListName"), ""))
 
         'write ประเภท
         pPrint.SetLeftScreen()
         pPrint.CurrentX = nX + 250
-        pPrint.WriteSmall(Clinic.BLL.DataManager.ConvertToString(dr("TreatmentTypeName").ToString, ""))
+        pPrint.WriteSmall(Clinic.BLL.DataManager.ConvertToString(dr("TreatmentTypeName"), ""))
 
         'write price
         pPrint.SetRightScreen()

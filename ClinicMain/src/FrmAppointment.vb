@@ -63,7 +63,7 @@ Public Class FrmAppointment
 
     Private Sub AddDataToListView(ByVal dr As DataRow)
         Dim sFullName As String
-        sFullName = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName").ToString, "")
+        sFullName = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName"), "")
         Dim lvItem As New ListViewItem(sFullName)
         ' Subitem 1 holds Remark and subitem 2 holds AppType. The selection handler reads them by
         ' these indexes, so keep this order. The second column has width 0, so only the name
@@ -102,7 +102,7 @@ Public Class FrmAppointment
         Next
     End Sub
     Private Function AddToListTreatmentDate(ByVal dr As DataRow)
-        Dim lvItem As New ListViewItem(CStr(DataManager.ConvertToDateTime(dr("AppointmentDate").ToString)))
+        Dim lvItem As New ListViewItem(CStr(DataManager.ConvertToDateTime(dr("AppointmentDate"))))
         lvItem.Tag = dr("TreatmentId")
         Return lvItem
     End Function
@@ -202,7 +202,7 @@ Public Class FrmAppointment
         Dim dr As DataRow = dsApp.Tables(0).Rows(0)
 
         If Not IsNothing(dsApp) Then
-            dptAppointmentDate.Value = DataManager.ConvertToDateTime(dr("DateTime").ToString)
+            dptAppointmentDate.Value = DataManager.ConvertToDateTime(dr("DateTime"))
             txtAppointmentRemark.Text = DataManager.ConvertToString(dr("Remark"), "")
         End If
     End Sub
@@ -330,7 +330,7 @@ Public Class FrmAppointment
 
     Private Sub AddDataToListViewResult(ByVal dr As DataRow)
         Dim sFullName As String
-        sFullName = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName").ToString, "")
+        sFullName = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName"), "")
         Dim lvItem As New ListViewItem(sFullName)
         lvItem.SubItems.Add(dr("Remark"))
         lvItem.SubItems.Add(dr("AppType"))

@@ -124,7 +124,7 @@ Partial Public Class FrmLap
     End Sub
 
     Private Sub AddDataToListViewTreatmentStatus(ByVal dr As DataRow)
-        Dim FullName As String = DataManager.ConvertToString(dr.Item("FirstName"), "") & " " & DataManager.ConvertToString(dr.Item("LastName").ToString(), "")
+        Dim FullName As String = DataManager.ConvertToString(dr.Item("FirstName"), "") & " " & DataManager.ConvertToString(dr.Item("LastName"), "")
         ' Row numbers start at 1 from the current count, so the list must be cleared before it is
         ' refilled.
         Dim pItems As New ListViewItem(CStr(lstTreatmentStatus.Items.Count + 1))
@@ -165,7 +165,7 @@ Partial Public Class FrmLap
         ' The treatment id must stay the fourth column, which
         ' lstTreatmentStatus_SelectedIndexChanged reads at index 3. Statuses outside 1 to 4, or 3
         ' and 4 with no appointment, add no status column, so the id moves to index 2.
-        pItems.SubItems.Add(CStr(DataManager.ConvertToInteger(dr.Item("TreatmentId").ToString(), 0)))
+        pItems.SubItems.Add(CStr(DataManager.ConvertToInteger(dr.Item("TreatmentId"), 0)))
 
         ' The selection handler reads the patient id back from Tag with CType to Integer.
         pItems.Tag = dr.Item("PatientId")

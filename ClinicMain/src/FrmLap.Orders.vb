@@ -151,7 +151,7 @@ Partial Public Class FrmLap
     End Sub
     Private Sub AddDataToListView(ByVal dr As DataRow)
         Dim sName As String
-        sName = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName").ToString, "")
+        sName = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName"), "")
         ' The first column is a 1-based running number; the PatientId in Tag is what selection
         ' reads.
         Dim lvItem As New ListViewItem(CStr(LstPatient.Items.Count + 1))
@@ -325,7 +325,7 @@ Partial Public Class FrmLap
 
     Private Function AddToListTreatmentDate(ByVal dr As DataRow) As Object
         Dim lvItem As New ListViewItem(CStr(LstTreatmentDate.Items.Count + 1))
-        lvItem.SubItems.Add(DataManager.ConvertToDateTime(dr("TreatmentDate").ToString).ToString("dd/MM/yy HH:mm:ss"))
+        lvItem.SubItems.Add(DataManager.ConvertToDateTime(dr("TreatmentDate")).ToString("dd/MM/yy HH:mm:ss"))
         ' The TreatmentId in Tag is what selecting a history row reads.
         lvItem.Tag = dr("TreatmentId")
         LstTreatmentDate.Items.Add(lvItem)

@@ -118,7 +118,7 @@ Partial Public Class FrmLapDoc
 
         Dim TreatmentStatus As Integer
 
-        Dim sFullName As String = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName").ToString, "")
+        Dim sFullName As String = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName"), "")
         ' The first column is a 1-based running number taken from the list's current count. The
         ' list is cleared before filling, so it starts at 1.
         Dim item As New ListViewItem(CStr(LstPatient.Items.Count + 1))
@@ -126,7 +126,7 @@ Partial Public Class FrmLapDoc
         TreatmentStatus = DataManager.ConvertToInteger(dr("TreatmentStatus"), 0)
         ' The status text is fixed; every row shows it whatever the row's TreatmentStatus holds.
         item.SubItems.Add("รอผลตรวจ")
-        item.SubItems.Add(DataManager.ConvertToInteger(dr("TreatmentId").ToString, 0))
+        item.SubItems.Add(DataManager.ConvertToInteger(dr("TreatmentId"), 0))
         ' Tag carries PatientId. The treatment id sits in subitem 3 (0 is the row number, 1 the
         ' name, 2 the status text).
         item.Tag = dr("PatientId")
@@ -136,10 +136,10 @@ Partial Public Class FrmLapDoc
 
     Private Sub AddDataToListViewWithApp(dr As DataRow)
 
-        Dim sFullName As String = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName").ToString, "")
+        Dim sFullName As String = DataManager.ConvertToString(dr("FirstName"), "") & " " & DataManager.ConvertToString(dr("LastName"), "")
         Dim item As New ListViewItem(CStr(ListViewStatusApp.Items.Count + 1))
         item.SubItems.Add(sFullName)
-        item.SubItems.Add(DataManager.ConvertToInteger(dr("TreatmentId").ToString, 0))
+        item.SubItems.Add(DataManager.ConvertToInteger(dr("TreatmentId"), 0))
         ' In this list the treatment id sits in subitem 2, not 3, because there is no status
         ' column.
         item.Tag = dr("PatientId")
@@ -534,7 +534,7 @@ Partial Public Class FrmLapDoc
 
     End Sub
     Private Function AddToListTreatmentDate(ByVal dr As DataRow)
-        Dim item As New ListViewItem(DataManager.ConvertToDateTime(dr("TreatmentDate").ToString).ToString("dd/MM/yy HH:mm:ss"))
+        Dim item As New ListViewItem(DataManager.ConvertToDateTime(dr("TreatmentDate")).ToString("dd/MM/yy HH:mm:ss"))
         ' Tag carries TreatmentId so that a picked date can load that visit's items.
         item.Tag = dr("TreatmentId")
         LstTreatmentDate.Items.Add(item)

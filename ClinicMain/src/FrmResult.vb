@@ -60,7 +60,7 @@ Public Class FrmResult
     ''' </summary>
     Private Sub AddDataToListView(ByVal dr As DataRow)
         Dim FirstName As String = DataManager.ConvertToString(dr("FirstName"), "")
-        Dim LastName As String = DataManager.ConvertToString(dr("LastName").ToString, "")
+        Dim LastName As String = DataManager.ConvertToString(dr("LastName"), "")
         Dim sFullName As String = FirstName & " " & LastName
         ' The row number is 1-based and counts the rows already in the list, so the first row is
         ' 1, the second 2, and so on.
@@ -113,7 +113,7 @@ Public Class FrmResult
         Dim ltvItem As New ListViewItem((LstTreatmentDate.Items.Count + 1).ToString)
         ' Shown as day/month/two-digit year. The value goes through its string form before being
         ' parsed back to a date.
-        ltvItem.SubItems.Add(DataManager.ConvertToDateTime(dr("TreatmentDate").ToString).ToString("dd/MM/yy"))
+        ltvItem.SubItems.Add(DataManager.ConvertToDateTime(dr("TreatmentDate")).ToString("dd/MM/yy"))
         ' HasAppointment is compared with True, so the column is expected to hold a boolean. The
         ' marker is a third sub-item and the list has only two columns, so it is held but not
         ' shown.
@@ -1275,14 +1275,14 @@ Public Class FrmResult
     ''' </summary>
     Private Sub AddDataToListViewTreatmentStatus(ByVal dr As DataRow)
         Dim FirstName As String = DataManager.ConvertToString(dr("FirstName"), "")
-        Dim LastName As String = DataManager.ConvertToString(dr("LastName").ToString, "")
+        Dim LastName As String = DataManager.ConvertToString(dr("LastName"), "")
         Dim sFullName As String = FirstName & " " & LastName
         Dim ltvItem As New ListViewItem((LstPatientResult.Items.Count + 1).ToString)
         ltvItem.SubItems.Add(sFullName)
         ' TreatmentId sits in sub-item 2, which has no column in this list.
         ' LstPatientResult_SelectedIndexChanged reads it back from there by index. A missing or
         ' non-numeric id is stored as 0.
-        ltvItem.SubItems.Add(DataManager.ConvertToInteger(dr("TreatmentId").ToString, 0))
+        ltvItem.SubItems.Add(DataManager.ConvertToInteger(dr("TreatmentId"), 0))
         ltvItem.Tag = dr("PatientId")
         LstPatientResult.Items.Add(ltvItem)
     End Sub

@@ -370,8 +370,8 @@ Public Class UserPane
     Private Sub AddDataToListView(ByVal dr As DataRow)
         Dim item As ListViewItem = New _
                 ListViewItem(DataManager.ConvertToString(dr("FirstName"), ""))
-        item.SubItems.Add(DataManager.ConvertToString(dr("LastName").ToString, ""))
-        item.SubItems.Add(DataManager.ConvertToString(dr("UserName").ToString, ""))
+        item.SubItems.Add(DataManager.ConvertToString(dr("LastName"), ""))
+        item.SubItems.Add(DataManager.ConvertToString(dr("UserName"), ""))
         item.Tag = dr("UserId")
         LstUserData.Items.Add(item)
     End Sub
