@@ -17,163 +17,163 @@ Partial Public Class OrangePane
     ''' </summary>
     Public Sub UpdateData()
 
-        Dim Treatment7 As New TreatmentList
+        Dim _color As New TreatmentList
         ' CDec and CDbl parse the text with the current culture and throw InvalidCastException on
         ' empty or non-numeric input, so one blank box stops the save at that test. For example,
         ' "12.5" becomes 12.5 where the decimal separator is a dot. Under a culture that uses a
         ' comma for decimals, the same text is read as a different number or rejected.
-        Treatment7.TreatmentListPrice = CDec(txt_p_color.Text)
+        _color.TreatmentListPrice = CDec(txt_p_color.Text)
         ' Slugs are literal strings, not built from the controls' Name, so renaming a text box
         ' leaves the slug passed here unchanged.
-        Treatment7.TreatmentListSlug = "txt_p_color"
+        _color.TreatmentListSlug = "txt_p_color"
         ' Min and max are passed exactly as converted. Nothing here compares them, so a minimum
         ' above the maximum is sent as entered.
-        Treatment7.MinValueM = CDbl(txt_n_min_color.Text)
-        Treatment7.MaxValueM = CDbl(txt_n_max_color.Text)
-        DataAccess.UpdateTreatmentList(Treatment7)
+        _color.MinValueM = CDbl(txt_n_min_color.Text)
+        _color.MaxValueM = CDbl(txt_n_max_color.Text)
+        DataAccess.UpdateTreatmentList(_color)
 
-        Dim Treatment8 As New TreatmentList
-        Treatment8.TreatmentListPrice = CDec(txt_p_appearance.Text)
-        Treatment8.TreatmentListSlug = "txt_p_appearance"
-        Treatment8.MinValueM = CDbl(txt_n_min_appearance.Text)
-        Treatment8.MaxValueM = CDbl(txt_n_max_appearance.Text)
-        DataAccess.UpdateTreatmentList(Treatment8)
+        Dim _appearance As New TreatmentList
+        _appearance.TreatmentListPrice = CDec(txt_p_appearance.Text)
+        _appearance.TreatmentListSlug = "txt_p_appearance"
+        _appearance.MinValueM = CDbl(txt_n_min_appearance.Text)
+        _appearance.MaxValueM = CDbl(txt_n_max_appearance.Text)
+        DataAccess.UpdateTreatmentList(_appearance)
 
-        Dim Treatment9 As New TreatmentList
-        Treatment9.TreatmentListPrice = CDec(txt_p_specific_gravity.Text)
-        Treatment9.TreatmentListSlug = "txt_p_specific_gravity"
-        Treatment9.MinValueM = CDbl(txt_n_min_specific_gravity.Text)
-        Treatment9.MaxValueM = CDbl(txt_n_max_specific_gravity.Text)
-        DataAccess.UpdateTreatmentList(Treatment9)
+        Dim _specific_gravity As New TreatmentList
+        _specific_gravity.TreatmentListPrice = CDec(txt_p_specific_gravity.Text)
+        _specific_gravity.TreatmentListSlug = "txt_p_specific_gravity"
+        _specific_gravity.MinValueM = CDbl(txt_n_min_specific_gravity.Text)
+        _specific_gravity.MaxValueM = CDbl(txt_n_max_specific_gravity.Text)
+        DataAccess.UpdateTreatmentList(_specific_gravity)
 
-        Dim Treatment10 As New TreatmentList
-        Treatment10.TreatmentListPrice = CDec(txt_p_ph.Text)
-        Treatment10.TreatmentListSlug = "txt_p_ph"
-        Treatment10.MinValueM = CDbl(txt_n_min_ph.Text)
-        Treatment10.MaxValueM = CDbl(txt_n_max_ph.Text)
-        DataAccess.UpdateTreatmentList(Treatment10)
+        Dim _ph As New TreatmentList
+        _ph.TreatmentListPrice = CDec(txt_p_ph.Text)
+        _ph.TreatmentListSlug = "txt_p_ph"
+        _ph.MinValueM = CDbl(txt_n_min_ph.Text)
+        _ph.MaxValueM = CDbl(txt_n_max_ph.Text)
+        DataAccess.UpdateTreatmentList(_ph)
 
-        Dim Treatment11 As New TreatmentList
-        Treatment11.TreatmentListPrice = CDec(txt_p_protein.Text)
-        Treatment11.TreatmentListSlug = "txt_p_protein"
-        Treatment11.MinValueM = CDbl(txt_n_min_protein.Text)
-        Treatment11.MaxValueM = CDbl(txt_n_max_protein.Text)
-        DataAccess.UpdateTreatmentList(Treatment11)
+        Dim _protein As New TreatmentList
+        _protein.TreatmentListPrice = CDec(txt_p_protein.Text)
+        _protein.TreatmentListSlug = "txt_p_protein"
+        _protein.MinValueM = CDbl(txt_n_min_protein.Text)
+        _protein.MaxValueM = CDbl(txt_n_max_protein.Text)
+        DataAccess.UpdateTreatmentList(_protein)
 
-        Dim Treatment12 As New TreatmentList
-        Treatment12.TreatmentListPrice = CDec(txt_p_sugar.Text)
-        Treatment12.TreatmentListSlug = "txt_p_sugar"
-        Treatment12.MinValueM = CDbl(txt_n_min_sugar.Text)
-        Treatment12.MaxValueM = CDbl(txt_n_max_sugar.Text)
-        DataAccess.UpdateTreatmentList(Treatment12)
+        Dim _sugar As New TreatmentList
+        _sugar.TreatmentListPrice = CDec(txt_p_sugar.Text)
+        _sugar.TreatmentListSlug = "txt_p_sugar"
+        _sugar.MinValueM = CDbl(txt_n_min_sugar.Text)
+        _sugar.MaxValueM = CDbl(txt_n_max_sugar.Text)
+        DataAccess.UpdateTreatmentList(_sugar)
 
-        Dim Treatment16 As New TreatmentList
-        Treatment16.TreatmentListPrice = CDec(txt_p_wbc_hpf.Text)
-        Treatment16.TreatmentListSlug = "txt_p_wbc_hpf"
-        Treatment16.MinValueM = CDbl(txt_n_min_wbc_hpf.Text)
-        Treatment16.MaxValueM = CDbl(txt_n_max_wbc_hpf.Text)
-        DataAccess.UpdateTreatmentList(Treatment16)
+        Dim _wbc_hpf As New TreatmentList
+        _wbc_hpf.TreatmentListPrice = CDec(txt_p_wbc_hpf.Text)
+        _wbc_hpf.TreatmentListSlug = "txt_p_wbc_hpf"
+        _wbc_hpf.MinValueM = CDbl(txt_n_min_wbc_hpf.Text)
+        _wbc_hpf.MaxValueM = CDbl(txt_n_max_wbc_hpf.Text)
+        DataAccess.UpdateTreatmentList(_wbc_hpf)
 
-        Dim Treatment17 As New TreatmentList
-        Treatment17.TreatmentListPrice = CDec(txt_p_rbc_hpf.Text)
-        Treatment17.TreatmentListSlug = "txt_p_rbc_hpf"
-        Treatment17.MinValueM = CDbl(txt_n_min_rbc_hpf.Text)
-        Treatment17.MaxValueM = CDbl(txt_n_max_rbc_hpf.Text)
-        DataAccess.UpdateTreatmentList(Treatment17)
+        Dim _rbc_hpf As New TreatmentList
+        _rbc_hpf.TreatmentListPrice = CDec(txt_p_rbc_hpf.Text)
+        _rbc_hpf.TreatmentListSlug = "txt_p_rbc_hpf"
+        _rbc_hpf.MinValueM = CDbl(txt_n_min_rbc_hpf.Text)
+        _rbc_hpf.MaxValueM = CDbl(txt_n_max_rbc_hpf.Text)
+        DataAccess.UpdateTreatmentList(_rbc_hpf)
 
-        Dim Treatment18 As New TreatmentList
-        Treatment18.TreatmentListPrice = CDec(txt_p_squarmous.Text)
-        Treatment18.TreatmentListSlug = "txt_p_squarmous"
-        Treatment18.MinValueM = CDbl(txt_n_min_squarmous.Text)
-        Treatment18.MaxValueM = CDbl(txt_n_max_squarmous.Text)
-        DataAccess.UpdateTreatmentList(Treatment18)
+        Dim _squarmous As New TreatmentList
+        _squarmous.TreatmentListPrice = CDec(txt_p_squarmous.Text)
+        _squarmous.TreatmentListSlug = "txt_p_squarmous"
+        _squarmous.MinValueM = CDbl(txt_n_min_squarmous.Text)
+        _squarmous.MaxValueM = CDbl(txt_n_max_squarmous.Text)
+        DataAccess.UpdateTreatmentList(_squarmous)
 
-        Dim Treatment19 As New TreatmentList
-        Treatment19.TreatmentListPrice = CDec(txt_p_renal_epithelial.Text)
-        Treatment19.TreatmentListSlug = "txt_p_renal_epithelial"
-        Treatment19.MinValueM = CDbl(txt_n_min_renal_epithelial.Text)
-        Treatment19.MaxValueM = CDbl(txt_n_max_renal_epithelial.Text)
-        DataAccess.UpdateTreatmentList(Treatment19)
+        Dim _renal_epithelial As New TreatmentList
+        _renal_epithelial.TreatmentListPrice = CDec(txt_p_renal_epithelial.Text)
+        _renal_epithelial.TreatmentListSlug = "txt_p_renal_epithelial"
+        _renal_epithelial.MinValueM = CDbl(txt_n_min_renal_epithelial.Text)
+        _renal_epithelial.MaxValueM = CDbl(txt_n_max_renal_epithelial.Text)
+        DataAccess.UpdateTreatmentList(_renal_epithelial)
 
-        Dim Treatment20 As New TreatmentList
-        Treatment20.TreatmentListPrice = CDec(txt_p_bladder_epithelial.Text)
-        Treatment20.TreatmentListSlug = "txt_p_bladder_epithelial"
-        Treatment20.MinValueM = CDbl(txt_n_min_bladder_epithelial.Text)
-        Treatment20.MaxValueM = CDbl(txt_n_max_bladder_epithelial.Text)
-        DataAccess.UpdateTreatmentList(Treatment20)
+        Dim _bladder_epithelial As New TreatmentList
+        _bladder_epithelial.TreatmentListPrice = CDec(txt_p_bladder_epithelial.Text)
+        _bladder_epithelial.TreatmentListSlug = "txt_p_bladder_epithelial"
+        _bladder_epithelial.MinValueM = CDbl(txt_n_min_bladder_epithelial.Text)
+        _bladder_epithelial.MaxValueM = CDbl(txt_n_max_bladder_epithelial.Text)
+        DataAccess.UpdateTreatmentList(_bladder_epithelial)
 
-        Dim Treatment21 As New TreatmentList
-        Treatment21.TreatmentListPrice = CDec(txt_p_mucous.Text)
-        Treatment21.TreatmentListSlug = "txt_p_mucous"
-        Treatment21.MinValueM = CDbl(txt_n_min_mucous.Text)
-        Treatment21.MaxValueM = CDbl(txt_n_max_mucous.Text)
-        DataAccess.UpdateTreatmentList(Treatment21)
+        Dim _mucous As New TreatmentList
+        _mucous.TreatmentListPrice = CDec(txt_p_mucous.Text)
+        _mucous.TreatmentListSlug = "txt_p_mucous"
+        _mucous.MinValueM = CDbl(txt_n_min_mucous.Text)
+        _mucous.MaxValueM = CDbl(txt_n_max_mucous.Text)
+        DataAccess.UpdateTreatmentList(_mucous)
 
-        Dim Treatment27 As New TreatmentList
-        Treatment27.TreatmentListPrice = CDec(txt_p_amoprhus.Text)
-        Treatment27.TreatmentListSlug = "txt_p_amoprhus"
-        Treatment27.MinValueM = CDbl(txt_n_min_amoprhus.Text)
-        Treatment27.MaxValueM = CDbl(txt_n_max_amoprhus.Text)
-        DataAccess.UpdateTreatmentList(Treatment27)
+        Dim _amoprhus As New TreatmentList
+        _amoprhus.TreatmentListPrice = CDec(txt_p_amoprhus.Text)
+        _amoprhus.TreatmentListSlug = "txt_p_amoprhus"
+        _amoprhus.MinValueM = CDbl(txt_n_min_amoprhus.Text)
+        _amoprhus.MaxValueM = CDbl(txt_n_max_amoprhus.Text)
+        DataAccess.UpdateTreatmentList(_amoprhus)
 
-        Dim Treatment30 As New TreatmentList
-        Treatment30.TreatmentListPrice = CDec(txt_p_cast_lpf.Text)
-        Treatment30.TreatmentListSlug = "txt_p_cast_lpf"
-        Treatment30.MinValueM = CDbl(txt_n_min_cast_lpf.Text)
-        Treatment30.MaxValueM = CDbl(txt_n_max_cast_lpf.Text)
-        DataAccess.UpdateTreatmentList(Treatment30)
+        Dim _cast_lpf As New TreatmentList
+        _cast_lpf.TreatmentListPrice = CDec(txt_p_cast_lpf.Text)
+        _cast_lpf.TreatmentListSlug = "txt_p_cast_lpf"
+        _cast_lpf.MinValueM = CDbl(txt_n_min_cast_lpf.Text)
+        _cast_lpf.MaxValueM = CDbl(txt_n_max_cast_lpf.Text)
+        DataAccess.UpdateTreatmentList(_cast_lpf)
 
-        Dim Treatment42 As New TreatmentList
-        Treatment42.TreatmentListPrice = CDec(txt_p_crystal_hpf.Text)
-        Treatment42.TreatmentListSlug = "txt_p_crystal_hpf"
+        Dim _crystal_hpf As New TreatmentList
+        _crystal_hpf.TreatmentListPrice = CDec(txt_p_crystal_hpf.Text)
+        _crystal_hpf.TreatmentListSlug = "txt_p_crystal_hpf"
         ' From this test on, the range boxes use the txt_n_m_ prefix. They still fill the same
         ' MinValueM and MaxValueM fields as the txt_n_ boxes above.
-        Treatment42.MinValueM = CDbl(txt_n_m_min_crystal_hpf.Text)
-        Treatment42.MaxValueM = CDbl(txt_n_m_max_crystal_hpf.Text)
-        DataAccess.UpdateTreatmentList(Treatment42)
+        _crystal_hpf.MinValueM = CDbl(txt_n_m_min_crystal_hpf.Text)
+        _crystal_hpf.MaxValueM = CDbl(txt_n_m_max_crystal_hpf.Text)
+        DataAccess.UpdateTreatmentList(_crystal_hpf)
 
-        Dim Treatment43 As New TreatmentList
-        Treatment43.TreatmentListPrice = CDec(txt_p_bacteria.Text)
-        Treatment43.TreatmentListSlug = "txt_p_bacteria"
-        Treatment43.MinValueM = CDbl(txt_n_m_min_bacteria.Text)
-        Treatment43.MaxValueM = CDbl(txt_n_m_max_bacteria.Text)
-        DataAccess.UpdateTreatmentList(Treatment43)
+        Dim _bacteria As New TreatmentList
+        _bacteria.TreatmentListPrice = CDec(txt_p_bacteria.Text)
+        _bacteria.TreatmentListSlug = "txt_p_bacteria"
+        _bacteria.MinValueM = CDbl(txt_n_m_min_bacteria.Text)
+        _bacteria.MaxValueM = CDbl(txt_n_m_max_bacteria.Text)
+        DataAccess.UpdateTreatmentList(_bacteria)
 
-        Dim Treatment44 As New TreatmentList
-        Treatment44.TreatmentListPrice = CDec(txt_p_fugus_yeast.Text)
-        Treatment44.TreatmentListSlug = "txt_p_fugus_yeast"
-        Treatment44.MinValueM = CDbl(txt_n_m_min_fugus_yeast.Text)
-        Treatment44.MaxValueM = CDbl(txt_n_m_max_fugus_yeast.Text)
-        DataAccess.UpdateTreatmentList(Treatment44)
+        Dim _fugus_yeast As New TreatmentList
+        _fugus_yeast.TreatmentListPrice = CDec(txt_p_fugus_yeast.Text)
+        _fugus_yeast.TreatmentListSlug = "txt_p_fugus_yeast"
+        _fugus_yeast.MinValueM = CDbl(txt_n_m_min_fugus_yeast.Text)
+        _fugus_yeast.MaxValueM = CDbl(txt_n_m_max_fugus_yeast.Text)
+        DataAccess.UpdateTreatmentList(_fugus_yeast)
 
-        Dim Treatment47 As New TreatmentList
-        Treatment47.TreatmentListPrice = CDec(txt_p_pregnancy_test.Text)
-        Treatment47.TreatmentListSlug = "txt_p_pregnancy_test"
-        Treatment47.MinValueM = CDbl(txt_n_m_min_pregnancy_test.Text)
-        Treatment47.MaxValueM = CDbl(txt_n_m_max_pregnancy_test.Text)
-        DataAccess.UpdateTreatmentList(Treatment47)
+        Dim _pregnancy_test As New TreatmentList
+        _pregnancy_test.TreatmentListPrice = CDec(txt_p_pregnancy_test.Text)
+        _pregnancy_test.TreatmentListSlug = "txt_p_pregnancy_test"
+        _pregnancy_test.MinValueM = CDbl(txt_n_m_min_pregnancy_test.Text)
+        _pregnancy_test.MaxValueM = CDbl(txt_n_m_max_pregnancy_test.Text)
+        DataAccess.UpdateTreatmentList(_pregnancy_test)
 
-        Dim Treatment49 As New TreatmentList
-        Treatment49.TreatmentListPrice = CDec(txt_p_metamphetamine.Text)
-        Treatment49.TreatmentListSlug = "txt_p_metamphetamine"
-        Treatment49.MinValueM = CDbl(txt_n_m_min_metamphetamine.Text)
-        Treatment49.MaxValueM = CDbl(txt_n_m_max_metamphetamine.Text)
-        DataAccess.UpdateTreatmentList(Treatment49)
+        Dim _metamphetamine As New TreatmentList
+        _metamphetamine.TreatmentListPrice = CDec(txt_p_metamphetamine.Text)
+        _metamphetamine.TreatmentListSlug = "txt_p_metamphetamine"
+        _metamphetamine.MinValueM = CDbl(txt_n_m_min_metamphetamine.Text)
+        _metamphetamine.MaxValueM = CDbl(txt_n_m_max_metamphetamine.Text)
+        DataAccess.UpdateTreatmentList(_metamphetamine)
 
 
-        Dim Treatment50 As New TreatmentList
-        Treatment50.TreatmentListPrice = CDec(txt_p_thc.Text)
-        Treatment50.TreatmentListSlug = "txt_p_thc"
-        Treatment50.MinValueM = CDbl(txt_n_m_min_thc.Text)
-        Treatment50.MaxValueM = CDbl(txt_n_m_max_thc.Text)
-        DataAccess.UpdateTreatmentList(Treatment50)
+        Dim _thc As New TreatmentList
+        _thc.TreatmentListPrice = CDec(txt_p_thc.Text)
+        _thc.TreatmentListSlug = "txt_p_thc"
+        _thc.MinValueM = CDbl(txt_n_m_min_thc.Text)
+        _thc.MaxValueM = CDbl(txt_n_m_max_thc.Text)
+        DataAccess.UpdateTreatmentList(_thc)
 
-        Dim Treatment51 As New TreatmentList
-        Treatment51.TreatmentListPrice = CDec(txt_p_morphine.Text)
-        Treatment51.TreatmentListSlug = "txt_p_morphine"
-        Treatment51.MinValueM = CDbl(txt_n_m_min_morphine.Text)
-        Treatment51.MaxValueM = CDbl(txt_n_m_max_morphine.Text)
-        DataAccess.UpdateTreatmentList(Treatment51)
+        Dim _morphine As New TreatmentList
+        _morphine.TreatmentListPrice = CDec(txt_p_morphine.Text)
+        _morphine.TreatmentListSlug = "txt_p_morphine"
+        _morphine.MinValueM = CDbl(txt_n_m_min_morphine.Text)
+        _morphine.MaxValueM = CDbl(txt_n_m_max_morphine.Text)
+        DataAccess.UpdateTreatmentList(_morphine)
 
         ' Reached only when every conversion and update call above has returned without throwing.
         MessageBox.Show("แก้ไขข้อมูลเรียบร้อยแล้ว", "แจ้งเตือน", MessageBoxButtons.OK, MessageBoxIcon.Information)
