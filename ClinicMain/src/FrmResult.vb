@@ -477,9 +477,7 @@ Public Class FrmResult
         ' The report is handed to the viewer only after every text object is set, so the sheet
         ' appears complete. The data source is the whole result table for this type.
         rpt.SetDataSource(dsb.Tables(0))
-        Dim oOldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(reportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-        reportViewer.ReportSource = rpt
-        If oOldReport IsNot Nothing Then oOldReport.Dispose()
+        ShowSheet(rpt)
 
 
     End Sub
@@ -723,9 +721,7 @@ Public Class FrmResult
 
         ' Handed to the viewer last, after all fields are set.
         rpt.SetDataSource(dsg.Tables(0))
-        Dim oOldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(reportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-        reportViewer.ReportSource = rpt
-        If oOldReport IsNot Nothing Then oOldReport.Dispose()
+        ShowSheet(rpt)
 
     End Sub
 
@@ -972,9 +968,7 @@ Public Class FrmResult
 
         ' Handed to the viewer last, after all fields are set.
         rpt.SetDataSource(dso.Tables(0))
-        Dim oOldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(reportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-        reportViewer.ReportSource = rpt
-        If oOldReport IsNot Nothing Then oOldReport.Dispose()
+        ShowSheet(rpt)
 
     End Sub
 
@@ -1228,10 +1222,16 @@ Public Class FrmResult
 
         ' Handed to the viewer last, after all fields are set.
         rpt.SetDataSource(dsp.Tables(0))
+        ShowSheet(rpt)
+
+    End Sub
+    ''' <summary>
+    ''' Hands a finished sheet to the viewer and disposes the sheet it replaces.
+    ''' </summary>
+    Private Sub ShowSheet(ByVal rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument)
         Dim oOldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(reportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
         reportViewer.ReportSource = rpt
         If oOldReport IsNot Nothing Then oOldReport.Dispose()
-
     End Sub
     ''' <summary>
     ''' The result tab is filled on open. The sheet buttons stay disabled until a row on either tab
