@@ -398,20 +398,20 @@ Partial Public Class DlgShowDiseaseBlue
             If Asc(CStr(e.KeyValue)) = 8 Then
                 e.Handled = False
                 Dim diease_value As Integer = 0
-                diease_value = DataManager.ConvertToInteger(txt_cholesterol_result.Text, 0)
+                diease_value = DataManager.ConvertToInteger(txt_chloride_result.Text, 0)
                 If diease_value > 0 Then
                     If diease_value < 95 Then
-                        rs_cholesterol.Text = "ต่ำกว่ามารตฐาน"
-                        rs_cholesterol.ForeColor = Color.Red
+                        rs_chloride.Text = "ต่ำกว่ามารตฐาน"
+                        rs_chloride.ForeColor = Color.Red
                     ElseIf diease_value > 108 Then
-                        rs_cholesterol.Text = "สูงกว่ามารตฐาน"
-                        rs_cholesterol.ForeColor = Color.Red
+                        rs_chloride.Text = "สูงกว่ามารตฐาน"
+                        rs_chloride.ForeColor = Color.Red
                     Else
-                        rs_cholesterol.Text = "ปกติ"
-                        rs_cholesterol.ForeColor = Color.Green
+                        rs_chloride.Text = "ปกติ"
+                        rs_chloride.ForeColor = Color.Green
                     End If
                 Else
-                    rs_cholesterol.Text = ""
+                    rs_chloride.Text = ""
                 End If
             End If
         Else
@@ -421,20 +421,20 @@ Partial Public Class DlgShowDiseaseBlue
             Else
                 Dim diease_value As Integer = 0
                 e.Handled = False
-                diease_value = DataManager.ConvertToInteger(txt_cholesterol_result.Text, 0)
+                diease_value = DataManager.ConvertToInteger(txt_chloride_result.Text, 0)
                 If diease_value > 0 Then
                     If diease_value < 95 Then
-                        rs_cholesterol.Text = "ต่ำกว่ามารตฐาน"
-                        rs_cholesterol.ForeColor = Color.Red
+                        rs_chloride.Text = "ต่ำกว่ามารตฐาน"
+                        rs_chloride.ForeColor = Color.Red
                     ElseIf diease_value > 108 Then
-                        rs_cholesterol.Text = "สูงกว่ามารตฐาน"
-                        rs_cholesterol.ForeColor = Color.Red
+                        rs_chloride.Text = "สูงกว่ามารตฐาน"
+                        rs_chloride.ForeColor = Color.Red
                     Else
-                        rs_cholesterol.Text = "ปกติ"
-                        rs_cholesterol.ForeColor = Color.Green
+                        rs_chloride.Text = "ปกติ"
+                        rs_chloride.ForeColor = Color.Green
                     End If
                 Else
-                    rs_cholesterol.Text = ""
+                    rs_chloride.Text = ""
                 End If
             End If
         End If
