@@ -164,7 +164,8 @@ Partial Public Class FrmLap
 
         ' The treatment id must stay the fourth column, which
         ' lstTreatmentStatus_SelectedIndexChanged reads at index 3. Statuses outside 1 to 4, or 3
-        ' and 4 with no appointment, add no status column, so the id moves to index 2.
+        ' and 4 with no appointment, get an empty status column.
+        If pItems.SubItems.Count < 3 Then pItems.SubItems.Add("")
         pItems.SubItems.Add(CStr(DataManager.ConvertToInteger(dr.Item("TreatmentId"), 0)))
 
         ' The selection handler reads the patient id back from Tag with CType to Integer.
@@ -200,8 +201,8 @@ Partial Public Class FrmLap
             Dim nPatinetId As Integer = CType(lstTreatmentStatus.SelectedItems(0).Tag, Integer)
 
             m_nCurrentPatientId = nPatinetId
-            ' SubItems(3) is the treatment id only when AddDataToListViewTreatmentStatus added a
-            ' status text column before it.
+            ' SubItems(3) is the treatment id; AddDataToListViewTreatmentStatus puts a status
+            ' column, empty for other statuses, before it.
             m_nCurrentTreatmentId = DataManager.ConvertToInteger(lstTreatmentStatus.SelectedItems(0).SubItems(3).Text, 0)
             ShowHisTreatmentStatusOnControl(m_nCurrentTreatmentId, nPatinetId)
         End If

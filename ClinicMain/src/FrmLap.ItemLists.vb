@@ -26,8 +26,8 @@ Partial Public Class FrmLap
 
         dsUnpaid = DataAccess.GetTreatsWithoutPaidByTreatmentId(nTreatmentId)
 
-        drUnpaid = dsUnpaid.Tables(0).Rows(0)
-        If Not IsNothing(dsUnpaid) Then
+        If dsUnpaid.Tables(0).Rows.Count > 0 Then
+            drUnpaid = dsUnpaid.Tables(0).Rows(0)
             ' The unpaid total is shown with thousands separators and two decimals, for example
             ' 1234.5 becomes "1,234.50".
             txtSubTotal.Text = DataManager.ConvertToDecimal(drUnpaid("TotalPrice")).ToString("#,##0.00")
