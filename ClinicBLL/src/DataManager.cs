@@ -68,8 +68,6 @@ namespace Clinic.BLL
             dValue = 0m;
             if (value == null || value is DBNull)
                 return false;
-            if (value is bool)
-                return false;
             if (value is IConvertible && !(value is string) && !(value is char) && !(value is DateTime))
             {
                 try

@@ -430,12 +430,9 @@ Partial Public Class FrmLap
         Dim lv As ListViewItem
         For Each lv In LstItem.Items
             sum += Convert.ToDouble(lv.SubItems(2).Text)
-            ' sumItem ends as the total of the listed prices only. DiseasePrice is added after the
-            ' loop and reaches the subtotal but not sumItem. Items of 150.00 and 1,200.00 with
-            ' DiseasePrice 50 give sumItem 1350 and a subtotal of "1,400.00".
-            sumItem = sum
         Next
         sum += DiseasePrice.ToString("#,##0.00")
+        sumItem = sum
         txtSubTotal.Text = sum.ToString("#,##0.00")
 
     End Sub

@@ -104,7 +104,7 @@ Partial Public Class FrmLapDoc
                 End If
             Else
                 nHasAppointment = ConvertToInteger(rowTreatments("HasAppointment"), 0)
-                If nHasAppointment = True Then
+                If nHasAppointment <> 0 Then
                     Dim Ds_Appoint As DataSet = DataAccess.GetAppByTreatmentIdForAppCard(nTreatmentId)
                     Dim AppointObj As Appointment
                     AppointObj = New Appointment
@@ -217,10 +217,9 @@ Partial Public Class FrmLapDoc
             ' must parse back under the current culture. For example, "1,500.00" reads as 1500
             ' where a comma is the group separator.
             nSum += Convert.ToDouble(i.SubItems(2).Text)
-            ' Set inside the loop, so an empty list leaves sumItem at its previous value.
-            Me.sumItem = nSum
         Next
         nSum += DiseasePrice.ToString("#,##0.00")
+        Me.sumItem = nSum
     End Sub
 
 End Class
