@@ -225,16 +225,16 @@ Public Class PrintUtil
     ''' <summary>
     ''' Draws at column inputX on the current row with its own width, ignoring x. y is not moved;
     ''' the row bottom (y + h) is returned for the caller. A width of 0 is replaced by PAPER_WIDTH
-    ''' for drawing only, after the height has already been measured.
+    ''' before the height is measured.
     ''' </summary>
     Public Function WriteAtPositionX(ByVal inputX As Integer, ByVal inputWidth As Integer, ByVal input As String) As Integer
         Dim h As Integer = Me.LINE_HEIGHT
+        If inputWidth = 0 Then
+            inputWidth = Me.PAPER_WIDTH
+        End If
         h = CInt(Me.Graphics.MeasureString(input, m_pNormalFont, inputWidth).Height)
         If h < Me.LINE_HEIGHT Then
             h = Me.LINE_HEIGHT
-        End If
-        If inputWidth = 0 Then
-            inputWidth = Me.PAPER_WIDTH
         End If
         Me.Graphics.DrawString(input, m_pNormalFont, m_pForeBrush, New RectangleF(inputX, y, inputWidth, h), m_CurrentFormat)
         Return y + h
