@@ -255,13 +255,13 @@ Public Class DlgShowDiseaseGreen
     End Sub
 
     Private Sub txt_ft3_result_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_ft3_result.KeyPress
-        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And e.KeyChar <> Chr(8) Then
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And e.KeyChar <> Chr(8) And e.KeyChar <> "."c Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txt_ft4_result_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_ft4_result.KeyPress
-        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And e.KeyChar <> Chr(8) Then
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And e.KeyChar <> Chr(8) And e.KeyChar <> "."c Then
             e.Handled = True
         End If
     End Sub
@@ -416,9 +416,9 @@ Public Class DlgShowDiseaseGreen
             e.Handled = True
             If Asc(e.KeyValue) = 8 Then
                 e.Handled = False
-                Dim ft3_result As Integer = 0
+                Dim ft3_result As Decimal = 0
 
-                ft3_result = DataManager.ConvertToInteger(txt_ft3_result.Text, 0)
+                ft3_result = DataManager.ConvertToDecimal(txt_ft3_result.Text, 0)
                 If ft3_result > 0 Then
                     If ft3_result < 1 Then
                         rs_ft3.Text = "ต่ำกว่ามารตฐาน"
@@ -443,12 +443,11 @@ Public Class DlgShowDiseaseGreen
                 e.Handled = False
             Else
                 e.Handled = False
-                Dim ft3_result As Integer = 0
+                Dim ft3_result As Decimal = 0
 
-                ft3_result = DataManager.ConvertToInteger(txt_ft3_result.Text, 0)
+                ft3_result = DataManager.ConvertToDecimal(txt_ft3_result.Text, 0)
                 ' Unlike the other tests, this needs more than 0, so a result of 0 clears the
-                ' label. The inner test for below 1 cannot match a positive whole number, so 1 to
-                ' 3 is normal and 4 is high.
+                ' label. Above 0 and below 1 is low, 1 to 3 is normal and above 3 is high.
                 If ft3_result > 0 Then
                     If ft3_result < 1 Then
                         rs_ft3.Text = "ต่ำกว่ามารตฐาน"
@@ -475,9 +474,9 @@ Public Class DlgShowDiseaseGreen
             e.Handled = True
             If Asc(e.KeyValue) = 8 Then
                 e.Handled = False
-                Dim ft4_result As Integer = 0
+                Dim ft4_result As Decimal = 0
 
-                ft4_result = DataManager.ConvertToInteger(txt_ft4_result.Text, 0)
+                ft4_result = DataManager.ConvertToDecimal(txt_ft4_result.Text, 0)
                 If ft4_result >= 0 Then
                     If ft4_result < 0 Then
                         rs_ft4.Text = "ต่ำกว่ามารตฐาน"
@@ -502,10 +501,10 @@ Public Class DlgShowDiseaseGreen
                 e.Handled = False
             Else
                 e.Handled = False
-                Dim ft4_result As Integer = 0
+                Dim ft4_result As Decimal = 0
 
-                ft4_result = DataManager.ConvertToInteger(txt_ft4_result.Text, 0)
-                ' FT4 is never marked low. 0 or 1 is normal and 2 or more is high, against the "0
+                ft4_result = DataManager.ConvertToDecimal(txt_ft4_result.Text, 0)
+                ' FT4 is never marked low. 0 to 1 is normal and above 1 is high, against the "0
                 ' - 1 ng/dL" label.
                 If txt_ft4_result.Text.Trim() <> "" AndAlso ft4_result >= 0 Then
                     If ft4_result < 0 Then
