@@ -251,7 +251,7 @@ Public Class FrmPatient
             ' is PrefixId.
             prefix = DataAccess.GetPrefixByPrefixId(patient.PrefixId)
             cbxTitle.SelectedValue = prefix.PrefixId
-            cbxBlood.SelectedItem = patient.Blood
+            cbxBlood.SelectedIndex = cbxBlood.Items.IndexOf(patient.Blood)
             txtFirstName.Text = patient.FirstName
             txtLastName.Text = patient.LastName
             If (patient.Sex = False) Then
