@@ -112,7 +112,7 @@ Public Class UserPane
     ''' <remarks></remarks>
     Public Sub SaveData()
         If txtFirtName.Text = "" Or txtLastName.Text = "" Or txtUserName.Text = "" Or _
-            txtPassword.Text = "" Or txtAddress.Text = "" Or cbxPrefix.SelectedIndex <= 0 Then
+            txtPassword.Text = "" Or txtAddress.Text = "" Or cbxPrefix.SelectedIndex <= 0 Or cbxUserType.SelectedIndex <= 0 Then
 
             MessageBox.Show("กรุณากรอกข้อมูลให้ครบก่อนทำการบันทึก", "แจ้งเตือน", _
                           MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -157,7 +157,7 @@ Public Class UserPane
         End If
 
         If txtFirtName.Text = "" Or txtLastName.Text = "" Or txtUserName.Text = "" Or _
-            txtPassword.Text = "" Or txtAddress.Text = "" Or cbxPrefix.SelectedIndex <= 0 Then
+            txtPassword.Text = "" Or txtAddress.Text = "" Or cbxPrefix.SelectedIndex <= 0 Or cbxUserType.SelectedIndex <= 0 Then
 
             MessageBox.Show("กรุณากรอกข้อมูลให้ครบก่อนทำการแก้ไข", "แจ้งเตือน", _
                          MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -206,7 +206,7 @@ Public Class UserPane
             If (DataAccess.DeleteUser(DataManager.ConvertToInteger(m_nCurrentUserId)) > 0) Then
                 MessageBox.Show("เสร็จสิ้นการลบข้อมูล", "แจ้งให้ทราบ", _
                                 MessageBoxButtons.OK, MessageBoxIcon.Information)
-                LstUserData.Items.Remove(LstUserData.SelectedItems(0))
+                LoadUserData()
                 ClearData()
             Else
                 MessageBox.Show("พบข้อผิดพลาดไม่สามารถลบข้อมูลได้", "แจ้งเตือน", _
