@@ -856,6 +856,9 @@ Public Class SqlDataAccess
         Dim nTomorrow As DateTime = DateTime.Now.AddDays(1)
 
         Dim _sql As String = "SELECT * FROM Treatments JOIN Patient ON Patient.PatientId = Treatments.PatientId WHERE Treatments.TreatmentStatus IN (3, 4, 5, 8) AND TreatmentDate >= @fDate And TreatmentDate <= @tDate"
+        If sFilter <> "" Then
+            _sql = _sql & " " & sFilter
+        End If
         Dim params(1) As SqlParameter
         params(0) = New SqlParameter("fDate", nToday)
         params(1) = New SqlParameter("tDate", nTomorrow)
