@@ -87,6 +87,8 @@ Public Class DoctorTests
                                                          Assert.True(dlg.txt_p_glucose.Checked And dlg.txt_glucose_result.Enabled)
                                                          Assert.False(dlg.txt_p_hba1c.Checked Or dlg.txt_hba1c_result.Enabled Or dlg.txt_p_hba1c.Enabled)
                                                          dlg.txt_glucose_result.Text = "95"
+                                                         dlg.txt_chloride_result.Text = "120" : KeyUp(dlg.txt_chloride_result, Keys.D0)
+                                                         Assert.Equal("สูงกว่ามารตฐาน", dlg.rs_chloride.Text)
                                                          dlg.btnSubmit.PerformClick()
                                                      End Sub)
             frm.btnBlue.PerformClick()
@@ -97,6 +99,13 @@ Public Class DoctorTests
                                                           Assert.Equal("สูงกว่ามารตฐาน", dlg.rs_ca_125.Text)
                                                           dlg.txt_ca_125_result.Text = "" : KeyUp(dlg.txt_ca_125_result, Keys.Back)
                                                           Assert.Equal("", dlg.rs_ca_125.Text)
+                                                          ' Free thyroid results take a decimal point and are judged with it.
+                                                          Dim ePoint As New KeyPressEventArgs("."c)
+                                                          GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg.txt_ft4_result, {ePoint})
+                                                          Assert.False(ePoint.Handled)
+                                                          dlg.txt_ft3_result.Text = "0.5" : KeyUp(dlg.txt_ft3_result, Keys.D5)
+                                                          dlg.txt_ft4_result.Text = "1.4" : KeyUp(dlg.txt_ft4_result, Keys.D4)
+                                                          Assert.Equal({"ต่ำกว่ามารตฐาน", "สูงกว่ามารตฐาน"}, {dlg.rs_ft3.Text, dlg.rs_ft4.Text})
                                                           dlg.btnSubmit.PerformClick()
                                                       End Sub)
             frm.btnGreen.PerformClick()
@@ -237,6 +246,9 @@ Public Class DoctorTests
         Dim nPast As Integer = AddOrder(6, True, True, "95", GLUCOSE)
         m_pDataAccess.SaveAppByPatientId(New Appointment With {.PatientId = m_nPatientId, .TreatmentId = nPast, .UserId = 1,
             .AppointmentDate = Date.Today.AddDays(-1), .Remark = "ตรวจซ้ำ"})
+        Dim nUnpaid As Integer = AddOrder(4, False, True, "95", GLUCOSE)
+        m_pDataAccess.SaveAppByPatientId(New Appointment With {.PatientId = m_nPatientId, .TreatmentId = nUnpaid, .UserId = 1,
+            .AppointmentDate = Date.Today.AddDays(2), .Remark = "ฟังผล", .AppType = True})
         AddWaitingOrder(GLUCOSE)
         Using pMain As New MdiMain, pDriver As New ModalDriver
             Dim frm As FrmLapDoc = OpenDoctorScreen(pMain, pDriver)
@@ -244,6 +256,9 @@ Public Class DoctorTests
             PickVisit(frm, nPast)
             Assert.Equal("ตรวจซ้ำ", frm.txtAppointmentRemark.Text)
             Assert.Equal(1, frm.lstItemHist.Items.Count)
+            ' A visit not paid yet shows its appointment too.
+            PickVisit(frm, nUnpaid)
+            Assert.Equal("ฟังผล", frm.txtAppointmentRemark.Text)
         End Using
     End Sub
 

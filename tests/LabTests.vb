@@ -135,10 +135,13 @@ Public Class LabTests
         Dim nAppId As Integer = AddOrder(4, True, 23, 24)
         m_pDataAccess.SaveAppByPatientId(New Appointment With {.PatientId = m_nPatientId, .TreatmentId = nAppId, .UserId = 1,
             .AppointmentDate = Date.Today.AddDays(3), .Remark = "Fasting 8 hours", .AppType = True})
+        ' A paid visit saved again without payment is unpaid with status 5.
+        Dim nReopenedId As Integer = AddOrder(5, False, 1)
+        m_pDataAccess.UpdateTreatmentPaid(New Treatments With {.TreatmentId = nReopenedId, .IsPaid = False, .TotalPrice = 70D, .TreatmentStatus = 5})
         Using pMain As New MdiMain, pDriver As New ModalDriver
             Dim pLap As FrmLap = OpenLap(pMain, pDriver)
             pLap.btnSearchTreatmentStatus.PerformClick()
-            Assert.Equal(2, pLap.lstTreatmentStatus.Items.Count)
+            Assert.Equal(3, pLap.lstTreatmentStatus.Items.Count)
             Assert.Equal("รอชัณสูตรโรค", pLap.lstTreatmentStatus.Items(0).SubItems(2).Text)
             Assert.Equal(Color.Orange, pLap.lstTreatmentStatus.Items(0).BackColor)
             Assert.Equal("นัดรับผล", pLap.lstTreatmentStatus.Items(1).SubItems(2).Text)
@@ -150,6 +153,17 @@ Public Class LabTests
             Assert.True(pLap.chkAppointment.Checked And pLap.btnCheckout.Enabled)
             Assert.Equal("Fasting 8 hours", pLap.txtAppointmentRemark.Text)
             Assert.Equal(Date.Today.AddDays(3), pLap.dptAppointmentDate.Value)
+
+            pLap.lstTreatmentStatus.Items(1).Selected = False
+            pLap.lstTreatmentStatus.Items(2).Selected = True
+            Assert.Equal(nReopenedId, pLap.m_nCurrentTreatmentId)
+            Assert.False(pLap.btnCheckout.Enabled)
+            ' Paid elsewhere since the list was loaded: picking it clears the screen.
+            m_pDataAccess.UpdateTreatmentPaid(New Treatments With {.TreatmentId = nReopenedId, .IsPaid = True, .TotalPrice = 70D, .TreatmentStatus = 5})
+            pLap.lstTreatmentStatus.Items(2).Selected = False
+            pLap.lstTreatmentStatus.Items(2).Selected = True
+            Assert.Equal(0, pLap.m_nCurrentTreatmentId)
+            Assert.Equal("0.00", pLap.txtSubTotal.Text)
         End Using
     End Sub
 

@@ -99,7 +99,6 @@ Public Class OptionsTests
         Using pMain As New MdiMain, pDriver As New ModalDriver
             Dim pPane As UserPane = OpenPane(Of UserPane)(pMain, pDriver, "User")
             pPane.cbxPrefix.SelectedValue = 3
-            pPane.cbxUserType.SelectedValue = 2
             pPane.txtFirtName.Text = "สมใจ"
             pPane.txtLastName.Text = "มากมาย"
             pPane.txtUserName.Text = "somjai"
@@ -107,6 +106,10 @@ Public Class OptionsTests
             pPane.txtAddress.Text = "12 ถนนสุขุมวิท"
             pPane.txtLicence.Text = "ว.12345"
             pPane.txtIdCard.Text = "1234567890123"
+            ' No user type chosen yet: refused.
+            pPane.btnSave.PerformClick()
+            Assert.Null(Scalar("SELECT UserTypeId FROM Users WHERE UserName = 'somjai'"))
+            pPane.cbxUserType.SelectedValue = 2
             pPane.btnSave.PerformClick()
             Dim pRow As DataRow = TestDatabase.Query("SELECT * FROM Users WHERE UserName = 'somjai'").Rows(0)
             Assert.Equal({"3", "2", "สมใจ", "มากมาย", "pw123", "12 ถนนสุขุมวิท", "ว.12345", "1234567890123"},
@@ -127,8 +130,12 @@ Public Class OptionsTests
             pPane.btnSave.PerformClick()
             Assert.Equal("ใจดี", Scalar("SELECT LastName FROM Users WHERE UserName = 'somjai'"))
             SelectItem(pPane.LstUserData, "สมใจ")
+            ' A search that empties the list still deletes the picked user.
+            pPane.txtSearch.Text = "nobody"
+            pPane.btnSearch.PerformClick()
             pPane.btnDelete.PerformClick()
             Assert.Null(m_pData.Authenticate("somjai", "pw123"))
+            Assert.DoesNotContain("somjai", Texts(pPane.LstUserData, 2))
         End Using
     End Sub
 
