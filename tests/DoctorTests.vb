@@ -100,9 +100,7 @@ Public Class DoctorTests
                                                           dlg.txt_ca_125_result.Text = "" : KeyUp(dlg.txt_ca_125_result, Keys.Back)
                                                           Assert.Equal("", dlg.rs_ca_125.Text)
                                                           ' Free thyroid results take a decimal point and are judged with it.
-                                                          Dim ePoint As New KeyPressEventArgs("."c)
-                                                          GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg.txt_ft4_result, {ePoint})
-                                                          Assert.False(ePoint.Handled)
+                                                          Assert.False(KeyPress(dlg.txt_ft4_result, "."c).Handled)
                                                           dlg.txt_ft3_result.Text = "0.5" : KeyUp(dlg.txt_ft3_result, Keys.D5)
                                                           dlg.txt_ft4_result.Text = "1.4" : KeyUp(dlg.txt_ft4_result, Keys.D4)
                                                           Assert.Equal({"ต่ำกว่ามารตฐาน", "สูงกว่ามารตฐาน"}, {dlg.rs_ft3.Text, dlg.rs_ft4.Text})

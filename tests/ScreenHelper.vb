@@ -26,6 +26,13 @@ Public Module ScreenHelper
         GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pControl, New Object() {New KeyEventArgs(eKey)})
     End Sub
 
+    ''' <summary>Raises KeyPress on pControl as typing cKey there would, and hands back the event.</summary>
+    Public Function KeyPress(ByVal pControl As Control, ByVal cKey As Char) As KeyPressEventArgs
+        Dim e As New KeyPressEventArgs(cKey)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pControl, New Object() {e})
+        Return e
+    End Function
+
     Public Function DrawCard(ByVal pDraw As Action(Of Graphics)) As Bitmap
         Dim bmp As New Bitmap(300, 320)
         Using g As Graphics = Graphics.FromImage(bmp)
