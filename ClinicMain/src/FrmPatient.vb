@@ -364,9 +364,8 @@ Public Class FrmPatient
 
         Dim dsTreatment As DataSet = DataAccess.GetTreatsByTreatmentId(nTreatmentId)
         Dim dr As DataRow
-        dr = dsTreatment.Tables(0).Rows(0)
-        If Not IsNothing(dsTreatment) Then
-
+        If dsTreatment.Tables(0).Rows.Count > 0 Then
+            dr = dsTreatment.Tables(0).Rows(0)
         Else
             ClearData()
         End If
